@@ -16,7 +16,7 @@ Public NotInheritable Class BookingForm
         'Prepocet dni a cena
         Dim travDays As TimeSpan = _departurePicker.Value - _arrivalPicker.Value
         If travDays.Days < 1 Then
-            _departurePicker.Text = Convert.ToString(_arrivalPicker.Value.Date.AddDays(1))
+            _departurePicker.Value = Convert.ToDateTime(Convert.ToString(_arrivalPicker.Value.Date.AddDays(1)))
             _nightsBox.Text = "1"
         Else
             _nightsBox.Text = travDays.Days.ToString
@@ -67,14 +67,14 @@ Public NotInheritable Class BookingForm
         _bookingIdLabel.Text = String.Empty
         _alertLabel.Text = String.Empty
         _capacityLabel.Text = "0"
-        _arrivalPicker.Text = Date.Now.ToString("dd-MMM-yy")
-        _departurePicker.Text = Convert.ToString(Date.Now.AddDays(1))
+        _arrivalPicker.Value = Convert.ToDateTime(Date.Now.ToString("dd-MMM-yy"))
+        _departurePicker.Value = Convert.ToDateTime(Convert.ToString(Date.Now.AddDays(1)))
     End Sub
 
     Public Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         clearRes()
-        _arrivalPicker.Text = Date.Now.ToString("dd-MMM-yy")
-        _departurePicker.Text = Convert.ToString(_arrivalPicker.Value.Date.AddDays(1))
+        _arrivalPicker.Value = Convert.ToDateTime(Date.Now.ToString("dd-MMM-yy"))
+        _departurePicker.Value = Convert.ToDateTime(Convert.ToString(_arrivalPicker.Value.Date.AddDays(1)))
         _todayLabel.Text = DateTime.Now.Date.ToString
         LoadNextBookingNumber()
         upldCbClient()

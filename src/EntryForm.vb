@@ -14,7 +14,7 @@ Public NotInheritable Class EntryForm
         instance = Nothing
     End Sub
     Sub OpenDialogClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenButton.Click
-        FormFactory.vi().ShowDialog()
+        PickerForm.GetInstance().ShowDialog()
     End Sub
 
     Sub LookupBoxChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LookupBox.TextChanged

@@ -23,9 +23,7 @@ Partial Public Class MainForm
     ''' handler that clears the cached instance never runs.
     ''' </summary>
     Sub OnFormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim answer = Convert.ToString(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход"))
-        ' Both sides are turned into enum names, so this only matches while the MsgBox result and
-        ' MsgBoxResult.No are compared the same way.
+        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
         If answer = MsgBoxResult.No.ToString Then
             e.Cancel = True
         Else
@@ -43,7 +41,7 @@ Partial Public Class MainForm
     End Sub
 
     Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarExitButton.Click
-        Dim answer = Convert.ToString(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход"))
+        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
         ' End exits without raising FormClosing, so no second prompt appears.
         If answer = MsgBoxResult.Yes.ToString Then
             End
@@ -51,7 +49,7 @@ Partial Public Class MainForm
     End Sub
 
     Sub OnHideClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarHideButton.Click
-        Dim answer = Convert.ToString(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход"))
+        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
         If answer = MsgBoxResult.Yes.ToString Then
             Database.cj.Close()
             ' Hiding keeps the form alive and cached, so a later GetInstance returns this same
@@ -84,7 +82,7 @@ Partial Public Class MainForm
 
 
     Sub HideOnConfirm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileMenuHideItem.Click
-        Dim answer = Convert.ToString(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход"))
+        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
         If answer = MsgBoxResult.Yes.ToString Then
             Me.Hide()
         End If
@@ -117,12 +115,8 @@ Partial Public Class MainForm
     End Sub
 
 
-    ''' <summary>
-    ''' The parameter is named args so that e in the body refers to e rather than to the event
-    ''' arguments.
-    ''' </summary>
     Sub OpenEDialog(ByVal sender As System.Object, ByVal args As System.EventArgs) Handles ViewMenuEItem.Click
-        e.vj().ShowDialog()
+        RecordManagerForm.GetInstance().ShowDialog()
 
     End Sub
     Sub OpenAgDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuAgItem.Click

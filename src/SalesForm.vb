@@ -37,7 +37,7 @@ Public NotInheritable Class SalesForm
 
         Dim datum As DateTime = DateTime.Now
         DateBox.Text = datum.ToString("dd.MM.yyyy")
-        DueDatePicker.Text = Convert.ToString(DateTime.Now.AddDays(1))
+        DueDatePicker.Value = Convert.ToDateTime(Convert.ToString(DateTime.Now.AddDays(1)))
         LoadNextInvoiceNumber()
         OtvorKodRiadky()
         DoplnitaslicDatagridview()
@@ -139,7 +139,7 @@ Public NotInheritable Class SalesForm
         Dim Rozdiel As TimeSpan = DueDatePicker.Value - DateTime.Now
 
         If Rozdiel.Days < 1 Then
-            DueDatePicker.Text = Convert.ToString(DateTime.Now.AddDays(1))
+            DueDatePicker.Value = Convert.ToDateTime(Convert.ToString(DateTime.Now.AddDays(1)))
             DaysBox.Text = ResourceStringCache.GetString(2082112051)
         Else
             DaysBox.Text = Convert.ToString(Rozdiel.Days + 1)
@@ -265,7 +265,7 @@ Public NotInheritable Class SalesForm
         MaxCountLabel.Text = "0"
         Dim datum As DateTime = DateTime.Now
         DateBox.Text = datum.ToString("dd.MM.yyyy")
-        DueDatePicker.Text = Convert.ToString(DateTime.Now.AddDays(1))
+        DueDatePicker.Value = Convert.ToDateTime(Convert.ToString(DateTime.Now.AddDays(1)))
 
     End Sub
 

@@ -1,0 +1,60 @@
+Public NotInheritable Class MainWindowTests
+    Public Shared Sub OpensWithItsMenusAndToolbar()
+        Ui.Check(True, Ui.Main.Visible, "main window shown")
+        Ui.Check("Термо", Ui.Main.Text, "title")
+        Ui.Check("Файл|Управление |Сервис", String.Join("|", Ui.Main.MainMenuStrip.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text)), "menus")
+        Dim buttons = Ui.Main.MainToolStrip.Items.OfType(Of ToolStripButton)().ToList()
+        Ui.Check(7, buttons.Count, "toolbar buttons")
+        Ui.Check(True, buttons.All(Function(b) b.Image IsNot Nothing), "toolbar images")
+    End Sub
+
+    Public Shared Sub ClockShowsTheCurrentTimeAfterATick()
+        Dim until As Date = Date.Now.AddSeconds(1.5)
+        While Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Dim shown As String = Ui.Main.StatusBar.Items(2).Text
+        Ui.Check(True, shown.StartsWith("Текущее время " & Date.Now.ToString("dd.MM.yyyy")), "clock date in " & shown)
+        Dim time As TimeSpan = TimeSpan.Parse(shown.Split(" "c).Last())
+        Ui.Check(True, Math.Abs((Date.Now.TimeOfDay - time).TotalSeconds) < 3, "clock time in " & shown)
+    End Sub
+
+    Public Shared Sub LeavingAnsweredNoKeepsTheWindow()
+        For Each item As ToolStripItem In {Ui.Main.FileMenuCloseItem, Ui.Main.ToolbarExitButton, Ui.Main.ToolbarHideButton, Ui.Main.FileMenuHideItem}
+            Ui.Messages.Clear()
+            Ui.Answer(DialogResult.No)
+            item.PerformClick()
+            Ui.Check("Выход: Хотите выйти?", Ui.Messages.Single(), item.Text & " asks")
+            Ui.Check(True, Ui.Main.Visible, item.Text & " answered No keeps the window")
+        Next
+    End Sub
+
+    Public Shared Sub HideAnsweredYesHidesTheWindow()
+        For Each item As ToolStripItem In {Ui.Main.ToolbarHideButton, Ui.Main.FileMenuHideItem}
+            Ui.Answer(DialogResult.Yes)
+            item.PerformClick()
+            Ui.Check(False, Ui.Main.Visible, item.Text & " answered Yes hides the window")
+            Ui.Main.Show()
+        Next
+    End Sub
+
+    Public Shared Sub EachMenuAndToolbarItemReachesItsForm()
+        Dim main = Ui.Main
+        Dim targets As New Collections.Generic.Dictionary(Of ToolStripItem, Type) From {
+            {main.ToolbarButtonAk, GetType(SalesForm)}, {main.FileMenuAkItem, GetType(SalesForm)},
+            {main.ToolbarButtonV, GetType(EntryForm)},
+            {main.ToolbarButtonAl, GetType(BookingForm)}, {main.FileMenuAlItem, GetType(BookingForm)},
+            {main.ToolbarButtonJ, GetType(RecordManagerForm)}, {main.HelpMenuJItem, GetType(RecordManagerForm)},
+            {main.ToolbarButtonZ, GetType(EntryForm2)}, {main.HelpMenuZItem, GetType(EntryForm2)},
+            {main.ViewMenuIItem, GetType(RecordListForm)}, {main.ViewMenuEItem, GetType(RecordManagerForm)},
+            {main.ViewMenuAgItem, GetType(ReportForm)}, {main.ViewMenuWItem, GetType(ItemListForm)},
+            {main.HelpMenuAdItem, GetType(RecordEditForm)}}
+        For Each target In targets
+            Dim reached As Boolean = False
+            Ui.InDialog(Of Form)(AddressOf target.Key.PerformClick, Function(f) f.GetType() Is target.Value, Sub(form) reached = True)
+            Ui.Check(True, reached, target.Key.Text & " reaches " & target.Value.Name)
+            If target.Value Is GetType(RecordEditForm) Then Ui.PassHidden()
+        Next
+    End Sub
+End Class

@@ -1,0 +1,41 @@
+''' <summary>
+''' Starts the program through its own start on this one thread, runs every Public Shared Sub of the
+''' classes named *Tests once the main window is idle, prints a line per failure and the totals.
+''' </summary>
+Module Runner
+    Private passed As Integer
+    Private failed As Integer
+
+    <STAThread>
+    Sub Main()
+        IO.File.Delete(Ui.DatabaseFile)
+        AddHandler Application.ThreadException, Sub(sender, e) Ui.Unexpected.Add(e.Exception)
+        AddHandler Application.Idle, AddressOf RunAll
+        My.MyApplication.Main(New String() {})
+    End Sub
+
+    Private Sub RunAll(sender As Object, e As EventArgs)
+        RemoveHandler Application.Idle, AddressOf RunAll
+        Dim tests = From type In GetType(Runner).Assembly.GetTypes()
+                    Where type.Name.EndsWith("Tests")
+                    From method In type.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.DeclaredOnly)
+                    Select method
+        For Each test In tests
+            Dim name As String = test.DeclaringType.Name & "." & test.Name
+            Ui.Unexpected.Clear()
+            Try
+                test.Invoke(Nothing, Nothing)
+                If Ui.Unexpected.Count > 0 Then Throw Ui.Unexpected(0)
+                passed += 1
+            Catch ex As Exception
+                failed += 1
+                Dim cause As Exception = If(TypeOf ex Is Reflection.TargetInvocationException, ex.InnerException, ex)
+                Console.WriteLine("FAIL " & name & ": " & cause.GetType().Name & ": " & cause.Message.Replace(vbLf, " "))
+            Finally
+                Ui.CancelPending()
+            End Try
+        Next
+        Console.WriteLine(passed & " passed, " & failed & " failed")
+        Environment.Exit(If(failed = 0, 0, 1))
+    End Sub
+End Module

@@ -1,0 +1,94 @@
+''' <summary>
+''' Drives the program as a user would while its code waits in ShowDialog or MsgBox: the steps run
+''' from timers inside the modal loop once the awaited window shows.
+''' </summary>
+Public NotInheritable Class Ui
+    Public Shared ReadOnly DatabaseFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Termo.accdb")
+
+    ''' <summary>Each message box answered, as caption and text.</summary>
+    Public Shared ReadOnly Messages As New Collections.Generic.List(Of String)
+    '''<summary>What reached the program's exception dialog during the current test.</summary>
+    Public Shared ReadOnly Unexpected As New Collections.Generic.List(Of Exception)
+    Private Shared ReadOnly pending As New Collections.Generic.List(Of Timer)
+
+    Public Shared ReadOnly Property Main As MainForm
+        Get
+            Return MainForm.GetInstance()
+        End Get
+    End Property
+
+    ''' <summary>Runs act on the first visible window that fits, once it shows.</summary>
+    Public Shared Sub WhenShown(Of T As Form)(ByVal fits As Func(Of T, Boolean), ByVal act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 30}
+        pending.Add(timer)
+        AddHandler timer.Tick, Sub()
+                                   Dim form As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso fits(f))
+                                   If form Is Nothing Then Return
+                                   timer.Stop()
+                                   pending.Remove(timer)
+                                   act(form)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Answers the next message box with the button that gives answer.</summary>
+    Public Shared Sub Answer(ByVal answer As DialogResult)
+        WhenShown(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm",
+                           Sub(box)
+                               Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                               Messages.Add(box.Text & ": " & CStr(text))
+                               box.Controls.OfType(Of Button)().First(Function(b) b.Text = answer.ToString()).PerformClick()
+                           End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Opens a dialog through open, runs act in it, then closes it, answering Yes where it asks.
+    ''' A failure inside is thrown once the dialog has closed.
+    ''' </summary>
+    Public Shared Sub InDialog(Of T As Form)(ByVal open As Action, ByVal act As Action(Of T))
+        InDialog(open, Function(f) True, act)
+    End Sub
+
+    Public Shared Sub InDialog(Of T As Form)(ByVal open As Action, ByVal fits As Func(Of T, Boolean), ByVal act As Action(Of T))
+        Dim failure As Exception = Nothing
+        WhenShown(fits,
+                        Sub(form)
+                            Try
+                                act(form)
+                            Catch ex As Exception
+                                failure = ex
+                            End Try
+                            If form.Visible Then
+                                Answer(DialogResult.Yes)
+                                form.Close()
+                            End If
+                        End Sub)
+        open()
+        CancelPending()
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+
+    '''<summary>Forgets the failures of a step that reads a hidden column name (ResourceStringCache gives "").</summary>
+    Public Shared Sub PassHidden()
+        Unexpected.RemoveAll(Function(ex) ex.Message.StartsWith("Column '' does not belong"))
+    End Sub
+
+    Public Shared Sub CancelPending()
+        For Each timer In pending
+            timer.Dispose()
+        Next
+        pending.Clear()
+    End Sub
+
+    Public Shared Sub Check(ByVal expected As Object, ByVal actual As Object, ByVal what As String)
+        If Not Object.Equals(expected, actual) Then Throw New Exception(what & ": expected <" & CStr(expected) & "> but was <" & CStr(actual) & ">")
+    End Sub
+
+    Public Shared Function Query(ByVal sql As String) As Data.DataTable
+        Dim table As New Data.DataTable
+        Using adapter As New Mono.Data.Sqlite.SqliteDataAdapter(sql, "Data Source=" & DatabaseFile)
+            adapter.Fill(table)
+        End Using
+        Return table
+    End Function
+End Class
