@@ -25,15 +25,16 @@ Module Runner
             Ui.Unexpected.Clear()
             Try
                 test.Invoke(Nothing, Nothing)
-                If Ui.Unexpected.Count > 0 Then Throw Ui.Unexpected(0)
-                passed += 1
-            Catch ex As Exception
-                failed += 1
-                Dim cause As Exception = If(TypeOf ex Is Reflection.TargetInvocationException, ex.InnerException, ex)
-                Console.WriteLine("FAIL " & name & ": " & cause.GetType().Name & ": " & cause.Message.Replace(vbLf, " "))
-            Finally
-                Ui.CancelPending()
+            Catch ex As Reflection.TargetInvocationException
+                Ui.Unexpected.Add(ex.InnerException)
             End Try
+            Ui.CancelPending()
+            If Ui.Unexpected.Count = 0 Then
+                passed += 1
+            Else
+                failed += 1
+                Console.WriteLine("FAIL " & name & ": " & Ui.Unexpected(0).GetType().Name & ": " & Ui.Unexpected(0).Message.Replace(vbLf, " "))
+            End If
         Next
         Console.WriteLine(passed & " passed, " & failed & " failed")
         Environment.Exit(If(failed = 0, 0, 1))

@@ -7,7 +7,7 @@ Public NotInheritable Class Ui
 
     ''' <summary>Each message box answered, as caption and text.</summary>
     Public Shared ReadOnly Messages As New Collections.Generic.List(Of String)
-    '''<summary>What reached the program's exception dialog during the current test.</summary>
+    ''' <summary>What failed in the current test, and what reached the program's exception dialog.</summary>
     Public Shared ReadOnly Unexpected As New Collections.Generic.List(Of Exception)
     Private Shared ReadOnly pending As New Collections.Generic.List(Of Timer)
 
@@ -26,7 +26,12 @@ Public NotInheritable Class Ui
                                    If form Is Nothing Then Return
                                    timer.Stop()
                                    pending.Remove(timer)
-                                   act(form)
+                                   Try
+                                       act(form)
+                                   Catch ex As Exception
+                                       Unexpected.Add(ex)
+                                       Close(form)
+                                   End Try
                                End Sub
         timer.Start()
     End Sub
@@ -41,34 +46,35 @@ Public NotInheritable Class Ui
                            End Sub)
     End Sub
 
+    ''' <summary>Closes form if it is still open, answering Yes where it asks.</summary>
+    Public Shared Sub Close(ByVal form As Form)
+        If Not form.Visible Then Return
+        Answer(DialogResult.Yes)
+        form.Close()
+    End Sub
+
     ''' <summary>
-    ''' Opens a dialog through open, runs act in it, then closes it, answering Yes where it asks.
-    ''' A failure inside is thrown once the dialog has closed.
+    ''' Opens a dialog through open, runs act in it and closes it. A failure inside ends the test once
+    ''' the dialog has closed.
     ''' </summary>
     Public Shared Sub InDialog(Of T As Form)(ByVal open As Action, ByVal act As Action(Of T))
         InDialog(open, Function(f) True, act)
     End Sub
 
     Public Shared Sub InDialog(Of T As Form)(ByVal open As Action, ByVal fits As Func(Of T, Boolean), ByVal act As Action(Of T))
-        Dim failure As Exception = Nothing
-        WhenShown(fits,
-                        Sub(form)
-                            Try
-                                act(form)
-                            Catch ex As Exception
-                                failure = ex
-                            End Try
-                            If form.Visible Then
-                                Answer(DialogResult.Yes)
-                                form.Close()
-                            End If
+        Dim shown As Boolean = False
+        WhenShown(fits, Sub(form)
+                            shown = True
+                            act(form)
+                            Close(form)
                         End Sub)
         open()
         CancelPending()
-        If failure IsNot Nothing Then Throw failure
+        If Unexpected.Count > 0 Then Throw Unexpected(0)
+        If Not shown Then Throw New Exception(GetType(T).Name & " did not show")
     End Sub
 
-    '''<summary>Forgets the failures of a step that reads a hidden column name (ResourceStringCache gives "").</summary>
+    ''' <summary>Forgets the failures of a step that reads a hidden column name (ResourceStringCache gives "").</summary>
     Public Shared Sub PassHidden()
         Unexpected.RemoveAll(Function(ex) ex.Message.StartsWith("Column '' does not belong"))
     End Sub
@@ -79,6 +85,17 @@ Public NotInheritable Class Ui
         Next
         pending.Clear()
     End Sub
+
+    ''' <summary>Double-clicks item index of list, as a user would.</summary>
+    Public Shared Sub DoubleClick(ByVal list As ListView, ByVal index As Integer)
+        list.Items(index).Selected = True
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The text of each item of list with its subitems, joined by |.</summary>
+    Public Shared Function Rows(ByVal list As ListView) As String()
+        Return list.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).ToArray()
+    End Function
 
     Public Shared Sub Check(ByVal expected As Object, ByVal actual As Object, ByVal what As String)
         If Not Object.Equals(expected, actual) Then Throw New Exception(what & ": expected <" & CStr(expected) & "> but was <" & CStr(actual) & ">")

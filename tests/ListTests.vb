@@ -1,0 +1,27 @@
+Public NotInheritable Class ListTests
+    Public Shared Sub SalesListComputesDaysAndProfit()
+        Ui.InDialog(Of RecordListForm)(AddressOf Ui.Main.ViewMenuIItem.PerformClick,
+            Sub(form)
+                Ui.Check("00000001|Ján Kováč|K1|01.12.2026|05.12.2026|4|12|áno|ks  20,00|0.25|ks  10,00 " &
+                         "00000002|Eva Horváthová|K2|02.12.2026|04.12.2026|2|8|nie|ks  10,00|0|Vypredali ste sa!",
+                         String.Join(" ", Ui.Rows(form.ItemList)), "sales")
+            End Sub)
+    End Sub
+
+    Public Shared Sub HiresListShowsTheRows()
+        Ui.InDialog(Of RecordManagerForm)(AddressOf Ui.Main.ToolbarButtonJ.PerformClick,
+            Sub(form)
+                Ui.Check(2, form.RecordList.Items.Count, "hires")
+                Ui.Check("1", form.RecordList.Items(0).Text, "first id")
+            End Sub)
+    End Sub
+
+    Public Shared Sub InspectionListsOpen()
+        Ui.InDialog(Of EntryForm2)(AddressOf Ui.Main.ToolbarButtonZ.PerformClick,
+            Sub(form)
+                Ui.Check(0, form.MainTabs.SelectedIndex, "entry tab selected")
+                Ui.Check(0, form.RecordsView.Items.Count, "inspections")
+            End Sub)
+        Ui.InDialog(Of ItemListForm)(AddressOf Ui.Main.ViewMenuWItem.PerformClick, Sub(form) Ui.Check(0, form.ItemListView.Items.Count, "inspections"))
+    End Sub
+End Class
