@@ -35,13 +35,26 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Inherits Control
         Public ReadOnly Property Shapes As New System.Collections.Generic.List(Of Shape)
 
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        ''' <summary>
+        ''' The container stays hidden and draws its shapes on its parent, under the parent's controls.
+        ''' </summary>
+        Public Sub New()
+            Visible = False
+        End Sub
+
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf PaintShapes
+        End Sub
+
+        Private Sub PaintShapes(ByVal sender As Object, ByVal e As PaintEventArgs)
+            e.Graphics.TranslateTransform(Left, Top)
             For Each item As Shape In Shapes
                 Using pen As New Pen(item.BorderColor)
                     item.Draw(e.Graphics, pen)
                 End Using
             Next
+            e.Graphics.ResetTransform()
         End Sub
     End Class
 
