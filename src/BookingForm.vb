@@ -39,8 +39,8 @@ Public NotInheritable Class BookingForm
         Me.Close()
     End Sub
     Public Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim answer As String = Convert.ToString(MsgBox("Opravdu chcete zavřít formulář? Změny nebudou uloženy." _
-                                                       , vbYesNo + vbQuestion, "Zavřít?"))
+        Dim answer As String = Convert.ToString(CObj(MsgBox("Opravdu chcete zavřít formulář? Změny nebudou uloženy." _
+                                                       , vbYesNo + vbQuestion, "Zavřít?")))
 
         If answer = MsgBoxResult.No.ToString Then
             e.Cancel = True
@@ -164,10 +164,10 @@ Public NotInheritable Class BookingForm
     Public Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _saveButton.Click
         Dim presetValue As String = ResourceStringCache.GetString(2082118127)
         Dim presetValue2 As String = ResourceStringCache.GetString(2082113429)
-        If _bookingIdLabel.Text = ResourceStringCache.GetString(2082113169) OrElse _bookingIdLabel.Text Is Nothing OrElse _roomNumberBox.Text Is Nothing Then
+        If _bookingIdLabel.Text = ResourceStringCache.GetString(2082113169) OrElse _bookingIdLabel.Text = "" OrElse _roomNumberBox.Text = "" Then
             MsgBox(ResourceStringCache.GetString(2082113434), vbInformation, ResourceStringCache.GetString(2082112639))
         Else
-            Dim confirmation As String = Convert.ToString(MsgBox(ResourceStringCache.GetString(2082115980), vbYesNo + vbQuestion, ResourceStringCache.GetString(2082118141)))
+            Dim confirmation As String = Convert.ToString(CObj(MsgBox(ResourceStringCache.GetString(2082115980), vbYesNo + vbQuestion, ResourceStringCache.GetString(2082118141))))
             If confirmation = MsgBoxResult.Yes.ToString Then
                 Database.Connection.Open()
                 Dim insertCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123371) & _bookingIdLabel.Text &
@@ -245,7 +245,7 @@ Public NotInheritable Class BookingForm
         End If
     End Sub
 
-    Public Sub OnRoomTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _roomTypeCombo.TextChanged
+    Public Sub OnRoomTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _roomTypeCombo.SelectedIndexChanged
         Database.Connection.Open()
         Dim Dt As New DataTable
         Database.Adapter = New OleDb.OleDbDataAdapter("Select * from viewAddRes where ID=? order by IDRezervace DESC", Database.Connection)
@@ -305,8 +305,8 @@ Public NotInheritable Class BookingForm
 
 
     Public Sub OnRemoveBookingClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _removeBookingButton.Click
-        Dim confirmation As String = Convert.ToString(MsgBox("Opravdu chcete smazat rezervaci?" _
-                                                       , vbYesNo + vbQuestion, "Smazat?"))
+        Dim confirmation As String = Convert.ToString(CObj(MsgBox("Opravdu chcete smazat rezervaci?" _
+                                                       , vbYesNo + vbQuestion, "Smazat?")))
         If confirmation = MsgBoxResult.Yes.ToString Then
             Database.Connection.Open()
             Dim del As New OleDb.OleDbCommand("DELETE from Rezrvace where IDObjekt=" & idRes.ToString, Database.Connection)
@@ -322,7 +322,7 @@ Public NotInheritable Class BookingForm
     End Sub
 
     Public Sub OnRemoveRecordsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _removeRecordsButton.Click
-        Dim confirmation As String = Convert.ToString(MsgBox("Upravit data?", vbYesNo + vbQuestion, "Zavřít?"))
+        Dim confirmation As String = Convert.ToString(CObj(MsgBox("Upravit data?", vbYesNo + vbQuestion, "Zavřít?")))
         If confirmation = MsgBoxResult.Yes.ToString Then
             Database.Connection.Open()
             Dim upload As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082122872) & idRes.ToString, Database.Connection)

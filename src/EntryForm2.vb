@@ -102,7 +102,7 @@ Public NotInheritable Class EntryForm2
         ' Subitem order must match the seven RecordsView columns; rows arrive highest Id first.
         For iKG = 0 To tblKontroly.Rows.Count - 1
             itmKG = New ListViewItem()
-            itmKG.Text = DirectCast(tblKontroly.Rows(iKG).Item("Id"), String)
+            itmKG.Text = tblKontroly.Rows(iKG).Item("Id").ToString
             itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("jmeno").ToString)
             itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("kontroly").ToString)
             itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("vyme_kont").ToString)

@@ -39,7 +39,7 @@ Public NotInheritable Class ItemListForm
         ' empty.
         For iRG = 0 To tblGuiStavKont.Rows.Count - 1
             itmRG = New ListViewItem()
-            itmRG.Text = DirectCast(tblGuiStavKont.Rows(iRG).Item("Id"), String)
+            itmRG.Text = tblGuiStavKont.Rows(iRG).Item("Id").ToString
             itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("jmeno").ToString)
             itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("kontroly").ToString)
             itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("vyme_kont").ToString)

@@ -34,10 +34,10 @@ Public NotInheritable Class RecordManagerForm
         While loopCount1 <= (dtHires.Rows.Count - 1)
             Dim lvHires As New ListViewItem
             lvHires.Text = dtHires.Rows(loopCount1)("id")
-            lvHires.SubItems.Add(dtHires.Rows(loopCount1)("Oddelenie").ToString)
             lvHires.SubItems.Add(dtHires.Rows(loopCount1)("Mesiac").ToString)
             lvHires.SubItems.Add(dtHires.Rows(loopCount1)("Kagáry").ToString)
             lvHires.SubItems.Add(dtHires.Rows(loopCount1)("Odpochylené").ToString)
+            lvHires.SubItems.Add(dtHires.Rows(loopCount1)("Aktualne na oddelenì").ToString)
 
             Me.RecordList.Items.Add(lvHires)
 
@@ -137,7 +137,7 @@ Public NotInheritable Class RecordManagerForm
     'Toto je na dvojklik Upravy
     Public Sub EditSelectedRecord(ByVal sender As Object, ByVal e As EventArgs)
         Dim vysledok As String
-        vysledok = Convert.ToString(MsgBox("Ste si naozaj istý, že chcete upravovať?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Upozornenie"))
+        vysledok = Convert.ToString(CObj(MsgBox("Ste si naozaj istý, že chcete upravovať?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Upozornenie")))
         If vysledok = MsgBoxResult.Yes.ToString() Then
             id_edit = Integer.Parse(RecordList.SelectedItems(0).Text)
             NameBox.Text = RecordList.SelectedItems(0).SubItems(1).Text

@@ -23,7 +23,7 @@ Public NotInheritable Class SalesForm
     Public Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         Dim UserResponse As String
 
-        UserResponse = Convert.ToString(MsgBox("Naozaj chcete zatvoriť formulár?", vbQuestion + vbYesNo, "Riadkovanie"))
+        UserResponse = Convert.ToString(CObj(MsgBox("Naozaj chcete zatvoriť formulár?", vbQuestion + vbYesNo, "Riadkovanie")))
         If UserResponse = vbNo.ToString Then
             e.Cancel = True
         Else
@@ -73,7 +73,7 @@ Public NotInheritable Class SalesForm
         Dim R As String = " sklad na VP"
         Dim neplatne As Boolean
 
-        If Not (RecordIdLabel.Text = "Dostupne") AndAlso RecordIdLabel.Text IsNot Nothing AndAlso CodeBox.Text IsNot Nothing Then
+        If Not (RecordIdLabel.Text = "Dostupne") AndAlso RecordIdLabel.Text <> "" AndAlso CodeBox.Text <> "" Then
             neplatne = False
         Else
             neplatne = True
@@ -87,7 +87,7 @@ Public NotInheritable Class SalesForm
             Else
                 Dim UserResponse As String
 
-                UserResponse = Convert.ToString(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie"))
+                UserResponse = Convert.ToString(CObj(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")))
                 If UserResponse = vbYes.ToString Then
 
                     Database.pripojeniedatabazy.Open()
@@ -107,7 +107,7 @@ Public NotInheritable Class SalesForm
 
                         Dim UserResponse2 As String
 
-                        UserResponse2 = Convert.ToString(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie"))
+                        UserResponse2 = Convert.ToString(CObj(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")))
                         If UserResponse2 = vbYes.ToString Then
 
                             Dim UpravitRiadkovanieDO As New OleDbCommand(ResourceStringCache.GetString(2082112943) & Val(TotalBox.Text).ToString() & ResourceStringCache.GetString(2082112121) & nextNumber.ToString(), Database.pripojeniedatabazy)

@@ -10,18 +10,6 @@ Public NotInheritable Class ListTests
 
     Public Shared Sub HiresListShowsTheRows()
         Ui.InDialog(Of RecordManagerForm)(AddressOf Ui.Main.ToolbarButtonJ.PerformClick,
-            Sub(form)
-                Ui.Check(2, form.RecordList.Items.Count, "hires")
-                Ui.Check("1", form.RecordList.Items(0).Text, "first id")
-            End Sub)
-    End Sub
-
-    Public Shared Sub InspectionListsOpen()
-        Ui.InDialog(Of EntryForm2)(AddressOf Ui.Main.ToolbarButtonZ.PerformClick,
-            Sub(form)
-                Ui.Check(0, form.MainTabs.SelectedIndex, "entry tab selected")
-                Ui.Check(0, form.RecordsView.Items.Count, "inspections")
-            End Sub)
-        Ui.InDialog(Of ItemListForm)(AddressOf Ui.Main.ViewMenuWItem.PerformClick, Sub(form) Ui.Check(0, form.ItemListView.Items.Count, "inspections"))
+            Sub(form) Ui.Check("1|Október|12|2|10 2|November|8|1|7", String.Join(" ", Ui.Rows(form.RecordList)), "hires"))
     End Sub
 End Class

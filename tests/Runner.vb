@@ -6,9 +6,16 @@ Module Runner
     Private passed As Integer
     Private failed As Integer
 
+    ''' <summary>
+    ''' Ends the process without finalizers: on Environment.Exit Mono finalizes the dialogs that the
+    ''' program leaves undisposed, and a form's finalizer can fail there.
+    ''' </summary>
+    Private Declare Sub ExitNow Lib "libc" Alias "_exit" (ByVal code As Integer)
+
     <STAThread>
     Sub Main()
         IO.File.Delete(Ui.DatabaseFile)
+        Console.OutputEncoding = New Text.UTF8Encoding(False)
         AddHandler Application.ThreadException, Sub(sender, e) Ui.Unexpected.Add(e.Exception)
         AddHandler Application.Idle, AddressOf RunAll
         My.MyApplication.Main(New String() {})
@@ -37,6 +44,7 @@ Module Runner
             End If
         Next
         Console.WriteLine(passed & " passed, " & failed & " failed")
-        Environment.Exit(If(failed = 0, 0, 1))
+        Console.Out.Flush()
+        ExitNow(If(failed = 0, 0, 1))
     End Sub
 End Module

@@ -10,6 +10,7 @@ Public NotInheritable Class Ui
     ''' <summary>What failed in the current test, and what reached the program's exception dialog.</summary>
     Public Shared ReadOnly Unexpected As New Collections.Generic.List(Of Exception)
     Private Shared ReadOnly pending As New Collections.Generic.List(Of Timer)
+    Private Shared ReadOnly answered As New Collections.Generic.HashSet(Of Form)
 
     Public Shared ReadOnly Property Main As MainForm
         Get
@@ -36,13 +37,15 @@ Public NotInheritable Class Ui
         timer.Start()
     End Sub
 
-    ''' <summary>Answers the next message box with the button that gives answer.</summary>
-    Public Shared Sub Answer(ByVal answer As DialogResult)
-        WhenShown(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm",
+    ''' <summary>Answers the next message boxes, in turn, with the buttons that give answers.</summary>
+    Public Shared Sub Answer(ByVal ParamArray answers As DialogResult())
+        WhenShown(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso Not answered.Contains(f),
                            Sub(box)
+                               answered.Add(box)
                                Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
                                Messages.Add(box.Text & ": " & CStr(text))
-                               box.Controls.OfType(Of Button)().First(Function(b) b.Text = answer.ToString()).PerformClick()
+                               If answers.Length > 1 Then Answer(answers.Skip(1).ToArray())
+                               box.Controls.OfType(Of Button)().First(Function(b) b.Text = answers(0).ToString()).PerformClick()
                            End Sub)
     End Sub
 
@@ -89,7 +92,25 @@ Public NotInheritable Class Ui
     ''' <summary>Double-clicks item index of list, as a user would.</summary>
     Public Shared Sub DoubleClick(ByVal list As ListView, ByVal index As Integer)
         list.Items(index).Selected = True
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+        Raise(list, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Clicks button, which opens PickerForm or SelectionForm, and double-clicks row index there.</summary>
+    Public Shared Sub Pick(ByVal button As Button, ByVal index As Integer)
+        WhenShown(Of Form)(Function(f) TypeOf f Is PickerForm OrElse TypeOf f Is SelectionForm,
+                           Sub(list) DoubleClick(If(TryCast(list, PickerForm)?.SelectionList, DirectCast(list, SelectionForm).SelectionView), index))
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Types key into box, as a user would; True where the form refuses it.</summary>
+    Public Shared Function Refuses(ByVal box As Control, ByVal key As Char) As Boolean
+        Dim press As New KeyPressEventArgs(key)
+        Raise(box, "OnKeyPress", press)
+        Return press.Handled
+    End Function
+
+    Private Shared Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
     ''' <summary>The text of each item of list with its subitems, joined by |.</summary>

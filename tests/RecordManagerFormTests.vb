@@ -1,0 +1,49 @@
+Public NotInheritable Class RecordManagerFormTests
+    Private Shared Sub InRecordManager(ByVal act As Action(Of RecordManagerForm))
+        Ui.InDialog(AddressOf Ui.Main.ToolbarButtonJ.PerformClick, act)
+    End Sub
+
+    Private Shared Function Boxes(ByVal form As RecordManagerForm) As String
+        Return String.Join("|", form.NameBox.Text, form.CodeBox.Text, form.AmountBox.Text, form.DescriptionBox.Text)
+    End Function
+
+    Public Shared Sub EditUpdatesTheRowAndTheList()
+        InRecordManager(Sub(form)
+                            form.MainTabs.SelectTab(1)
+                            Ui.Messages.Clear()
+                            Ui.Answer(DialogResult.Yes)
+                            Ui.DoubleClick(form.RecordList, 1)
+                            Ui.Check("Upozornenie: Ste si naozaj istý, že chcete upravovať?", Ui.Messages.Single(), "edit asks")
+                            Ui.Check("November|8|1|7|&Aktualizovat|0", Boxes(form) & "|" & form.SaveButton.Text & "|" & form.MainTabs.SelectedIndex, "row in the boxes")
+                            form.CodeBox.Text = "9"
+                            Ui.Answer(DialogResult.OK)
+                            form.SaveButton.PerformClick()
+                            Ui.Check("Upozornenie: Pôvodné dáta boli aktualizované!", Ui.Messages.Last(), "updated")
+                            Ui.Check("2|November|9|1|7", Ui.Rows(form.RecordList)(1), "list")
+                            Ui.Check("Zapad|November|9|1|7", String.Join("|", Ui.Query("SELECT Oddelenie, Mesiac, Kagáry, Odpochylené, [Aktualne na oddelenì] FROM hires WHERE id = 2").Rows(0).ItemArray), "row")
+                            Ui.Check("||||&Pridaj", Boxes(form) & "|" & form.SaveButton.Text, "boxes cleared")
+                        End Sub)
+    End Sub
+
+    Public Shared Sub AddChecksItsFieldsAndShowsTheInsertError()
+        InRecordManager(Sub(form)
+                            Ui.Messages.Clear()
+                            form.NameBox.Text = "Vychod"
+                            form.AmountBox.Text = "1"
+                            form.DescriptionBox.Text = "5"
+                            Ui.Answer(DialogResult.OK)
+                            form.SaveButton.PerformClick()
+                            form.CodeBox.Text = "6"
+                            Ui.Answer(DialogResult.OK)
+                            form.SaveButton.PerformClick()
+                            form.NameBox.Text = "December"
+                            Ui.Answer(DialogResult.OK)
+                            form.SaveButton.PerformClick()
+                            Ui.Check("Upozornenie: Prosím vyplňte všetky potrebné políčka!|Upozornenie: Takéto mesačné zapatie už existuje", String.Join("|", Ui.Messages.Take(2)), "refused")
+                            Ui.Check(True, Ui.Messages(2).StartsWith(": ") AndAlso Ui.Messages(2).Contains("syntax error"), "insert error shown: " & Ui.Messages(2))
+                            Ui.Check(2L, Ui.Query("SELECT count(*) FROM hires").Rows(0)(0), "rows")
+                            form.ClearButton.PerformClick()
+                            Ui.Check("||||&Pridaj", Boxes(form) & "|" & form.SaveButton.Text, "Opusť clears")
+                        End Sub)
+    End Sub
+End Class
