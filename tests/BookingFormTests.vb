@@ -13,13 +13,7 @@ Public NotInheritable Class BookingFormTests
 
     Public Shared Sub SelectionListsInspectorsAndFillsTheForm()
         InBookingForm(Sub(form)
-                          Dim shown As String() = Nothing
-                          Ui.WhenShown(Of SelectionForm)(Function(f) True,
-                              Sub(selection)
-                                  shown = Ui.Rows(selection.SelectionView)
-                                  Ui.DoubleClick(selection.SelectionView, 1)
-                              End Sub)
-                          form._pickRoomButton.PerformClick()
+                          Dim shown As String() = Ui.Pick(form._pickRoomButton, 1)
                           Ui.Check("Jana|Dvořáková|80|2 Petr|Novák|120|3", String.Join(" ", shown), "inspectors by first name")
                           Ui.Check("Petr|Novák|120|3", String.Join("|", form._roomNumberBox.Text, form._roomDescriptionBox.Text, form._roomRateBox.Text, form._capacityLabel.Text), "picked inspector")
                           Ui.Check("Petr", SalesForm.GetInstance().CodeBox.Text, "picked inspector in SalesForm")

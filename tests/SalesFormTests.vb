@@ -15,13 +15,7 @@ Public NotInheritable Class SalesFormTests
 
     Public Shared Sub PickerListsStatementsAndFillsTheForm()
         InSalesForm(Sub(form)
-                        Dim shown As String() = Nothing
-                        Ui.WhenShown(Of PickerForm)(Function(f) True,
-                            Sub(picker)
-                                shown = Ui.Rows(picker.SelectionList)
-                                Ui.DoubleClick(picker.SelectionList, 1)
-                            End Sub)
-                        form.ItemsButton.PerformClick()
+                        Dim shown As String() = Ui.Pick(form.ItemsButton, 1)
                         Ui.Check("1|Izvod 1|10|7 2|Izvod 2|15|9", String.Join(" ", shown), "statements")
                         Ui.Check("2", form.RecordIdLabel.Text, "picked id")
                         Ui.Check("Izvod 2,15,9", form.NameBox.Text, "picked statement")

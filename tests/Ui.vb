@@ -95,12 +95,21 @@ Public NotInheritable Class Ui
         Raise(list, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Clicks button, which opens PickerForm or SelectionForm, and double-clicks row index there.</summary>
-    Public Shared Sub Pick(ByVal button As Button, ByVal index As Integer)
+    ''' <summary>
+    ''' Clicks button, which opens PickerForm or SelectionForm, and double-clicks row index there.
+    ''' Gives the rows the pick list showed.
+    ''' </summary>
+    Public Shared Function Pick(ByVal button As Button, ByVal index As Integer) As String()
+        Dim shown As String() = Nothing
         WhenShown(Of Form)(Function(f) TypeOf f Is PickerForm OrElse TypeOf f Is SelectionForm,
-                           Sub(list) DoubleClick(If(TryCast(list, PickerForm)?.SelectionList, DirectCast(list, SelectionForm).SelectionView), index))
+                           Sub(form)
+                               Dim list As ListView = If(TryCast(form, PickerForm)?.SelectionList, DirectCast(form, SelectionForm).SelectionView)
+                               shown = Rows(list)
+                               DoubleClick(list, index)
+                           End Sub)
         button.PerformClick()
-    End Sub
+        Return shown
+    End Function
 
     ''' <summary>Types key into box, as a user would; True where the form refuses it.</summary>
     Public Shared Function Refuses(ByVal box As Control, ByVal key As Char) As Boolean
