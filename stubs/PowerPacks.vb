@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks, which is not to be had here: only the members the
-' form designers set. The container draws its lines and rectangles.
+' form designers set. The container draws its lines and rectangles on its parent.
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape
