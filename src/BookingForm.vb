@@ -83,7 +83,7 @@ Public NotInheritable Class BookingForm
     Public Sub LoadNextBookingNumber()
         Database.Connection.Open()
         Dim dt As New DataTable("Rezervace")
-        Database.Adapter = New OleDb.OleDbDataAdapter("select * from Rezervace", Database.Connection)
+        Database.Adapter = New OleDb.OleDbDataAdapter("select * from Rezervace order by IDRezervace desc", Database.Connection)
         Database.Adapter.Fill(dt)
 
         If dt.Rows.Count = 0 Then
@@ -170,26 +170,29 @@ Public NotInheritable Class BookingForm
             Dim confirmation As String = Convert.ToString(CObj(MsgBox(ResourceStringCache.GetString(2082115980), vbYesNo + vbQuestion, ResourceStringCache.GetString(2082118141))))
             If confirmation = MsgBoxResult.Yes.ToString Then
                 Database.Connection.Open()
-                Dim insertCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123371) & _bookingIdLabel.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _roomNumberBox.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _arrivalPicker.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _departurePicker.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _todayLabel.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _childCountBox.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _adultCountBox.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _paidBox.Text &
-                                                            ResourceStringCache.GetString(2082112656) & _roomCodeLabel.Text &
-                                                            ResourceStringCache.GetString(2082112656) & presetValue &
-                                                            ResourceStringCache.GetString(2082112656) & presetValue2 &
-                                                            ResourceStringCache.GetString(2082112666), Database.Connection)
-                insertCommand.ExecuteNonQuery()
-                Dim bookingCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123445) & _bookingIdLabel.Text, Database.Connection)
-                bookingCommand.ExecuteNonQuery()
-                Dim roomCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123407) & _roomNumberBox.Text, Database.Connection)
-                roomCommand.ExecuteNonQuery()
-                MsgBox(ResourceStringCache.GetString(2082123599), vbInformation, ResourceStringCache.GetString(2082118141))
-                clearRes()
-                Database.Connection.Close()
+                Try
+                    Dim insertCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123371) & _bookingIdLabel.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _roomNumberBox.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _arrivalPicker.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _departurePicker.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _todayLabel.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _childCountBox.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _adultCountBox.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _paidBox.Text &
+                                                                ResourceStringCache.GetString(2082112656) & _roomCodeLabel.Text &
+                                                                ResourceStringCache.GetString(2082112656) & presetValue &
+                                                                ResourceStringCache.GetString(2082112656) & presetValue2 &
+                                                                ResourceStringCache.GetString(2082112666), Database.Connection)
+                    insertCommand.ExecuteNonQuery()
+                    Dim bookingCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123445) & _bookingIdLabel.Text, Database.Connection)
+                    bookingCommand.ExecuteNonQuery()
+                    Dim roomCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123407) & _roomNumberBox.Text, Database.Connection)
+                    roomCommand.ExecuteNonQuery()
+                    MsgBox(ResourceStringCache.GetString(2082123599), vbInformation, ResourceStringCache.GetString(2082118141))
+                    clearRes()
+                Finally
+                    Database.Connection.Close()
+                End Try
                 LoadNextBookingNumber()
                 upldLvRes()
             End If
@@ -250,15 +253,20 @@ Public NotInheritable Class BookingForm
         Dim Dt As New DataTable
         Database.Adapter = New OleDb.OleDbDataAdapter("Select * from viewAddRes where ID=? order by IDRezervace DESC", Database.Connection)
         Database.Adapter.SelectCommand.Parameters.AddWithValue("@ID", _roomTypeCombo.Text)
-        Database.Adapter.Fill(Dt)
-        _roomCodeLabel.Text = DirectCast(Dt.Rows(0)("Cena_Ubyt_jedn"), String)
-        _discountRateLabel.Text = DirectCast(Dt.Rows(0)("Bonus"), String)
+        Try
+            Database.Adapter.Fill(Dt)
+            If Dt.Rows.Count > 0 Then
+                _roomCodeLabel.Text = DirectCast(Dt.Rows(0)("Cena_Ubyt_jedn"), String)
+                _discountRateLabel.Text = DirectCast(Dt.Rows(0)("Bonus"), String)
+            End If
 
-        _totalBox.Text = Convert.ToString(Val(_grossTotalLabel.Text) - (Val(_grossTotalLabel.Text) * Val(_discountRateLabel.Text)))
+            _totalBox.Text = Convert.ToString(Val(_grossTotalLabel.Text) - (Val(_grossTotalLabel.Text) * Val(_discountRateLabel.Text)))
 
-        _alertLabel.Text = "Počet událostí " & (Val(_totalBox.Text) * 0.5).ToString
-        Database.Adapter.Dispose()
-        Database.Connection.Close()
+            _alertLabel.Text = "Počet událostí " & (Val(_totalBox.Text) * 0.5).ToString
+        Finally
+            Database.Adapter.Dispose()
+            Database.Connection.Close()
+        End Try
     End Sub
 #End Region
     Public Sub AllowOnlyNumericKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _paidBox.KeyPress
@@ -270,7 +278,7 @@ Public NotInheritable Class BookingForm
     End Sub
 
     Public Sub OnPaidChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _paidBox.TextChanged
-        _balanceBox.Text = Convert.ToString(Val(_grossTotalLabel.Text) - Val(_paidBox.Text))
+        _balanceBox.Text = Convert.ToString(Val(_totalBox.Text) - Val(_paidBox.Text))
     End Sub
 
     Public Sub OnRoomRateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _roomRateBox.TextChanged
@@ -309,7 +317,7 @@ Public NotInheritable Class BookingForm
                                                        , vbYesNo + vbQuestion, "Smazat?")))
         If confirmation = MsgBoxResult.Yes.ToString Then
             Database.Connection.Open()
-            Dim del As New OleDb.OleDbCommand("DELETE from Rezrvace where IDObjekt=" & idRes.ToString, Database.Connection)
+            Dim del As New OleDb.OleDbCommand("DELETE from Rezervace where IDRezervace=" & idRes.ToString, Database.Connection)
             del.ExecuteNonQuery()
             Dim del1 As New OleDb.OleDbCommand("DELETE from VBPostelem where IDRezervace=" & idRecv.ToString, Database.Connection)
             del1.ExecuteNonQuery()
@@ -325,13 +333,16 @@ Public NotInheritable Class BookingForm
         Dim confirmation As String = Convert.ToString(CObj(MsgBox("Upravit data?", vbYesNo + vbQuestion, "Zavřít?")))
         If confirmation = MsgBoxResult.Yes.ToString Then
             Database.Connection.Open()
-            Dim upload As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082122872) & idRes.ToString, Database.Connection)
-            upload.ExecuteNonQuery()
-            Dim upload1 As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082119297) & idRecv.ToString, Database.Connection)
-            upload1.ExecuteNonQuery()
-            Dim upload2 As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082119493) & idKid.ToString, Database.Connection)
-            upload2.ExecuteNonQuery()
-            Database.Connection.Close()
+            Try
+                Dim upload As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082122872) & idRes.ToString, Database.Connection)
+                upload.ExecuteNonQuery()
+                Dim upload1 As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082119297) & idRecv.ToString, Database.Connection)
+                upload1.ExecuteNonQuery()
+                Dim upload2 As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082119493) & idKid.ToString, Database.Connection)
+                upload2.ExecuteNonQuery()
+            Finally
+                Database.Connection.Close()
+            End Try
             upldLvRes()
             MsgBox("Událost upravena", vbInformation, "Zavřít?")
         End If

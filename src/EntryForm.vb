@@ -24,11 +24,16 @@ Public NotInheritable Class EntryForm
         Database.cj.Open()
         Dim ta As New DataTable("dt")
         Database.ck = New OleDbDataAdapter(ResourceStringCache.GetString(2082119280) & LookupBox.Text, Database.cj)
-        Database.ck.Fill(ta)
-        NameBox.Text = ta.Rows(0).Item(ResourceStringCache.GetString(2082119232))
-        AmountBox.Text = Val(ta.Rows(0).Item(ResourceStringCache.GetString(2082115039))).ToString(ResourceStringCache.GetString(2082114155))
-        Database.ck.Dispose()
-        Database.cj.Close()
+        Try
+            Database.ck.Fill(ta)
+            If ta.Rows.Count > 0 Then
+                NameBox.Text = ta.Rows(0).Item(ResourceStringCache.GetString(2082119232))
+                AmountBox.Text = Val(ta.Rows(0).Item(ResourceStringCache.GetString(2082115039))).ToString(ResourceStringCache.GetString(2082114155))
+            End If
+        Finally
+            Database.ck.Dispose()
+            Database.cj.Close()
+        End Try
     End Sub
 
     Sub AllowNumericKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TotalBox.KeyPress
@@ -57,14 +62,17 @@ Public NotInheritable Class EntryForm
         Dim tb As String = Convert.ToString(CObj(MsgBox("Вы уверены, что хотите УДАЛИТЬ ВСЕ ДАННЫЕ???", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ВНИМАНИЕ!")))
         If tb = MsgBoxResult.Yes.ToString Then
             Database.cj.Open()
-            Dim tc As New OleDbCommand(ResourceStringCache.GetString(2082119387) & RecordLabel.Text, Database.cj)
-            tc.ExecuteNonQuery()
-            Dim td As New OleDbCommand(ResourceStringCache.GetString(2082119297) & DateCaptionLabel.Text, Database.cj)
-            td.ExecuteNonQuery()
-            Dim tf As New OleDbCommand(ResourceStringCache.GetString(2082119493) & LookupBox.Text, Database.cj)
-            tf.ExecuteNonQuery()
-            MsgBox("СОЗДАНО УСПЕШНО!", MsgBoxStyle.Information, "ВНИМАНИЕ!")
-            Database.cj.Close()
+            Try
+                Dim tc As New OleDbCommand(ResourceStringCache.GetString(2082119387) & RecordLabel.Text, Database.cj)
+                tc.ExecuteNonQuery()
+                Dim td As New OleDbCommand(ResourceStringCache.GetString(2082119297) & DateCaptionLabel.Text, Database.cj)
+                td.ExecuteNonQuery()
+                Dim tf As New OleDbCommand(ResourceStringCache.GetString(2082119493) & LookupBox.Text, Database.cj)
+                tf.ExecuteNonQuery()
+                MsgBox("СОЗДАНО УСПЕШНО!", MsgBoxStyle.Information, "ВНИМАНИЕ!")
+            Finally
+                Database.cj.Close()
+            End Try
             ClearAllFields()
         End If
     End Sub

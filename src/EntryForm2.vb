@@ -21,53 +21,56 @@ Public NotInheritable Class EntryForm2
     Public Sub SaveEntry(sender As System.Object, e As System.EventArgs) Handles SaveButton.Click
 
         Database.MyDBconnection.Open()
+        Try
 
-        ' zápis kontroly pro pracovníka
-        Dim str_kontrol_jmeno As String = Row1Box.Text.Trim               '' textové pole pro zápis do databáze
-        Dim str_kontrol_pr_id As String = Row3Box.Text.Trim
-        Dim str_kontrol_vzdelani As String = Row2Box.Text.Trim
-        Dim str_kontrol_kontrolor As String = Row4Box.Text.Trim
-        Dim str_kontrol_predadr As String = Row5Box.Text.Trim
-        Dim str_kontrol_poznkont As String = Row6Box.Text.Trim
-        ' Fixed values written to ID_kont_pr and stav for every entry made here.
-        Dim da_kont_jmeno As String = "---"
-        Dim da_kont_vym As String = "moje"
+            ' zápis kontroly pro pracovníka
+            Dim str_kontrol_jmeno As String = Row1Box.Text.Trim               '' textové pole pro zápis do databáze
+            Dim str_kontrol_pr_id As String = Row3Box.Text.Trim
+            Dim str_kontrol_vzdelani As String = Row2Box.Text.Trim
+            Dim str_kontrol_kontrolor As String = Row4Box.Text.Trim
+            Dim str_kontrol_predadr As String = Row5Box.Text.Trim
+            Dim str_kontrol_poznkont As String = Row6Box.Text.Trim
+            ' Fixed values written to ID_kont_pr and stav for every entry made here.
+            Dim da_kont_jmeno As String = "---"
+            Dim da_kont_vym As String = "moje"
 
-        ' In VB a String equals Nothing when it is "", so a blank or spaces-only field fails here.
-        ' Row6Box and ChoiceCombo are not required.
-        If str_kontrol_jmeno = Nothing OrElse str_kontrol_pr_id = Nothing OrElse str_kontrol_vzdelani = Nothing OrElse str_kontrol_kontrolor = Nothing OrElse str_kontrol_predadr = Nothing Then
+            ' In VB a String equals Nothing when it is "", so a blank or spaces-only field fails here.
+            ' Row6Box and ChoiceCombo are not required.
+            If str_kontrol_jmeno = Nothing OrElse str_kontrol_pr_id = Nothing OrElse str_kontrol_vzdelani = Nothing OrElse str_kontrol_kontrolor = Nothing OrElse str_kontrol_predadr = Nothing Then
 
-            MsgBox("Pro uložení kontroly je třeba vyplnit všechny údaje.", MsgBoxStyle.Information, "Chybný záznam")
+                MsgBox("Pro uložení kontroly je třeba vyplnit všechny údaje.", MsgBoxStyle.Information, "Chybný záznam")
 
-        Else
+            Else
 
-            ' zápis kontroly
-            Dim ZAPISkontroly As New OleDb.OleDbCommand("INSERT INTO kontroly_guide (jmeno,kontroly,vyme_kont,kont_zdrav,dnes,obor,poznkont,ID_kont_pr,stav) VALUES (?,?,?,?,?,?,?,?,?)", Database.MyDBconnection)
-            ZAPISkontroly.Parameters.AddWithValue("@jmeno", str_kontrol_jmeno)
-            ZAPISkontroly.Parameters.AddWithValue("@kontroly", str_kontrol_pr_id)
-            ZAPISkontroly.Parameters.AddWithValue("@vyme_kont", str_kontrol_vzdelani)
-            ZAPISkontroly.Parameters.AddWithValue("@kont_zdrav", str_kontrol_kontrolor)
-            ZAPISkontroly.Parameters.AddWithValue("@dnes", str_kontrol_predadr)
-            ZAPISkontroly.Parameters.AddWithValue("@obor", ChoiceCombo.Text)
-            ZAPISkontroly.Parameters.AddWithValue("@poznkont", str_kontrol_poznkont)
-            ZAPISkontroly.Parameters.AddWithValue("@ID_kont_pr", da_kont_jmeno)
-            ZAPISkontroly.Parameters.AddWithValue("@stav", da_kont_vym)
-            ZAPISkontroly.ExecuteNonQuery()
-            ZAPISkontroly.Dispose()
+                ' zápis kontroly
+                Dim ZAPISkontroly As New OleDb.OleDbCommand("INSERT INTO kontroly_guide (jmeno,kontroly,vyme_kont,kont_zdrav,dnes,obor,poznkont,ID_kont_pr,stav) VALUES (?,?,?,?,?,?,?,?,?)", Database.MyDBconnection)
+                ZAPISkontroly.Parameters.AddWithValue("@jmeno", str_kontrol_jmeno)
+                ZAPISkontroly.Parameters.AddWithValue("@kontroly", str_kontrol_pr_id)
+                ZAPISkontroly.Parameters.AddWithValue("@vyme_kont", str_kontrol_vzdelani)
+                ZAPISkontroly.Parameters.AddWithValue("@kont_zdrav", str_kontrol_kontrolor)
+                ZAPISkontroly.Parameters.AddWithValue("@dnes", str_kontrol_predadr)
+                ZAPISkontroly.Parameters.AddWithValue("@obor", ChoiceCombo.Text)
+                ZAPISkontroly.Parameters.AddWithValue("@poznkont", str_kontrol_poznkont)
+                ZAPISkontroly.Parameters.AddWithValue("@ID_kont_pr", da_kont_jmeno)
+                ZAPISkontroly.Parameters.AddWithValue("@stav", da_kont_vym)
+                ZAPISkontroly.ExecuteNonQuery()
+                ZAPISkontroly.Dispose()
 
-            MsgBox("Záznam proběhl v pořádku.", MsgBoxStyle.Information, "Záznam uložen.")
+                MsgBox("Záznam proběhl v pořádku.", MsgBoxStyle.Information, "Záznam uložen.")
 
-            ' vyčištění vstupních polí
-            Row1Box.Clear()
-            Row3Box.Clear()
-            Row2Box.Clear()
-            Row4Box.Clear()
-            Row5Box.Clear()
-            Row6Box.Clear()
+                ' vyčištění vstupních polí
+                Row1Box.Clear()
+                Row3Box.Clear()
+                Row2Box.Clear()
+                Row4Box.Clear()
+                Row5Box.Clear()
+                Row6Box.Clear()
 
-        End If
+            End If
 
-        Database.MyDBconnection.Close()
+        Finally
+            Database.MyDBconnection.Close()
+        End Try
 
         ' Runs on both branches, so the list refreshes even when validation failed.
         ZapisKontrolu()
@@ -92,29 +95,32 @@ Public NotInheritable Class EntryForm2
 
         ' Naplnění datové tabulky daty z tabulky
         DataAdapterKontroly = New OleDb.OleDbDataAdapter("SELECT * FROM kontroly_guide ORDER BY kontroly_guide.Id desc", Database.MyDBconnection)
-        DataAdapterKontroly.Fill(tblKontroly)
+        Try
+            DataAdapterKontroly.Fill(tblKontroly)
 
-        Dim iKG As Integer = 0
-        Dim itmKG As ListViewItem
+            Dim iKG As Integer = 0
+            Dim itmKG As ListViewItem
 
-        ' Naplnění položek Listview
-        RecordsView.Items.Clear()
-        ' Subitem order must match the seven RecordsView columns; rows arrive highest Id first.
-        For iKG = 0 To tblKontroly.Rows.Count - 1
-            itmKG = New ListViewItem()
-            itmKG.Text = tblKontroly.Rows(iKG).Item("Id").ToString
-            itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("jmeno").ToString)
-            itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("kontroly").ToString)
-            itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("vyme_kont").ToString)
-            itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("kont_zdrav").ToString)
-            itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("dnes").ToString)
-            itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("stav").ToString)
-            RecordsView.Items.Add(itmKG)
-        Next
+            ' Naplnění položek Listview
+            RecordsView.Items.Clear()
+            ' Subitem order must match the seven RecordsView columns; rows arrive highest Id first.
+            For iKG = 0 To tblKontroly.Rows.Count - 1
+                itmKG = New ListViewItem()
+                itmKG.Text = tblKontroly.Rows(iKG).Item("Id").ToString
+                itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("jmeno").ToString)
+                itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("kontroly").ToString)
+                itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("vyme_kont").ToString)
+                itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("kont_zdrav").ToString)
+                itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("dnes").ToString)
+                itmKG.SubItems.Add(tblKontroly.Rows(iKG).Item("stav").ToString)
+                RecordsView.Items.Add(itmKG)
+            Next
 
-        DataAdapterKontroly.Dispose()
+        Finally
+            DataAdapterKontroly.Dispose()
 
-        Database.MyDBconnection.Close()
+            Database.MyDBconnection.Close()
+        End Try
 
     End Sub
 

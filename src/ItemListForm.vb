@@ -28,28 +28,31 @@ Public NotInheritable Class ItemListForm
 
         ' Naplnění datové tabulky daty z tabulky
         DataAdapterGuiStavKont = New OleDb.OleDbDataAdapter("SELECT * FROM kontroly_guide ORDER BY kontroly_guide.id asc", Database.MyDBconnection)
-        DataAdapterGuiStavKont.Fill(tblGuiStavKont)
+        Try
+            DataAdapterGuiStavKont.Fill(tblGuiStavKont)
 
-        Dim iRG As Integer = 0
-        Dim itmRG As ListViewItem
+            Dim iRG As Integer = 0
+            Dim itmRG As ListViewItem
 
-        ' Naplnění položek Listview
-        ItemListView.Items.Clear()
-        ' Subitem order must match the five ListView columns; an empty table leaves the list
-        ' empty.
-        For iRG = 0 To tblGuiStavKont.Rows.Count - 1
-            itmRG = New ListViewItem()
-            itmRG.Text = tblGuiStavKont.Rows(iRG).Item("Id").ToString
-            itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("jmeno").ToString)
-            itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("kontroly").ToString)
-            itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("vyme_kont").ToString)
-            itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("kont_zdrav").ToString)
-            ItemListView.Items.Add(itmRG)
-        Next
+            ' Naplnění položek Listview
+            ItemListView.Items.Clear()
+            ' Subitem order must match the five ListView columns; an empty table leaves the list
+            ' empty.
+            For iRG = 0 To tblGuiStavKont.Rows.Count - 1
+                itmRG = New ListViewItem()
+                itmRG.Text = tblGuiStavKont.Rows(iRG).Item("Id").ToString
+                itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("jmeno").ToString)
+                itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("kontroly").ToString)
+                itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("vyme_kont").ToString)
+                itmRG.SubItems.Add(tblGuiStavKont.Rows(iRG).Item("kont_zdrav").ToString)
+                ItemListView.Items.Add(itmRG)
+            Next
 
-        DataAdapterGuiStavKont.Dispose()
+        Finally
+            DataAdapterGuiStavKont.Dispose()
 
-        Database.MyDBconnection.Close()
+            Database.MyDBconnection.Close()
+        End Try
 
     End Sub
 

@@ -127,15 +127,16 @@ Partial Public Class MainForm
         Dim current As DateTime = DateTime.Now
         ' Items(2) is the third entry in StatusBar's AddRange order, so reordering those items
         ' moves where this text appears. ClockTimer ticks every 1000 ms.
-        StatusBar.Items(2).Text = "Текущее время " + current.ToString("dd.MM.yyy") + " " + TimeOfDay.ToString
+        StatusBar.Items(2).Text = "Текущее время " + current.ToString("dd.MM.yyy") + " " + TimeOfDay.ToString("HH:mm:ss")
     End Sub
 
     Sub OpenAdDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuAdItem.Click
         RecordEditForm.GetInstance().ShowDialog()
     End Sub
     Sub OpenJDialogAndFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuJItem.Click
+        ' Its Load selects the entry tab, so the list tab is chosen once the window shows.
+        AddHandler RecordManagerForm.GetInstance().Shown, Sub() RecordManagerForm.GetInstance().MainTabs.SelectedTab = RecordManagerForm.GetInstance().ListTab
         RecordManagerForm.GetInstance().ShowDialog()
-        RecordManagerForm.GetInstance().ListTab.Select()
     End Sub
     Sub OpenZDialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuZItem.Click
         EntryForm2.GetInstance().ShowDialog()

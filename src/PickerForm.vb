@@ -38,35 +38,38 @@ Public NotInheritable Class PickerForm
 
         adapter = New OleDbDataAdapter("select * from  Bankovni_izvodi", Database.cj)
 
-        adapter.Fill(table)
+        Try
+            adapter.Fill(table)
 
-        '***************************************
-        Dim do1 As Integer = 0
+            '***************************************
+            Dim do1 As Integer = 0
 
-        'clean LW
-        SelectionList.Items.Clear()
+            'clean LW
+            SelectionList.Items.Clear()
 
-        For do1 = 0 To table.Rows.Count - 1
+            For do1 = 0 To table.Rows.Count - 1
 
-            Dim listeItemID As New ListViewItem()
+                Dim listeItemID As New ListViewItem()
 
-            ' The Id in the item Text is copied as-is into RecordIdLabel and _bookingIdLabel.
-            listeItemID.Text = table.Rows(do1)("Id")
+                ' The Id in the item Text is copied as-is into RecordIdLabel and _bookingIdLabel.
+                listeItemID.Text = table.Rows(do1)("Id")
 
-            ' Subitems 1 to 3 are Naziv_izvoda, Iznos_procenata and Broj_naloga_za_uplatu, which
-            ' OnListDoubleClick joins in that order.
-            listeItemID.SubItems.Add(table.Rows(do1)("Naziv_izvoda").ToString())
+                ' Subitems 1 to 3 are Naziv_izvoda, Iznos_procenata and Broj_naloga_za_uplatu, which
+                ' OnListDoubleClick joins in that order.
+                listeItemID.SubItems.Add(table.Rows(do1)("Naziv_izvoda").ToString())
 
-            listeItemID.SubItems.Add(table.Rows(do1)("Iznos_procenata").ToString())
+                listeItemID.SubItems.Add(table.Rows(do1)("Iznos_procenata").ToString())
 
-            listeItemID.SubItems.Add(table.Rows(do1)("Broj_naloga_za_uplatu").ToString())
+                listeItemID.SubItems.Add(table.Rows(do1)("Broj_naloga_za_uplatu").ToString())
 
-            SelectionList.Items.Add(listeItemID)
+                SelectionList.Items.Add(listeItemID)
 
-        Next
-        '****************************
-        adapter.Dispose()
-        Database.cj.Close()
+            Next
+            '****************************
+        Finally
+            adapter.Dispose()
+            Database.cj.Close()
+        End Try
 
     End Sub
 

@@ -55,33 +55,38 @@ Public NotInheritable Class RecordEditForm
         '*******************************************
         Database.ck = New OleDbDataAdapter("select * from  Bankovni_izvodi", Database.cj)
 
-        Database.ck.Fill(table)
+        Try
+            Database.ck.Fill(table)
 
-        RecordList.Items.Clear()
+            RecordList.Items.Clear()
 
-        Dim do1 As Integer = 0
+            Dim do1 As Integer = 0
 
-        For do1 = 0 To table.Rows.Count - 1
+            For do1 = 0 To table.Rows.Count - 1
 
-            Dim listeItemID As New ListViewItem()
+                Dim listeItemID As New ListViewItem()
 
-            ' The item Text carries the row Id, which EditSelectedRecord parses back with
-            ' Integer.Parse.
-            listeItemID.Text = table.Rows(do1)("Id")
+                ' The item Text carries the row Id, which EditSelectedRecord parses back with
+                ' Integer.Parse.
+                listeItemID.Text = table.Rows(do1)("Id")
 
-            ' EditSelectedRecord reads SubItems(1) and SubItems(2), so the order of these two adds
-            ' must stay as it is.
-            listeItemID.SubItems.Add(table.Rows(do1)("Datum").ToString())
+                ' EditSelectedRecord reads SubItems(2) and SubItems(3); the name in SubItems(3) has no
+                ' column of its own.
+                listeItemID.SubItems.Add(table.Rows(do1)("Datum").ToString())
 
-            listeItemID.SubItems.Add(table.Rows(do1)(ResourceStringCache.GetString(2082114126)).ToString())
+                listeItemID.SubItems.Add(table.Rows(do1)(ResourceStringCache.GetString(2082114126)).ToString())
 
-            RecordList.Items.Add(listeItemID)
+                listeItemID.SubItems.Add(table.Rows(do1)("Naziv_izvoda").ToString())
 
-        Next
+                RecordList.Items.Add(listeItemID)
 
-        '*******************************************
-        Database.ck.Dispose()
-        Database.cj.Close()
+            Next
+
+        Finally
+            '*******************************************
+            Database.ck.Dispose()
+            Database.cj.Close()
+        End Try
         '*******************************************
     End Sub
 
@@ -129,7 +134,7 @@ Public NotInheritable Class RecordEditForm
                 oleSett.Parameters.AddWithValue("?", Me.NameBox.Text.Trim())
                 ' The box holds the stored value times 100 (see EditSelectedRecord), so dividing
                 ' restores the scale: 1250 in the box is saved as "12.5".
-                oleSett.Parameters.AddWithValue("?", (Val(Me.AmountBox.Text.Trim()) / 100).ToString())
+                oleSett.Parameters.AddWithValue("?", (Val(Me.AmountBox.Text.Trim()) / 100).ToString(Globalization.CultureInfo.InvariantCulture))
                 ' Added last to match the WHERE placeholder.
                 oleSett.Parameters.AddWithValue("?", Me.editingId)
 
@@ -153,6 +158,7 @@ Public NotInheritable Class RecordEditForm
         Me.AmountBox.Clear()
 
         isEditing = False
+        Me.SaveButton.Text = "Dodaj"
     End Sub
 
     Public Sub EditSelectedRecord(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -163,7 +169,7 @@ Public NotInheritable Class RecordEditForm
 
             Me.editingId = Integer.Parse(RecordList.SelectedItems(0).Text)
 
-            Me.NameBox.Text = RecordList.SelectedItems(0).SubItems(2 - 1).Text
+            Me.NameBox.Text = RecordList.SelectedItems(0).SubItems(3).Text
 
             ' Val reads the leading number with a period as decimal separator. For example, "12.5"
             ' becomes "1250".

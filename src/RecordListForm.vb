@@ -83,11 +83,11 @@ Public NotInheritable Class RecordListForm
             lnZnizenacena = Val(dt_Sales.Rows(lj)("Znížená cena"))
             ' Toto je nizsie ako cena co som zadal taze celkove naklady
             lnNakladovCelkovo = liDnu * liKagaridoch - liDnu * liKagaridoch * lnZnizenacena
-            lnJednotKagarPrePredaj = Val(lnNakladovCelkovo.ToString) - Val(dt_Sales.Rows(lj)("Počet Kagárov"))
+            lnJednotKagarPrePredaj = lnNakladovCelkovo - Val(dt_Sales.Rows(lj)("Počet Kagárov"))
             lnZisk = Double.Parse(lnJednotKagarPrePredaj.ToString("0.00"))
-            bolo = Val(lnNakladovCelkovo.ToString) > Val(dt_Sales.Rows(lj)("Počet Kagárov"))
+            bolo = lnNakladovCelkovo > Val(dt_Sales.Rows(lj)("Počet Kagárov"))
             If bolo = True Then
-                lv_Item.SubItems.Add("ks  " + Val(lnZisk.ToString).ToString("0.00")) ' Toto je poz. num. des. number
+                lv_Item.SubItems.Add("ks  " + lnZisk.ToString("0.00")) ' Toto je poz. num. des. number
             Else
                 lv_Item.SubItems.Add("Vypredali ste sa!")
             End If

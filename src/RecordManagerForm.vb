@@ -60,77 +60,82 @@ Public NotInheritable Class RecordManagerForm
     'Zapiseme nove najatia do databazy
     Public Sub SaveRecord(ByVal sender As Object, ByVal e As EventArgs)
         conAccess.Open()
+        Try
 
-        ' Do premennych si priradujem data - vysledky
-        Dim mesiac As String = NameBox.Text.Trim
-        Dim kagary As String = CodeBox.Text.Trim
-        Dim odpochylene As String = AmountBox.Text.Trim
-        Dim aktualne As String = DescriptionBox.Text.Trim
+            ' Do premennych si priradujem data - vysledky
+            Dim mesiac As String = NameBox.Text.Trim
+            Dim kagary As String = CodeBox.Text.Trim
+            Dim odpochylene As String = AmountBox.Text.Trim
+            Dim aktualne As String = DescriptionBox.Text.Trim
 
-        Dim vychod As String = "Vychod"
-        ' Kontrola ze nechybaju polozky
-        If kagary = "" OrElse odpochylene = "" OrElse aktualne = "" Then
+            Dim vychod As String = "Vychod"
+            ' Kontrola ze nechybaju polozky
+            If kagary = "" OrElse odpochylene = "" OrElse aktualne = "" Then
 
-            ' Jednoducha sprava
-            MsgBox("Prosím vyplňte všetky potrebné políčka!", MsgBoxStyle.Information, "Upozornenie")
-        Else
-
-            If SaveButton.Text = "&Pridaj" Then
-
-                ' Zapisem v ACCESS DATABASE jedna hodnota
-
-                Dim kom_checkOddelenie As String = "select * from hires where Oddelenie = " & dbnorm(mesiac, 2)
-
-                Dim cmd_checkOddelenie As New OleDbCommand(kom_checkOddelenie, conAccess)
-                Dim dr_checkOddelenie As OleDbDataReader
-                dr_checkOddelenie = cmd_checkOddelenie.ExecuteReader
-                Try
-                    If dr_checkOddelenie.Read <> True Then
-
-                        Dim data4 As New OleDbCommand("insert into hires()
-                    values(" & dbnorm(mesiac, 2) & ", " & dbnorm(kagary, 2) & ", " & dbnorm(odpochylene, 2) & ", " & dbnorm(aktualne, 2) & ", " & vychod & ")", conAccess)
-
-                        data4.ExecuteNonQuery()
-                        data4.Dispose()
-
-                        MsgBox("Dáta boli úspešne zapísané!", MsgBoxStyle.Information, "Upozornenie")
-
-
-                        NameBox.Clear()
-                        CodeBox.Clear()
-                        AmountBox.Clear()
-                        DescriptionBox.Clear()
-                    Else
-                        MsgBox("Takéto mesačné zapatie už existuje", MsgBoxStyle.Exclamation, "Upozornenie")
-                    End If
-                Catch ex As Exception
-
-
-                    MessageBox.Show(ex.Message)
-                End Try
-
+                ' Jednoducha sprava
+                MsgBox("Prosím vyplňte všetky potrebné políčka!", MsgBoxStyle.Information, "Upozornenie")
             Else
 
-                ' Toto je na Update poznamky
-                Dim data6 As New OleDbCommand("update hires set Mesiac = " & dbnorm(mesiac, 2) & ", Kagáry = " & dbnorm(kagary, 2) & ", Odpochylené = " & dbnorm(odpochylene, 2) & ", [Aktualne na oddelenì] = " & dbnorm(aktualne, 2) & " where id = " & id_edit.ToString, conAccess)
+                If SaveButton.Text = "&Pridaj" Then
 
-                data6.ExecuteNonQuery()  ' Toto zmeni data  v databazi
-                data6.Dispose()
+                    ' Zapisem v ACCESS DATABASE jedna hodnota
 
-                MsgBox("Pôvodné dáta boli aktualizované!", MsgBoxStyle.Information, "Upozornenie")
+                    Dim kom_checkOddelenie As String = "select * from hires where Mesiac = " & dbnorm(mesiac, 2)
 
-                SaveButton.Text = "&Pridaj"
-                NameBox.Clear()
-                CodeBox.Clear()
-                AmountBox.Clear()
-                DescriptionBox.Clear()
+                    Dim cmd_checkOddelenie As New OleDbCommand(kom_checkOddelenie, conAccess)
+                    Dim dr_checkOddelenie As OleDbDataReader
+                    dr_checkOddelenie = cmd_checkOddelenie.ExecuteReader
+                    Try
+                        If dr_checkOddelenie.Read <> True Then
+                            dr_checkOddelenie.Close()
 
+                            Dim data4 As New OleDbCommand("insert into hires(Mesiac, Kagáry, Odpochylené, [Aktualne na oddelenì], Oddelenie)
+                        values(" & dbnorm(mesiac, 2) & ", " & dbnorm(kagary, 2) & ", " & dbnorm(odpochylene, 2) & ", " & dbnorm(aktualne, 2) & ", " & dbnorm(vychod, 2) & ")", conAccess)
+
+                            data4.ExecuteNonQuery()
+                            data4.Dispose()
+
+                            MsgBox("Dáta boli úspešne zapísané!", MsgBoxStyle.Information, "Upozornenie")
+
+
+                            NameBox.Clear()
+                            CodeBox.Clear()
+                            AmountBox.Clear()
+                            DescriptionBox.Clear()
+                        Else
+                            dr_checkOddelenie.Close()
+                            MsgBox("Takéto mesačné zapatie už existuje", MsgBoxStyle.Exclamation, "Upozornenie")
+                        End If
+                    Catch ex As Exception
+
+
+                        MessageBox.Show(ex.Message)
+                    End Try
+
+                Else
+
+                    ' Toto je na Update poznamky
+                    Dim data6 As New OleDbCommand("update hires set Mesiac = " & dbnorm(mesiac, 2) & ", Kagáry = " & dbnorm(kagary, 2) & ", Odpochylené = " & dbnorm(odpochylene, 2) & ", [Aktualne na oddelenì] = " & dbnorm(aktualne, 2) & " where id = " & id_edit.ToString, conAccess)
+
+                    data6.ExecuteNonQuery()  ' Toto zmeni data  v databazi
+                    data6.Dispose()
+
+                    MsgBox("Pôvodné dáta boli aktualizované!", MsgBoxStyle.Information, "Upozornenie")
+
+                    SaveButton.Text = "&Pridaj"
+                    NameBox.Clear()
+                    CodeBox.Clear()
+                    AmountBox.Clear()
+                    DescriptionBox.Clear()
+
+
+                End If
 
             End If
 
-        End If
-
-        conAccess.Close()
+        Finally
+            conAccess.Close()
+        End Try
 
         showHires()
     End Sub

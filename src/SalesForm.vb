@@ -54,6 +54,7 @@ Public NotInheritable Class SalesForm
 
         If dt.Rows.Count = 0 Then
             NumberBox.Text = ("FR0001")
+            nextNumber = 1
         Else
             Dim Naslednecislo As Integer = CInt(Fix(Val(dt.Rows(0).Item(ResourceStringCache.GetString(2082115560)))))
             Naslednecislo = Naslednecislo + 1
@@ -82,7 +83,7 @@ Public NotInheritable Class SalesForm
         If neplatne Then
             MsgBox(ResourceStringCache.GetString(2082113434), MsgBoxStyle.Information, ResourceStringCache.GetString(2082112639))
         Else
-            If Val(Convert.ToString(Val(TotalBox.Text) * 0.5)) > Val(PaymentBox.Text) Then
+            If Val(TotalBox.Text) * 0.5 > Val(PaymentBox.Text) Then
                 MessageBox.Show("Nemôžete vyhodiť viac vsypu zo skladu ak vyrobenie vyrobku je menj ako 50% z celkového vsypu.")
             Else
                 Dim UserResponse As String
@@ -91,38 +92,41 @@ Public NotInheritable Class SalesForm
                 If UserResponse = vbYes.ToString Then
 
                     Database.pripojeniedatabazy.Open()
+                    Try
 
-                    Dim OhldanDataset1 As New OleDbCommand(ResourceStringCache.GetString(2082112550) & RecordIdLabel.Text & "','" & CodeBox.Text & "','" & DateBox.Text & "','" & DueDatePicker.Text & "','" & OutBox.Text & "','" & InBox.Text & "','" & PaymentBox.Text & "','" & UnitPriceLabel.Text & "','" & Q & "','" & R & "')", Database.pripojeniedatabazy)
-                    OhldanDataset1.ExecuteNonQuery()
+                        Dim OhldanDataset1 As New OleDbCommand(ResourceStringCache.GetString(2082112550) & RecordIdLabel.Text & "','" & CodeBox.Text & "','" & DateBox.Text & "','" & DueDatePicker.Text & "','" & OutBox.Text & "','" & InBox.Text & "','" & PaymentBox.Text & "','" & UnitPriceLabel.Text & "','" & Q & "','" & R & "')", Database.pripojeniedatabazy)
+                        OhldanDataset1.ExecuteNonQuery()
 
-                    Dim OdratanieVyrobkovVPSurovineSklad As New OleDbCommand(ResourceStringCache.GetString(2082112643) & RecordIdLabel.Text, Database.pripojeniedatabazy)
-                    OdratanieVyrobkovVPSurovineSklad.ExecuteNonQuery()
+                        Dim OdratanieVyrobkovVPSurovineSklad As New OleDbCommand(ResourceStringCache.GetString(2082112643) & RecordIdLabel.Text, Database.pripojeniedatabazy)
+                        OdratanieVyrobkovVPSurovineSklad.ExecuteNonQuery()
 
-                    Dim OdratanieVyrobkovSurovinySklad As New OleDbCommand(ResourceStringCache.GetString(2082112837) & CodeBox.Text, Database.pripojeniedatabazy)
-                    OdratanieVyrobkovSurovinySklad.ExecuteNonQuery()
+                        Dim OdratanieVyrobkovSurovinySklad As New OleDbCommand(ResourceStringCache.GetString(2082112837) & CodeBox.Text, Database.pripojeniedatabazy)
+                        OdratanieVyrobkovSurovinySklad.ExecuteNonQuery()
 
-                    If Val(TotalBox.Text) < Val(PaymentBox.Text) OrElse Val(TotalBox.Text) = Val(PaymentBox.Text) Then
+                        If Val(TotalBox.Text) < Val(PaymentBox.Text) OrElse Val(TotalBox.Text) = Val(PaymentBox.Text) Then
 
-                        MsgBox("Aktuálny vsyp skončí z " + Val(Convert.ToString(Val(PaymentBox.Text) - Val(TotalBox.Text))).ToString("0"), MsgBoxStyle.Information, "Riadkovanie")
+                            MsgBox("Aktuálny vsyp skončí z " + (Val(PaymentBox.Text) - Val(TotalBox.Text)).ToString("0"), MsgBoxStyle.Information, "Riadkovanie")
 
-                        Dim UserResponse2 As String
+                            Dim UserResponse2 As String
 
-                        UserResponse2 = Convert.ToString(CObj(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")))
-                        If UserResponse2 = vbYes.ToString Then
+                            UserResponse2 = Convert.ToString(CObj(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")))
+                            If UserResponse2 = vbYes.ToString Then
 
-                            Dim UpravitRiadkovanieDO As New OleDbCommand(ResourceStringCache.GetString(2082112943) & Val(TotalBox.Text).ToString() & ResourceStringCache.GetString(2082112121) & nextNumber.ToString(), Database.pripojeniedatabazy)
-                            UpravitRiadkovanieDO.ExecuteNonQuery()
+                                Dim UpravitRiadkovanieDO As New OleDbCommand(ResourceStringCache.GetString(2082112943) & Val(TotalBox.Text).ToString() & ResourceStringCache.GetString(2082112121) & nextNumber.ToString(), Database.pripojeniedatabazy)
+                                UpravitRiadkovanieDO.ExecuteNonQuery()
+
+                            End If
+                        Else
+
+                            MsgBox(ResourceStringCache.GetString(2082112081), MsgBoxStyle.Information, "Riadkovanie")
 
                         End If
-                    Else
 
-                        MsgBox(ResourceStringCache.GetString(2082112081), MsgBoxStyle.Information, "Riadkovanie")
+                        Evidencia()
 
-                    End If
-
-                    Evidencia()
-
-                    Database.pripojeniedatabazy.Close()
+                    Finally
+                        Database.pripojeniedatabazy.Close()
+                    End Try
                     LoadNextInvoiceNumber()
                     DoplnitaslicDatagridview()
 
@@ -221,15 +225,20 @@ Public NotInheritable Class SalesForm
         Dim PoziadkTable As New DataTable
         Database.AdapterProgramDatabaza = New OleDbDataAdapter("SELECT PocetRoz1000 , PocetFR500, PocetNFR1000, PocetHala1000 ,SpinnerStratazmetka FROM `riadky` WHERE  Riadky = ?", Database.pripojeniedatabazy)
         Database.AdapterProgramDatabaza.SelectCommand.Parameters.AddWithValue("?", ProductComboBox.Text)
-        Database.AdapterProgramDatabaza.Fill(PoziadkTable)
+        Try
+            Database.AdapterProgramDatabaza.Fill(PoziadkTable)
 
-        UnitPriceLabel.Text = DirectCast(PoziadkTable.Rows(0).Item("SpinnerStratazmetka"), String)
-        DiscountLabel.Text = DirectCast(PoziadkTable.Rows(0).Item(ResourceStringCache.GetString(2082114126)), String)
-        TotalBox.Text = Convert.ToString((Val(SubtotalLabel.Text) - Val(SubtotalLabel.Text) * Val(DiscountLabel.Text)).ToString("0"))
-        ResultLabel.Text = ResourceStringCache.GetString(2082112219) & (Val(TotalBox.Text) * 0.5).ToString("0")
+            If PoziadkTable.Rows.Count > 0 Then
+                UnitPriceLabel.Text = DirectCast(PoziadkTable.Rows(0).Item("SpinnerStratazmetka"), String)
+                DiscountLabel.Text = DirectCast(PoziadkTable.Rows(0).Item(ResourceStringCache.GetString(2082114126)), String)
+            End If
+            TotalBox.Text = Convert.ToString((Val(SubtotalLabel.Text) - Val(SubtotalLabel.Text) * Val(DiscountLabel.Text)).ToString("0"))
+            ResultLabel.Text = ResourceStringCache.GetString(2082112219) & (Val(TotalBox.Text) * 0.5).ToString("0")
 
-        Database.AdapterProgramDatabaza.Dispose()
-        Database.pripojeniedatabazy.Close()
+        Finally
+            Database.AdapterProgramDatabaza.Dispose()
+            Database.pripojeniedatabazy.Close()
+        End Try
 
     End Sub
 

@@ -33,25 +33,28 @@ Public NotInheritable Class SelectionForm
 
         ' Naplnění datové tabulky daty z tabulky
         DataAdapterKontrolori = New OleDb.OleDbDataAdapter("SELECT * FROM kontrolori ORDER BY kontrolori.jmeno asc", Database.MyDBconnection)
-        DataAdapterKontrolori.Fill(tblKontrolori)
+        Try
+            DataAdapterKontrolori.Fill(tblKontrolori)
 
-        Dim iRG As Integer = 0
-        Dim itmRG As ListViewItem
+            Dim iRG As Integer = 0
+            Dim itmRG As ListViewItem
 
-        ' Naplnění položek Listview
-        SelectionView.Items.Clear()
-        For iRG = 0 To tblKontrolori.Rows.Count - 1
-            itmRG = New ListViewItem()
-            itmRG.Text = DirectCast(tblKontrolori.Rows(iRG).Item("jmeno"), String)
-            itmRG.SubItems.Add(tblKontrolori.Rows(iRG).Item("prijmeni").ToString)
-            itmRG.SubItems.Add(tblKontrolori.Rows(iRG).Item("obor").ToString)
-            itmRG.SubItems.Add(tblKontrolori.Rows(iRG).Item("ID_kont").ToString)
-            SelectionView.Items.Add(itmRG)
-        Next
+            ' Naplnění položek Listview
+            SelectionView.Items.Clear()
+            For iRG = 0 To tblKontrolori.Rows.Count - 1
+                itmRG = New ListViewItem()
+                itmRG.Text = DirectCast(tblKontrolori.Rows(iRG).Item("jmeno"), String)
+                itmRG.SubItems.Add(tblKontrolori.Rows(iRG).Item("prijmeni").ToString)
+                itmRG.SubItems.Add(tblKontrolori.Rows(iRG).Item("obor").ToString)
+                itmRG.SubItems.Add(tblKontrolori.Rows(iRG).Item("ID_kont").ToString)
+                SelectionView.Items.Add(itmRG)
+            Next
 
-        DataAdapterKontrolori.Dispose()
+        Finally
+            DataAdapterKontrolori.Dispose()
 
-        Database.MyDBconnection.Close()
+            Database.MyDBconnection.Close()
+        End Try
 
     End Sub
 

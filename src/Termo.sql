@@ -9,16 +9,15 @@ CREATE TABLE ulozecoodpad (Riadky TEXT, Vsyp TEXT, Datum TEXT, PocetVyrobkov INT
 
 -- BookingForm (Příjem): companies, reservations, and the views over them.
 CREATE TABLE tblClient (ID INTEGER PRIMARY KEY, Firma TEXT, Cena_Ubyt_jedn TEXT, Bonus TEXT);
-CREATE TABLE Rezrvace (IDObjekt INTEGER PRIMARY KEY, Nazev TEXT, TypPokoje TEXT, Obsazen_od TEXT, Obsazeny_do TEXT, Bonus_noc TEXT, Firma TEXT);
+CREATE TABLE Rezervace (IDRezervace INTEGER PRIMARY KEY, Nazev TEXT, TypPokoje TEXT, Obsazen_od TEXT, Obsazeny_do TEXT, Bonus_noc TEXT, Firma TEXT);
 CREATE TABLE VBPostelem (IDRezervace INTEGER);
 CREATE TABLE Pocet_osob (IDRezervace INTEGER, Pocet_osob INTEGER);
-CREATE VIEW Rezervace AS SELECT IDObjekt AS IDRezervace, * FROM Rezrvace ORDER BY IDObjekt DESC;
 CREATE VIEW viewrezervace AS
-    SELECT r.IDObjekt AS IDRezervace, r.Nazev, r.TypPokoje, p.Pocet_osob, r.Obsazen_od, r.Obsazeny_do, r.Bonus_noc, r.Firma, c.Bonus
-    FROM Rezrvace r LEFT JOIN Pocet_osob p ON p.IDRezervace = r.IDObjekt LEFT JOIN tblClient c ON c.Firma = r.Firma;
+    SELECT r.IDRezervace, r.Nazev, r.TypPokoje, p.Pocet_osob, r.Obsazen_od, r.Obsazeny_do, r.Bonus_noc, r.Firma, c.Bonus
+    FROM Rezervace r LEFT JOIN Pocet_osob p ON p.IDRezervace = r.IDRezervace LEFT JOIN tblClient c ON c.Firma = r.Firma;
 CREATE VIEW viewAddRes AS
-    SELECT c.Firma AS ID, c.Cena_Ubyt_jedn, c.Bonus, r.IDObjekt AS IDRezervace
-    FROM tblClient c LEFT JOIN Rezrvace r ON r.Firma = c.Firma;
+    SELECT c.Firma AS ID, c.Cena_Ubyt_jedn, c.Bonus, r.IDRezervace
+    FROM tblClient c LEFT JOIN Rezervace r ON r.Firma = c.Firma;
 
 -- EntryForm2 and ItemListForm (inspections), SelectionForm (inspectors).
 CREATE TABLE kontroly_guide (Id INTEGER PRIMARY KEY AUTOINCREMENT, jmeno TEXT, kontroly TEXT, vyme_kont TEXT, kont_zdrav TEXT, dnes TEXT, obor TEXT, poznkont TEXT, ID_kont_pr TEXT, stav TEXT);

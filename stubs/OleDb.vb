@@ -85,6 +85,10 @@ Namespace System.Data.OleDb
         Public Function Read() As Boolean
             Return reader.Read()
         End Function
+
+        Public Sub Close()
+            reader.Close()
+        End Sub
     End Class
 
     Public Class OleDbDataAdapter

@@ -8,6 +8,10 @@ Public NotInheritable Class BookingFormTests
                           Ui.Check("RES-0", form._bookingNumberBox.Text, "next number")
                           Ui.Check("Agro Trade|Bystrica Metal", String.Join("|", form._roomTypeCombo.Items.Cast(Of Object)), "companies")
                           Ui.Check(0, form._bookingsList.Items.Count, "reservations")
+                          Ui.Query("INSERT INTO Rezervace (IDRezervace) VALUES (3), (1)")
+                          form.LoadNextBookingNumber()
+                          Ui.Query("DELETE FROM Rezervace")
+                          Ui.Check("Res-0004", form._bookingNumberBox.Text, "number after the highest")
                       End Sub)
     End Sub
 
@@ -28,6 +32,8 @@ Public NotInheritable Class BookingFormTests
                           form._departurePicker.Value = form._arrivalPicker.Value.AddDays(3)
                           form._roomTypeCombo.SelectedIndex = 1
                           Ui.Check("B2|0.25|270|Počet událostí 135", String.Join("|", form._roomCodeLabel.Text, form._discountRateLabel.Text, form._totalBox.Text, form._alertLabel.Text), "company terms")
+                          form._paidBox.Text = "100"
+                          Ui.Check("170", form._balanceBox.Text, "balance of the discounted total")
                       End Sub)
     End Sub
 
@@ -64,18 +70,27 @@ Public NotInheritable Class BookingFormTests
                           Ui.Answer(DialogResult.OK)
                           form._saveButton.PerformClick()
                           Ui.Check(": ", Ui.Messages.Single(), "no room picked: the code's message (hidden)")
+                          Ui.Pick(form._pickRoomButton, 0)
+                          For i = 1 To 2 ' a failed insert leaves the connection free for the next try
+                              Ui.Answer(DialogResult.Yes)
+                              Ui.Hidden(AddressOf form._saveButton.PerformClick)
+                          Next
                       End Sub)
     End Sub
 
     Public Shared Sub DeleteRunsItsDeletesAndClosingAsks()
-        Ui.Query("INSERT INTO VBPostelem VALUES (0); INSERT INTO Pocet_osob VALUES (0, 2)")
         InBookingForm(Sub(form)
+                          Ui.Query("INSERT INTO Rezervace (IDRezervace) VALUES (0); INSERT INTO VBPostelem VALUES (0); INSERT INTO Pocet_osob VALUES (0, 2)")
                           form._mainTabs.SelectedTab = form._bookingsTab
                           Ui.Messages.Clear()
                           Ui.Answer(DialogResult.Yes, DialogResult.OK)
                           form._removeBookingButton.PerformClick()
                           Ui.Check("Smazat?: Opravdu chcete smazat rezervaci?|Smazat?: Rezervace smazána", String.Join("|", Ui.Messages), "delete asks and confirms")
-                          Ui.Check(0L, Ui.Query("SELECT (SELECT count(*) FROM VBPostelem) + (SELECT count(*) FROM Pocet_osob)").Rows(0)(0), "rows left")
+                          Ui.Check(0L, Ui.Query("SELECT (SELECT count(*) FROM Rezervace) + (SELECT count(*) FROM VBPostelem) + (SELECT count(*) FROM Pocet_osob)").Rows(0)(0), "rows left")
+                          For i = 1 To 2 ' "Úprava záznamu": a failed update leaves the connection free
+                              Ui.Answer(DialogResult.Yes)
+                              Ui.Hidden(AddressOf form._removeRecordsButton.PerformClick)
+                          Next
 
                           Ui.Answer(DialogResult.No)
                           form.Close()

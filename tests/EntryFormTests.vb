@@ -15,7 +15,7 @@ Public NotInheritable Class EntryFormTests
                     End Sub)
     End Sub
 
-    Public Shared Sub SaveRefusesNoCaseNumberAndTotalBelowPaid()
+    Public Shared Sub SaveRefusesItsMistakesAndReleasesTheConnection()
         InEntryForm(Sub(form)
                         Ui.Messages.Clear()
                         Ui.Answer(DialogResult.OK)
@@ -27,6 +27,11 @@ Public NotInheritable Class EntryFormTests
                         form.SaveButton.PerformClick()
                         Ui.Check("Ошибка!: ВЫ НЕ УКАЗАЛИ № ЗАЯВИТЕЛЯ!|Ошибка!: Внимание! Недостаточно остатков для изъятия, пожалуйста, ВВЕДИТЕ КОЛИЧЕСТВО ИЗЪЯТИЯ ЕЩЕ РАЗ!",
                                  String.Join("|", Ui.Messages), "messages")
+                        form.TotalBox.Text = "150"
+                        For i = 1 To 2 ' a failed update leaves the connection free for the next try
+                            Ui.Answer(DialogResult.Yes)
+                            Ui.Hidden(AddressOf form.SaveButton.PerformClick)
+                        Next
                     End Sub)
     End Sub
 End Class

@@ -15,8 +15,9 @@ Public NotInheritable Class MainWindowTests
             Threading.Thread.Sleep(20)
         End While
         Dim shown As String = Ui.Main.StatusBar.Items(2).Text
-        Ui.Check(True, shown.StartsWith("Текущее время " & Date.Now.ToString("dd.MM.yyyy")), "clock date in " & shown)
-        Dim time As TimeSpan = TimeSpan.Parse(shown.Split(" "c).Last())
+        Dim day As String = "Текущее время " & Date.Now.ToString("dd.MM.yyyy") & " "
+        Ui.Check(True, shown.StartsWith(day), "clock date in " & shown)
+        Dim time As TimeSpan = TimeSpan.Parse(shown.Substring(day.Length))
         Ui.Check(True, Math.Abs((Date.Now.TimeOfDay - time).TotalSeconds) < 3, "clock time in " & shown)
     End Sub
 
@@ -51,14 +52,17 @@ Public NotInheritable Class MainWindowTests
             {main.ViewMenuAgItem, GetType(ReportForm)}, {main.ViewMenuWItem, GetType(ItemListForm)},
             {main.HelpMenuAdItem, GetType(RecordEditForm)}}
         For Each target In targets
-            Ui.InDialog(Of Form)(AddressOf target.Key.PerformClick, Function(f) f.GetType() Is target.Value,
-                Sub(form)
-                    If TypeOf form Is RecordEditForm Then
-                        ' Its list reads a hidden column name, which stops it before it closes its connection.
-                        Ui.PassHidden()
-                        Database.cj.Close()
-                    End If
-                End Sub)
+            ' RecordEditForm's list reads a hidden column name from the shipped statements.
+            Ui.InDialog(Of Form)(AddressOf target.Key.PerformClick, Function(f) f.GetType() Is target.Value, Sub(form) Ui.PassHidden())
         Next
+    End Sub
+
+    Public Shared Sub ListsThatFailToLoadReleaseTheConnection()
+        ' Each list stops at a hidden column name; the next one opens the same connection again.
+        Ui.Query("INSERT INTO Platne_stavke VALUES (1, 'Izvod 1', '7', 'F-1', 2, '01.12.2026', '05.12.2026', 150, '05.12.2026')")
+        For Each item As ToolStripItem In {Ui.Main.HelpMenuAdItem, Ui.Main.ViewMenuAgItem, Ui.Main.HelpMenuAdItem}
+            Ui.InDialog(Of Form)(AddressOf item.PerformClick, Function(f) TypeOf f Is RecordEditForm OrElse TypeOf f Is ReportForm, Sub(form) Ui.PassHidden())
+        Next
+        Ui.Query("DELETE FROM Platne_stavke")
     End Sub
 End Class

@@ -25,25 +25,33 @@ Public NotInheritable Class RecordManagerFormTests
                         End Sub)
     End Sub
 
-    Public Shared Sub AddChecksItsFieldsAndShowsTheInsertError()
+    Public Shared Sub AddChecksItsFieldsAndInsertsTheRow()
         InRecordManager(Sub(form)
                             Ui.Messages.Clear()
-                            form.NameBox.Text = "Vychod"
+                            form.NameBox.Text = "December"
                             form.AmountBox.Text = "1"
                             form.DescriptionBox.Text = "5"
                             Ui.Answer(DialogResult.OK)
                             form.SaveButton.PerformClick()
                             form.CodeBox.Text = "6"
+                            form.NameBox.Text = "November"
                             Ui.Answer(DialogResult.OK)
                             form.SaveButton.PerformClick()
                             form.NameBox.Text = "December"
                             Ui.Answer(DialogResult.OK)
                             form.SaveButton.PerformClick()
-                            Ui.Check("Upozornenie: Prosím vyplňte všetky potrebné políčka!|Upozornenie: Takéto mesačné zapatie už existuje", String.Join("|", Ui.Messages.Take(2)), "refused")
-                            Ui.Check(True, Ui.Messages(2).StartsWith(": ") AndAlso Ui.Messages(2).Contains("syntax error"), "insert error shown: " & Ui.Messages(2))
-                            Ui.Check(2L, Ui.Query("SELECT count(*) FROM hires").Rows(0)(0), "rows")
+                            Ui.Check("Upozornenie: Prosím vyplňte všetky potrebné políčka!|Upozornenie: Takéto mesačné zapatie už existuje|Upozornenie: Dáta boli úspešne zapísané!", String.Join("|", Ui.Messages), "messages")
+                            Ui.Check("Vychod|December|6|1|5", String.Join("|", Ui.Query("SELECT Oddelenie, Mesiac, Kagáry, Odpochylené, [Aktualne na oddelenì] FROM hires WHERE id = 3").Rows(0).ItemArray), "row")
+                            Ui.Check("3|December|6|1|5", Ui.Rows(form.RecordList).Last(), "list")
+                            Ui.Check("||||&Pridaj", Boxes(form) & "|" & form.SaveButton.Text, "boxes cleared")
+                            form.NameBox.Text = "Január"
                             form.ClearButton.PerformClick()
                             Ui.Check("||||&Pridaj", Boxes(form) & "|" & form.SaveButton.Text, "Opusť clears")
                         End Sub)
+        Ui.Query("DELETE FROM hires WHERE id = 3")
+    End Sub
+
+    Public Shared Sub InvoiceMenuOpensOnTheList()
+        Ui.InDialog(Of RecordManagerForm)(AddressOf Ui.Main.HelpMenuJItem.PerformClick, Sub(form) Ui.Check(1, form.MainTabs.SelectedIndex, "list tab"))
     End Sub
 End Class

@@ -82,6 +82,17 @@ Public NotInheritable Class Ui
         Unexpected.RemoveAll(Function(ex) ex.Message.StartsWith("Column '' does not belong"))
     End Sub
 
+    ''' <summary>
+    ''' Runs a step whose SQL is hidden: ResourceStringCache gives "", so SQLite refuses what is left.
+    ''' Any other failure ends the test.
+    ''' </summary>
+    Public Shared Sub Hidden(ByVal act As Action)
+        Try
+            act()
+        Catch ex As Mono.Data.Sqlite.SqliteException
+        End Try
+    End Sub
+
     Public Shared Sub CancelPending()
         For Each timer In pending
             timer.Dispose()
