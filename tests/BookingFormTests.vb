@@ -71,10 +71,7 @@ Public NotInheritable Class BookingFormTests
                           form._saveButton.PerformClick()
                           Ui.Check(": ", Ui.Messages.Single(), "no room picked: the code's message (hidden)")
                           Ui.Pick(form._pickRoomButton, 0)
-                          For i = 1 To 2 ' a failed insert leaves the connection free for the next try
-                              Ui.Answer(DialogResult.Yes)
-                              Ui.Hidden(AddressOf form._saveButton.PerformClick)
-                          Next
+                          Ui.ClickHiddenTwice(form._saveButton) ' a failed insert leaves the connection free for the next try
                       End Sub)
     End Sub
 
@@ -87,10 +84,7 @@ Public NotInheritable Class BookingFormTests
                           form._removeBookingButton.PerformClick()
                           Ui.Check("Smazat?: Opravdu chcete smazat rezervaci?|Smazat?: Rezervace smazána", String.Join("|", Ui.Messages), "delete asks and confirms")
                           Ui.Check(0L, Ui.Query("SELECT (SELECT count(*) FROM Rezervace) + (SELECT count(*) FROM VBPostelem) + (SELECT count(*) FROM Pocet_osob)").Rows(0)(0), "rows left")
-                          For i = 1 To 2 ' "Úprava záznamu": a failed update leaves the connection free
-                              Ui.Answer(DialogResult.Yes)
-                              Ui.Hidden(AddressOf form._removeRecordsButton.PerformClick)
-                          Next
+                          Ui.ClickHiddenTwice(form._removeRecordsButton) ' "Úprava záznamu": a failed update leaves the connection free
 
                           Ui.Answer(DialogResult.No)
                           form.Close()

@@ -28,10 +28,7 @@ Public NotInheritable Class EntryFormTests
                         Ui.Check("Ошибка!: ВЫ НЕ УКАЗАЛИ № ЗАЯВИТЕЛЯ!|Ошибка!: Внимание! Недостаточно остатков для изъятия, пожалуйста, ВВЕДИТЕ КОЛИЧЕСТВО ИЗЪЯТИЯ ЕЩЕ РАЗ!",
                                  String.Join("|", Ui.Messages), "messages")
                         form.TotalBox.Text = "150"
-                        For i = 1 To 2 ' a failed update leaves the connection free for the next try
-                            Ui.Answer(DialogResult.Yes)
-                            Ui.Hidden(AddressOf form.SaveButton.PerformClick)
-                        Next
+                        Ui.ClickHiddenTwice(form.SaveButton) ' a failed update leaves the connection free for the next try
                     End Sub)
     End Sub
 End Class

@@ -62,10 +62,7 @@ Public NotInheritable Class SalesFormTests
                         Ui.Check(": Nemôžete vyhodiť viac vsypu zo skladu ak vyrobenie vyrobku je menj ako 50% z celkového vsypu.", Ui.Messages.Last(), "payment under half the total")
                         Ui.Check(2, Ui.Messages.Count, "messages")
                         form.PaymentBox.Text = "180"
-                        For i = 1 To 2 ' a failed insert leaves the connection free for the next try
-                            Ui.Answer(DialogResult.Yes)
-                            Ui.Hidden(AddressOf form.SaveButton.PerformClick)
-                        Next
+                        Ui.ClickHiddenTwice(form.SaveButton) ' a failed insert leaves the connection free for the next try
                     End Sub)
     End Sub
 

@@ -83,14 +83,18 @@ Public NotInheritable Class Ui
     End Sub
 
     ''' <summary>
-    ''' Runs a step whose SQL is hidden: ResourceStringCache gives "", so SQLite refuses what is left.
-    ''' Any other failure ends the test.
+    ''' Clicks button twice, answering Yes where it asks, when the SQL it runs is hidden: ResourceStringCache
+    ''' gives "", so SQLite refuses what is left. The second click opens the connection again, so it fails
+    ''' on "already open" where the first failure left it open. Any other failure ends the test.
     ''' </summary>
-    Public Shared Sub Hidden(ByVal act As Action)
-        Try
-            act()
-        Catch ex As Mono.Data.Sqlite.SqliteException
-        End Try
+    Public Shared Sub ClickHiddenTwice(ByVal button As Button)
+        For i = 1 To 2
+            Answer(DialogResult.Yes)
+            Try
+                button.PerformClick()
+            Catch ex As Mono.Data.Sqlite.SqliteException
+            End Try
+        Next
     End Sub
 
     Public Shared Sub CancelPending()
