@@ -25,15 +25,15 @@ Partial Class MainForm
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.MainToolStrip = New System.Windows.Forms.ToolStrip()
-        Me.ToolbarButtonAk = New System.Windows.Forms.ToolStripButton()
+        Me.ToolbarSalesButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolbarSeparatorThree = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolbarButtonV = New System.Windows.Forms.ToolStripButton()
+        Me.ToolbarEntryButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolbarSeparatorFour = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolbarButtonAl = New System.Windows.Forms.ToolStripButton()
+        Me.ToolbarBookingButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolbarSeparatorFive = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolbarButtonJ = New System.Windows.Forms.ToolStripButton()
+        Me.ToolbarRecordManagerButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolbarSeparatorSix = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolbarButtonZ = New System.Windows.Forms.ToolStripButton()
+        Me.ToolbarEntry2Button = New System.Windows.Forms.ToolStripButton()
         Me.ToolbarSeparatorSeven = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolbarHideButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolbarSeparatorEight = New System.Windows.Forms.ToolStripSeparator()
@@ -44,7 +44,7 @@ Partial Class MainForm
         Me.StatusBar = New System.Windows.Forms.StatusStrip()
         Me.StatusLabelFour = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelFive = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.StatusLabelSix = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ClockLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelOne = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelTwo = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelThree = New System.Windows.Forms.ToolStripStatusLabel()
@@ -54,21 +54,21 @@ Partial Class MainForm
         Me.StatusSeparatorFour = New System.Windows.Forms.ToolStripSeparator()
         Me.MainMenuStrip = New System.Windows.Forms.MenuStrip()
         Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileMenuAkItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileMenuAlItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileMenuSalesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileMenuBookingItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileMenuSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.FileMenuHideItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileMenuCloseItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenuIItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenuEItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenuAgItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewMenuRecordListItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewMenuRecordManagerItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewMenuReportItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewMenuSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.ViewMenuWItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewMenuItemListItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuAdItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuJItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuZItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuRecordEditItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuRecordManagerItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuEntry2Item = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClockTimer = New System.Windows.Forms.Timer(Me.components)
         Me.MainToolStrip.SuspendLayout()
         Me.StatusBar.SuspendLayout()
@@ -78,7 +78,7 @@ Partial Class MainForm
         'ToolStrip1
         '
         Me.MainToolStrip.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolbarButtonAk, Me.ToolbarSeparatorThree, Me.ToolbarButtonV, Me.ToolbarSeparatorFour, Me.ToolbarButtonAl, Me.ToolbarSeparatorFive, Me.ToolbarButtonJ, Me.ToolbarSeparatorSix, Me.ToolbarButtonZ, Me.ToolbarSeparatorSeven, Me.ToolbarHideButton, Me.ToolbarSeparatorEight, Me.ToolbarExitButton})
+        Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolbarSalesButton, Me.ToolbarSeparatorThree, Me.ToolbarEntryButton, Me.ToolbarSeparatorFour, Me.ToolbarBookingButton, Me.ToolbarSeparatorFive, Me.ToolbarRecordManagerButton, Me.ToolbarSeparatorSix, Me.ToolbarEntry2Button, Me.ToolbarSeparatorSeven, Me.ToolbarHideButton, Me.ToolbarSeparatorEight, Me.ToolbarExitButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 55)
         Me.MainToolStrip.Name = "ToolStrip1"
         Me.MainToolStrip.Padding = New System.Windows.Forms.Padding(0, 0, 3, 0)
@@ -88,12 +88,12 @@ Partial Class MainForm
         '
         'mla
         '
-        Me.ToolbarButtonAk.Image = CType(resources.GetObject("mla.мла"), System.Drawing.Image)
-        Me.ToolbarButtonAk.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolbarButtonAk.Name = "mla"
-        Me.ToolbarButtonAk.Size = New System.Drawing.Size(171, 45)
-        Me.ToolbarButtonAk.Text = "Накладные"
-        Me.ToolbarButtonAk.ToolTipText = "Накладные"
+        Me.ToolbarSalesButton.Image = CType(resources.GetObject("mla.мла"), System.Drawing.Image)
+        Me.ToolbarSalesButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolbarSalesButton.Name = "mla"
+        Me.ToolbarSalesButton.Size = New System.Drawing.Size(171, 45)
+        Me.ToolbarSalesButton.Text = "Накладные"
+        Me.ToolbarSalesButton.ToolTipText = "Накладные"
         '
         'mlz
         '
@@ -102,12 +102,12 @@ Partial Class MainForm
         '
         'mly
         '
-        Me.ToolbarButtonV.Image = CType(resources.GetObject("mly.мла"), System.Drawing.Image)
-        Me.ToolbarButtonV.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolbarButtonV.Name = "mly"
-        Me.ToolbarButtonV.Size = New System.Drawing.Size(180, 45)
-        Me.ToolbarButtonV.Text = "Покупатели"
-        Me.ToolbarButtonV.ToolTipText = "Покупатели"
+        Me.ToolbarEntryButton.Image = CType(resources.GetObject("mly.мла"), System.Drawing.Image)
+        Me.ToolbarEntryButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolbarEntryButton.Name = "mly"
+        Me.ToolbarEntryButton.Size = New System.Drawing.Size(180, 45)
+        Me.ToolbarEntryButton.Text = "Покупатели"
+        Me.ToolbarEntryButton.ToolTipText = "Покупатели"
         '
         'mlx
         '
@@ -116,12 +116,12 @@ Partial Class MainForm
         '
         'mlw
         '
-        Me.ToolbarButtonAl.Image = CType(resources.GetObject("mlw.мла"), System.Drawing.Image)
-        Me.ToolbarButtonAl.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolbarButtonAl.Name = "mlw"
-        Me.ToolbarButtonAl.Size = New System.Drawing.Size(207, 45)
-        Me.ToolbarButtonAl.Text = "Прибытие товара"
-        Me.ToolbarButtonAl.ToolTipText = "Прибытие товара"
+        Me.ToolbarBookingButton.Image = CType(resources.GetObject("mlw.мла"), System.Drawing.Image)
+        Me.ToolbarBookingButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolbarBookingButton.Name = "mlw"
+        Me.ToolbarBookingButton.Size = New System.Drawing.Size(207, 45)
+        Me.ToolbarBookingButton.Text = "Прибытие товара"
+        Me.ToolbarBookingButton.ToolTipText = "Прибытие товара"
         '
         'mlv
         '
@@ -130,12 +130,12 @@ Partial Class MainForm
         '
         'mlu
         '
-        Me.ToolbarButtonJ.Image = CType(resources.GetObject("mlu.мла"), System.Drawing.Image)
-        Me.ToolbarButtonJ.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolbarButtonJ.Name = "mlu"
-        Me.ToolbarButtonJ.Size = New System.Drawing.Size(146, 45)
-        Me.ToolbarButtonJ.Text = "Поставщики"
-        Me.ToolbarButtonJ.ToolTipText = "Поставщики"
+        Me.ToolbarRecordManagerButton.Image = CType(resources.GetObject("mlu.мла"), System.Drawing.Image)
+        Me.ToolbarRecordManagerButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolbarRecordManagerButton.Name = "mlu"
+        Me.ToolbarRecordManagerButton.Size = New System.Drawing.Size(146, 45)
+        Me.ToolbarRecordManagerButton.Text = "Поставщики"
+        Me.ToolbarRecordManagerButton.ToolTipText = "Поставщики"
         '
         'mlt
         '
@@ -144,12 +144,12 @@ Partial Class MainForm
         '
         'mls
         '
-        Me.ToolbarButtonZ.Image = CType(resources.GetObject("mls.мла"), System.Drawing.Image)
-        Me.ToolbarButtonZ.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolbarButtonZ.Name = "mls"
-        Me.ToolbarButtonZ.Size = New System.Drawing.Size(131, 45)
-        Me.ToolbarButtonZ.Text = "Товары"
-        Me.ToolbarButtonZ.ToolTipText = "Товары"
+        Me.ToolbarEntry2Button.Image = CType(resources.GetObject("mls.мла"), System.Drawing.Image)
+        Me.ToolbarEntry2Button.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolbarEntry2Button.Name = "mls"
+        Me.ToolbarEntry2Button.Size = New System.Drawing.Size(131, 45)
+        Me.ToolbarEntry2Button.Text = "Товары"
+        Me.ToolbarEntry2Button.ToolTipText = "Товары"
         '
         'mlr
         '
@@ -198,7 +198,7 @@ Partial Class MainForm
         'mlj
         '
         Me.StatusBar.ImageScalingSize = New System.Drawing.Size(40, 40)
-        Me.StatusBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusLabelFour, Me.StatusLabelFive, Me.StatusLabelSix})
+        Me.StatusBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusLabelFour, Me.StatusLabelFive, Me.ClockLabel})
         Me.StatusBar.Location = New System.Drawing.Point(0, 1504)
         Me.StatusBar.Name = "mlj"
         Me.StatusBar.Padding = New System.Windows.Forms.Padding(3, 0, 37, 0)
@@ -227,13 +227,13 @@ Partial Class MainForm
         '
         'mlg
         '
-        Me.StatusLabelSix.AutoSize = False
-        Me.StatusLabelSix.BackColor = System.Drawing.SystemColors.ButtonFace
-        Me.StatusLabelSix.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.Left
-        Me.StatusLabelSix.Name = "mlg"
-        Me.StatusLabelSix.Size = New System.Drawing.Size(882, 17)
-        Me.StatusLabelSix.Spring = True
-        Me.StatusLabelSix.Text = "Пользователь"
+        Me.ClockLabel.AutoSize = False
+        Me.ClockLabel.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.ClockLabel.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.Left
+        Me.ClockLabel.Name = "mlg"
+        Me.ClockLabel.Size = New System.Drawing.Size(882, 17)
+        Me.ClockLabel.Spring = True
+        Me.ClockLabel.Text = "Пользователь"
         '
         'mg
         '
@@ -291,22 +291,22 @@ Partial Class MainForm
         '
         'msu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuAkItem, Me.FileMenuAlItem, Me.FileMenuSeparator, Me.FileMenuHideItem, Me.FileMenuCloseItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuSalesItem, Me.FileMenuBookingItem, Me.FileMenuSeparator, Me.FileMenuHideItem, Me.FileMenuCloseItem})
         Me.FileMenu.Name = "msu"
         Me.FileMenu.Size = New System.Drawing.Size(75, 45)
         Me.FileMenu.Text = "Файл"
         '
         'msv
         '
-        Me.FileMenuAkItem.Name = "msv"
-        Me.FileMenuAkItem.Size = New System.Drawing.Size(353, 46)
-        Me.FileMenuAkItem.Text = "Накладные"
+        Me.FileMenuSalesItem.Name = "msv"
+        Me.FileMenuSalesItem.Size = New System.Drawing.Size(353, 46)
+        Me.FileMenuSalesItem.Text = "Накладные"
         '
         'msy
         '
-        Me.FileMenuAlItem.Name = "msy"
-        Me.FileMenuAlItem.Size = New System.Drawing.Size(353, 46)
-        Me.FileMenuAlItem.Text = "Прибытие товаров"
+        Me.FileMenuBookingItem.Name = "msy"
+        Me.FileMenuBookingItem.Size = New System.Drawing.Size(353, 46)
+        Me.FileMenuBookingItem.Text = "Прибытие товаров"
         '
         'msz
         '
@@ -327,28 +327,28 @@ Partial Class MainForm
         '
         'msx
         '
-        Me.ViewMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ViewMenuIItem, Me.ViewMenuEItem, Me.ViewMenuAgItem, Me.ViewMenuSeparator, Me.ViewMenuWItem})
+        Me.ViewMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ViewMenuRecordListItem, Me.ViewMenuRecordManagerItem, Me.ViewMenuReportItem, Me.ViewMenuSeparator, Me.ViewMenuItemListItem})
         Me.ViewMenu.Name = "msx"
         Me.ViewMenu.Size = New System.Drawing.Size(179, 45)
         Me.ViewMenu.Text = "Управление "
         '
         'mta
         '
-        Me.ViewMenuIItem.Name = "mta"
-        Me.ViewMenuIItem.Size = New System.Drawing.Size(357, 46)
-        Me.ViewMenuIItem.Text = "Товаров"
+        Me.ViewMenuRecordListItem.Name = "mta"
+        Me.ViewMenuRecordListItem.Size = New System.Drawing.Size(357, 46)
+        Me.ViewMenuRecordListItem.Text = "Товаров"
         '
         'mtd
         '
-        Me.ViewMenuEItem.Name = "mtd"
-        Me.ViewMenuEItem.Size = New System.Drawing.Size(357, 46)
-        Me.ViewMenuEItem.Text = "Поставщиков"
+        Me.ViewMenuRecordManagerItem.Name = "mtd"
+        Me.ViewMenuRecordManagerItem.Size = New System.Drawing.Size(357, 46)
+        Me.ViewMenuRecordManagerItem.Text = "Поставщиков"
         '
         'mtc
         '
-        Me.ViewMenuAgItem.Name = "mtc"
-        Me.ViewMenuAgItem.Size = New System.Drawing.Size(357, 46)
-        Me.ViewMenuAgItem.Text = "Cкидками"
+        Me.ViewMenuReportItem.Name = "mtc"
+        Me.ViewMenuReportItem.Size = New System.Drawing.Size(357, 46)
+        Me.ViewMenuReportItem.Text = "Cкидками"
         '
         'msw
         '
@@ -357,34 +357,34 @@ Partial Class MainForm
         '
         'mtb
         '
-        Me.ViewMenuWItem.Name = "mtb"
-        Me.ViewMenuWItem.Size = New System.Drawing.Size(357, 46)
-        Me.ViewMenuWItem.Text = "Пользователями"
+        Me.ViewMenuItemListItem.Name = "mtb"
+        Me.ViewMenuItemListItem.Size = New System.Drawing.Size(357, 46)
+        Me.ViewMenuItemListItem.Text = "Пользователями"
         '
         'msq
         '
-        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpMenuAdItem, Me.HelpMenuJItem, Me.HelpMenuZItem})
+        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpMenuRecordEditItem, Me.HelpMenuRecordManagerItem, Me.HelpMenuEntry2Item})
         Me.HelpMenu.Name = "msq"
         Me.HelpMenu.Size = New System.Drawing.Size(137, 45)
         Me.HelpMenu.Text = "Сервис"
         '
         'mte
         '
-        Me.HelpMenuAdItem.Name = "mte"
-        Me.HelpMenuAdItem.Size = New System.Drawing.Size(249, 46)
-        Me.HelpMenuAdItem.Text = "Калькулятор"
+        Me.HelpMenuRecordEditItem.Name = "mte"
+        Me.HelpMenuRecordEditItem.Size = New System.Drawing.Size(249, 46)
+        Me.HelpMenuRecordEditItem.Text = "Калькулятор"
         '
         'mtg
         '
-        Me.HelpMenuJItem.Name = "mtg"
-        Me.HelpMenuJItem.Size = New System.Drawing.Size(249, 46)
-        Me.HelpMenuJItem.Text = "Счёт-фактура"
+        Me.HelpMenuRecordManagerItem.Name = "mtg"
+        Me.HelpMenuRecordManagerItem.Size = New System.Drawing.Size(249, 46)
+        Me.HelpMenuRecordManagerItem.Text = "Счёт-фактура"
         '
         'mth
         '
-        Me.HelpMenuZItem.Name = "mth"
-        Me.HelpMenuZItem.Size = New System.Drawing.Size(249, 46)
-        Me.HelpMenuZItem.Text = "Отчёт"
+        Me.HelpMenuEntry2Item.Name = "mth"
+        Me.HelpMenuEntry2Item.Size = New System.Drawing.Size(249, 46)
+        Me.HelpMenuEntry2Item.Text = "Отчёт"
         '
         'Timer1
         '
@@ -428,38 +428,38 @@ Partial Class MainForm
     Friend WithEvents StatusSeparatorTwo As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents StatusSeparatorThree As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents StatusSeparatorFour As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolbarButtonAk As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolbarSalesButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolbarSeparatorThree As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolbarButtonV As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolbarEntryButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolbarSeparatorFour As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolbarButtonAl As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolbarBookingButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolbarSeparatorFive As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolbarButtonJ As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolbarRecordManagerButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolbarSeparatorSix As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolbarButtonZ As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolbarEntry2Button As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolbarSeparatorSeven As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolbarHideButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolbarSeparatorEight As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolbarExitButton As System.Windows.Forms.ToolStripButton
     Friend Shadows WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FileMenuAkItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FileMenuAlItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenuSalesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenuBookingItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileMenuSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FileMenuHideItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileMenuCloseItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClockTimer As System.Windows.Forms.Timer
     Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenuIItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenuEItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenuAgItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuRecordListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuRecordManagerItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuReportItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewMenuSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ViewMenuWItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpMenuAdItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuItemListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuRecordEditItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusLabelFour As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents StatusLabelFive As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents StatusLabelSix As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents HelpMenuJItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpMenuZItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClockLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents HelpMenuRecordManagerItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuEntry2Item As System.Windows.Forms.ToolStripMenuItem
 End Class

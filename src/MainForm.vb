@@ -36,7 +36,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Sub OpenAkDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarButtonAk.Click
+    Sub OpenSalesDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarSalesButton.Click
         SalesForm.GetInstance().ShowDialog()
     End Sub
 
@@ -59,24 +59,24 @@ Partial Public Class MainForm
 
     End Sub
 
-    Sub OpenZDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarButtonZ.Click
+    Sub OpenEntry2Dialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarEntry2Button.Click
         EntryForm2.GetInstance().ShowDialog()
     End Sub
 
-    Sub OpenJDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarButtonJ.Click
+    Sub OpenRecordManagerDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarRecordManagerButton.Click
         RecordManagerForm.GetInstance().ShowDialog()
     End Sub
 
 
-    Sub OpenAlDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarButtonAl.Click
+    Sub OpenBookingDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarBookingButton.Click
         BookingForm.GetInstance().ShowDialog()
     End Sub
 
-    Sub OpenAkDialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileMenuAkItem.Click
+    Sub OpenSalesDialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileMenuSalesItem.Click
         SalesForm.GetInstance().ShowDialog()
     End Sub
 
-    Sub OpenAlDialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileMenuAlItem.Click
+    Sub OpenBookingDialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileMenuBookingItem.Click
         BookingForm.GetInstance().ShowDialog()
     End Sub
 
@@ -92,7 +92,7 @@ Partial Public Class MainForm
         ' Close raises FormClosing, which asks for confirmation and can cancel the close.
         Close()
     End Sub
-    Sub OpenVDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarButtonV.Click
+    Sub OpenEntryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarEntryButton.Click
         EntryForm.GetInstance().ShowDialog()
 
     End Sub
@@ -105,40 +105,39 @@ Partial Public Class MainForm
     End Sub
 
 
-    Sub OpenIDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuIItem.Click
+    Sub OpenRecordListDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuRecordListItem.Click
         RecordListForm.GetInstance().ShowDialog()
 
     End Sub
 
-    Sub OpenWDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuWItem.Click
+    Sub OpenItemListDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuItemListItem.Click
         ItemListForm.GetInstance().ShowDialog()
     End Sub
 
 
-    Sub OpenEDialog(ByVal sender As System.Object, ByVal args As System.EventArgs) Handles ViewMenuEItem.Click
+    Sub OpenRecordManagerDialogFromMenu(ByVal sender As System.Object, ByVal args As System.EventArgs) Handles ViewMenuRecordManagerItem.Click
         RecordManagerForm.GetInstance().ShowDialog()
 
     End Sub
-    Sub OpenAgDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuAgItem.Click
+    Sub OpenReportDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuReportItem.Click
         ReportForm.GetInstance().ShowDialog()
     End Sub
 
     Sub UpdateStatusTime(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClockTimer.Tick
         Dim current As DateTime = DateTime.Now
-        ' Items(2) is the third entry in StatusBar's AddRange order, so reordering those items
-        ' moves where this text appears. ClockTimer ticks every 1000 ms.
-        StatusBar.Items(2).Text = "Текущее время " + current.ToString("dd.MM.yyy") + " " + TimeOfDay.ToString("HH:mm:ss")
+        ' ClockTimer ticks every 1000 ms.
+        ClockLabel.Text = "Текущее время " + current.ToString("dd.MM.yyy") + " " + TimeOfDay.ToString("HH:mm:ss")
     End Sub
 
-    Sub OpenAdDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuAdItem.Click
+    Sub OpenRecordEditDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuRecordEditItem.Click
         RecordEditForm.GetInstance().ShowDialog()
     End Sub
-    Sub OpenJDialogAndFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuJItem.Click
+    Sub OpenRecordManagerDialogOnList(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuRecordManagerItem.Click
         ' Its Load selects the entry tab, so the list tab is chosen once the window shows.
         AddHandler RecordManagerForm.GetInstance().Shown, Sub() RecordManagerForm.GetInstance().MainTabs.SelectedTab = RecordManagerForm.GetInstance().ListTab
         RecordManagerForm.GetInstance().ShowDialog()
     End Sub
-    Sub OpenZDialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuZItem.Click
+    Sub OpenEntry2DialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuEntry2Item.Click
         EntryForm2.GetInstance().ShowDialog()
     End Sub
 

@@ -1,6 +1,6 @@
 Public NotInheritable Class BookingFormTests
     Private Shared Sub InBookingForm(ByVal act As Action(Of BookingForm))
-        Ui.InDialog(AddressOf Ui.Main.ToolbarButtonAl.PerformClick, act)
+        Ui.InDialog(AddressOf Ui.Main.ToolbarBookingButton.PerformClick, act)
     End Sub
 
     Public Shared Sub OpensWithNextNumberAndCompanies()

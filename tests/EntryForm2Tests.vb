@@ -11,7 +11,7 @@ Public NotInheritable Class EntryForm2Tests
 
     Public Shared Sub SaveInsertsClearsAndRefreshesTheLists()
         Dim before As Long = CLng(Ui.Query("SELECT count(*) FROM kontroly_guide").Rows(0)(0))
-        Ui.InDialog(Of EntryForm2)(AddressOf Ui.Main.ToolbarButtonZ.PerformClick,
+        Ui.InDialog(Of EntryForm2)(AddressOf Ui.Main.ToolbarEntry2Button.PerformClick,
             Sub(form)
                 Ui.Check(0, form.MainTabs.SelectedIndex, "entry tab selected")
                 Ui.Messages.Clear()
@@ -27,13 +27,13 @@ Public NotInheritable Class EntryForm2Tests
             End Sub)
         Dim row = Ui.Query("SELECT jmeno, kontroly, vyme_kont, kont_zdrav, dnes, obor, poznkont, ID_kont_pr, stav FROM kontroly_guide ORDER BY Id DESC").Rows(0)
         Ui.Check("Berta|K-Berta|VŠ|zdravý|15.12.2026|DEP|bez závad|---|moje", String.Join("|", row.ItemArray), "saved row")
-        Ui.InDialog(Of ItemListForm)(AddressOf Ui.Main.ViewMenuWItem.PerformClick,
+        Ui.InDialog(Of ItemListForm)(AddressOf Ui.Main.ViewMenuItemListItem.PerformClick,
             Sub(form) Ui.Check("Adam|Berta", String.Join("|", form.ItemListView.Items.Cast(Of ListViewItem).Skip(CInt(before)).Select(Function(i) i.SubItems(1).Text)), "oldest first"))
     End Sub
 
     Public Shared Sub SaveRefusesAMissingFieldAndHotovoClears()
         Dim before As Object = Ui.Query("SELECT count(*) FROM kontroly_guide").Rows(0)(0)
-        Ui.InDialog(Of EntryForm2)(AddressOf Ui.Main.ToolbarButtonZ.PerformClick,
+        Ui.InDialog(Of EntryForm2)(AddressOf Ui.Main.ToolbarEntry2Button.PerformClick,
             Sub(form)
                 Fill(form, "Cyril")
                 form.Row5Box.Text = "  "

@@ -1,6 +1,6 @@
 Public NotInheritable Class EntryFormTests
     Private Shared Sub InEntryForm(ByVal act As Action(Of EntryForm))
-        Ui.InDialog(AddressOf Ui.Main.ToolbarButtonV.PerformClick, act)
+        Ui.InDialog(AddressOf Ui.Main.ToolbarEntryButton.PerformClick, act)
     End Sub
 
     Public Shared Sub PickerOpensAndBalanceFollowsTotal()

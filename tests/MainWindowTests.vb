@@ -14,7 +14,7 @@ Public NotInheritable Class MainWindowTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
-        Dim shown As String = Ui.Main.StatusBar.Items(2).Text
+        Dim shown As String = Ui.Main.ClockLabel.Text
         Dim day As String = "Текущее время " & Date.Now.ToString("dd.MM.yyyy") & " "
         Ui.Check(True, shown.StartsWith(day), "clock date in " & shown)
         Dim time As TimeSpan = TimeSpan.Parse(shown.Substring(day.Length))
@@ -43,14 +43,14 @@ Public NotInheritable Class MainWindowTests
     Public Shared Sub EachMenuAndToolbarItemReachesItsForm()
         Dim main = Ui.Main
         Dim targets As New Collections.Generic.Dictionary(Of ToolStripItem, Type) From {
-            {main.ToolbarButtonAk, GetType(SalesForm)}, {main.FileMenuAkItem, GetType(SalesForm)},
-            {main.ToolbarButtonV, GetType(EntryForm)},
-            {main.ToolbarButtonAl, GetType(BookingForm)}, {main.FileMenuAlItem, GetType(BookingForm)},
-            {main.ToolbarButtonJ, GetType(RecordManagerForm)}, {main.HelpMenuJItem, GetType(RecordManagerForm)},
-            {main.ToolbarButtonZ, GetType(EntryForm2)}, {main.HelpMenuZItem, GetType(EntryForm2)},
-            {main.ViewMenuIItem, GetType(RecordListForm)}, {main.ViewMenuEItem, GetType(RecordManagerForm)},
-            {main.ViewMenuAgItem, GetType(ReportForm)}, {main.ViewMenuWItem, GetType(ItemListForm)},
-            {main.HelpMenuAdItem, GetType(RecordEditForm)}}
+            {main.ToolbarSalesButton, GetType(SalesForm)}, {main.FileMenuSalesItem, GetType(SalesForm)},
+            {main.ToolbarEntryButton, GetType(EntryForm)},
+            {main.ToolbarBookingButton, GetType(BookingForm)}, {main.FileMenuBookingItem, GetType(BookingForm)},
+            {main.ToolbarRecordManagerButton, GetType(RecordManagerForm)}, {main.HelpMenuRecordManagerItem, GetType(RecordManagerForm)},
+            {main.ToolbarEntry2Button, GetType(EntryForm2)}, {main.HelpMenuEntry2Item, GetType(EntryForm2)},
+            {main.ViewMenuRecordListItem, GetType(RecordListForm)}, {main.ViewMenuRecordManagerItem, GetType(RecordManagerForm)},
+            {main.ViewMenuReportItem, GetType(ReportForm)}, {main.ViewMenuItemListItem, GetType(ItemListForm)},
+            {main.HelpMenuRecordEditItem, GetType(RecordEditForm)}}
         For Each target In targets
             ' RecordEditForm's list reads a hidden column name from the shipped statements.
             Ui.InDialog(Of Form)(AddressOf target.Key.PerformClick, Function(f) f.GetType() Is target.Value, Sub(form) Ui.PassHidden())
@@ -60,7 +60,7 @@ Public NotInheritable Class MainWindowTests
     Public Shared Sub ListsThatFailToLoadReleaseTheConnection()
         ' Each list stops at a hidden column name; the next one opens the same connection again.
         Ui.Query("INSERT INTO Platne_stavke VALUES (1, 'Izvod 1', '7', 'F-1', 2, '01.12.2026', '05.12.2026', 150, '05.12.2026')")
-        For Each item As ToolStripItem In {Ui.Main.HelpMenuAdItem, Ui.Main.ViewMenuAgItem, Ui.Main.HelpMenuAdItem}
+        For Each item As ToolStripItem In {Ui.Main.HelpMenuRecordEditItem, Ui.Main.ViewMenuReportItem, Ui.Main.HelpMenuRecordEditItem}
             Ui.InDialog(Of Form)(AddressOf item.PerformClick, Function(f) TypeOf f Is RecordEditForm OrElse TypeOf f Is ReportForm, Sub(form) Ui.PassHidden())
         Next
         Ui.Query("DELETE FROM Platne_stavke")

@@ -1,6 +1,6 @@
 Public NotInheritable Class RecordManagerFormTests
     Private Shared Sub InRecordManager(ByVal act As Action(Of RecordManagerForm))
-        Ui.InDialog(AddressOf Ui.Main.ToolbarButtonJ.PerformClick, act)
+        Ui.InDialog(AddressOf Ui.Main.ToolbarRecordManagerButton.PerformClick, act)
     End Sub
 
     Private Shared Function Boxes(ByVal form As RecordManagerForm) As String
@@ -52,6 +52,6 @@ Public NotInheritable Class RecordManagerFormTests
     End Sub
 
     Public Shared Sub InvoiceMenuOpensOnTheList()
-        Ui.InDialog(Of RecordManagerForm)(AddressOf Ui.Main.HelpMenuJItem.PerformClick, Sub(form) Ui.Check(1, form.MainTabs.SelectedIndex, "list tab"))
+        Ui.InDialog(Of RecordManagerForm)(AddressOf Ui.Main.HelpMenuRecordManagerItem.PerformClick, Sub(form) Ui.Check(1, form.MainTabs.SelectedIndex, "list tab"))
     End Sub
 End Class

@@ -1,6 +1,6 @@
 Public NotInheritable Class SalesFormTests
     Private Shared Sub InSalesForm(ByVal act As Action(Of SalesForm))
-        Ui.InDialog(AddressOf Ui.Main.ToolbarButtonAk.PerformClick, act)
+        Ui.InDialog(AddressOf Ui.Main.ToolbarSalesButton.PerformClick, act)
     End Sub
 
     Public Shared Sub OpensWithNextNumberAndDates()
