@@ -4,8 +4,8 @@
 ''' </summary>
 Public Module Database
 
-    Public cj As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
-    Public ck As OleDb.OleDbDataAdapter
+    Public StatementConnection As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
+    Public StatementAdapter As OleDb.OleDbDataAdapter
 
     Public pripojeniedatabazy As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
     Public AdapterProgramDatabaza As OleDb.OleDbDataAdapter

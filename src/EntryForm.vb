@@ -21,18 +21,18 @@ Public NotInheritable Class EntryForm
         If String.IsNullOrEmpty(LookupBox.Text) Then
             Exit Sub
         End If
-        Database.cj.Open()
+        Database.StatementConnection.Open()
         Dim ta As New DataTable("dt")
-        Database.ck = New OleDbDataAdapter(ResourceStringCache.GetString(2082119280) & LookupBox.Text, Database.cj)
+        Database.StatementAdapter = New OleDbDataAdapter(ResourceStringCache.GetString(2082119280) & LookupBox.Text, Database.StatementConnection)
         Try
-            Database.ck.Fill(ta)
+            Database.StatementAdapter.Fill(ta)
             If ta.Rows.Count > 0 Then
                 NameBox.Text = ta.Rows(0).Item(ResourceStringCache.GetString(2082119232))
                 AmountBox.Text = Val(ta.Rows(0).Item(ResourceStringCache.GetString(2082115039))).ToString(ResourceStringCache.GetString(2082114155))
             End If
         Finally
-            Database.ck.Dispose()
-            Database.cj.Close()
+            Database.StatementAdapter.Dispose()
+            Database.StatementConnection.Close()
         End Try
     End Sub
 
@@ -61,17 +61,17 @@ Public NotInheritable Class EntryForm
         End If
         Dim tb As String = Convert.ToString(CObj(MsgBox("Вы уверены, что хотите УДАЛИТЬ ВСЕ ДАННЫЕ???", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ВНИМАНИЕ!")))
         If tb = MsgBoxResult.Yes.ToString Then
-            Database.cj.Open()
+            Database.StatementConnection.Open()
             Try
-                Dim tc As New OleDbCommand(ResourceStringCache.GetString(2082119387) & RecordLabel.Text, Database.cj)
+                Dim tc As New OleDbCommand(ResourceStringCache.GetString(2082119387) & RecordLabel.Text, Database.StatementConnection)
                 tc.ExecuteNonQuery()
-                Dim td As New OleDbCommand(ResourceStringCache.GetString(2082119297) & DateCaptionLabel.Text, Database.cj)
+                Dim td As New OleDbCommand(ResourceStringCache.GetString(2082119297) & DateCaptionLabel.Text, Database.StatementConnection)
                 td.ExecuteNonQuery()
-                Dim tf As New OleDbCommand(ResourceStringCache.GetString(2082119493) & LookupBox.Text, Database.cj)
+                Dim tf As New OleDbCommand(ResourceStringCache.GetString(2082119493) & LookupBox.Text, Database.StatementConnection)
                 tf.ExecuteNonQuery()
                 MsgBox("СОЗДАНО УСПЕШНО!", MsgBoxStyle.Information, "ВНИМАНИЕ!")
             Finally
-                Database.cj.Close()
+                Database.StatementConnection.Close()
             End Try
             ClearAllFields()
         End If

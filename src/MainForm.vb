@@ -51,7 +51,7 @@ Partial Public Class MainForm
     Sub OnHideClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarHideButton.Click
         Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
         If answer = MsgBoxResult.Yes.ToString Then
-            Database.cj.Close()
+            Database.StatementConnection.Close()
             ' Hiding keeps the form alive and cached, so a later GetInstance returns this same
             ' window.
             Me.Hide()

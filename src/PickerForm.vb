@@ -30,13 +30,13 @@ Public NotInheritable Class PickerForm
 
     Private Sub LoadRecords()
 
-        Database.cj.Open()
+        Database.StatementConnection.Open()
 
 
         Dim table As New DataTable("rev")
         Dim adapter As OleDbDataAdapter = Nothing
 
-        adapter = New OleDbDataAdapter("select * from  Bankovni_izvodi", Database.cj)
+        adapter = New OleDbDataAdapter("select * from  Bankovni_izvodi", Database.StatementConnection)
 
         Try
             adapter.Fill(table)
@@ -68,7 +68,7 @@ Public NotInheritable Class PickerForm
             '****************************
         Finally
             adapter.Dispose()
-            Database.cj.Close()
+            Database.StatementConnection.Close()
         End Try
 
     End Sub

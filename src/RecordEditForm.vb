@@ -42,21 +42,21 @@ Public NotInheritable Class RecordEditForm
     End Sub
 
     ''' <summary>
-    ''' Uses the shared connection Database.cj and closes it at the end, because Open on an already
+    ''' Uses the shared connection Database.StatementConnection and closes it at the end, because Open on an already
     ''' open OleDbConnection throws.
     ''' </summary>
     Private Sub LoadRecords()
         '*******************************************
-        Database.cj.Open()
+        Database.StatementConnection.Open()
 
         '*******************************************
         Dim table As New DataTable("rev")
 
         '*******************************************
-        Database.ck = New OleDbDataAdapter("select * from  Bankovni_izvodi", Database.cj)
+        Database.StatementAdapter = New OleDbDataAdapter("select * from  Bankovni_izvodi", Database.StatementConnection)
 
         Try
-            Database.ck.Fill(table)
+            Database.StatementAdapter.Fill(table)
 
             RecordList.Items.Clear()
 
@@ -84,8 +84,8 @@ Public NotInheritable Class RecordEditForm
 
         Finally
             '*******************************************
-            Database.ck.Dispose()
-            Database.cj.Close()
+            Database.StatementAdapter.Dispose()
+            Database.StatementConnection.Close()
         End Try
         '*******************************************
     End Sub
@@ -118,8 +118,8 @@ Public NotInheritable Class RecordEditForm
         If OnPorukaRadnja = MsgBoxResult.Yes.ToString() Then
             If (isEditing = False) Then
                 'u bazu
-                Database.cj.Open()
-                Dim oleSett As OleDbCommand = New System.Data.OleDb.OleDbCommand("insert into Bankovni_izvodi ([Naziv_izvoda],[Broj_naloga_za_uplatu]) values(?,?)", Database.cj)
+                Database.StatementConnection.Open()
+                Dim oleSett As OleDbCommand = New System.Data.OleDb.OleDbCommand("insert into Bankovni_izvodi ([Naziv_izvoda],[Broj_naloga_za_uplatu]) values(?,?)", Database.StatementConnection)
                 ' OLE DB parameters bind by position and the "?" names are ignored, so the add
                 ' order must match the placeholders.
                 oleSett.Parameters.AddWithValue("?", Me.NameBox.Text.Trim())
@@ -127,10 +127,10 @@ Public NotInheritable Class RecordEditForm
 
                 oleSett.ExecuteNonQuery()
 
-                Database.cj.Close()
+                Database.StatementConnection.Close()
             Else
-                Database.cj.Open()
-                Dim oleSett As OleDbCommand = New System.Data.OleDb.OleDbCommand("update Bankovni_izvodi set [Naziv_izvoda]=?,[Broj_naloga_za_uplatu]=?  WHERE [Id] = ?", Database.cj)
+                Database.StatementConnection.Open()
+                Dim oleSett As OleDbCommand = New System.Data.OleDb.OleDbCommand("update Bankovni_izvodi set [Naziv_izvoda]=?,[Broj_naloga_za_uplatu]=?  WHERE [Id] = ?", Database.StatementConnection)
                 oleSett.Parameters.AddWithValue("?", Me.NameBox.Text.Trim())
                 ' The box holds the stored value times 100 (see EditSelectedRecord), so dividing
                 ' restores the scale: 1250 in the box is saved as "12.5".
@@ -140,7 +140,7 @@ Public NotInheritable Class RecordEditForm
 
                 oleSett.ExecuteNonQuery()
 
-                Database.cj.Close()
+                Database.StatementConnection.Close()
             End If
             'prozor
             MsgBox("Šifrant je ažuriran!", MsgBoxStyle.Information, ResourceStringCache.GetString(2082114631))

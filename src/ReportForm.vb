@@ -19,15 +19,15 @@ Public NotInheritable Class ReportForm
 
     Public Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
         '*******************************************
-        Database.cj.Open()
+        Database.StatementConnection.Open()
 
         '********************
         Dim table As New DataTable("rev")
         '********************
-        Database.ck = New OleDbDataAdapter("select * from  Platne_stavke", Database.cj)
+        Database.StatementAdapter = New OleDbDataAdapter("select * from  Platne_stavke", Database.StatementConnection)
 
         Try
-            Database.ck.Fill(table)
+            Database.StatementAdapter.Fill(table)
 
             '***************************************
             Dim do1 As Integer = 0
@@ -112,8 +112,8 @@ Public NotInheritable Class ReportForm
 
         Finally
             'dispose db context
-            Database.ck.Dispose()
-            Database.cj.Close()
+            Database.StatementAdapter.Dispose()
+            Database.StatementConnection.Close()
         End Try
 
     End Sub
