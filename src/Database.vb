@@ -4,18 +4,18 @@
 ''' </summary>
 Public Module Database
 
-    Public StatementConnection As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
+    Public StatementConnection As New OleDb.OleDbConnection(LocalizedResources.GetConnectionString())
     Public StatementAdapter As OleDb.OleDbDataAdapter
 
-    Public pripojeniedatabazy As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
+    Public pripojeniedatabazy As New OleDb.OleDbConnection(LocalizedResources.GetConnectionString())
     Public AdapterProgramDatabaza As OleDb.OleDbDataAdapter
 
-    Public Connection As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
+    Public Connection As New OleDb.OleDbConnection(LocalizedResources.GetConnectionString())
     Public Adapter As OleDb.OleDbDataAdapter
 
-    Public MyDBconnection As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
+    Public MyDBconnection As New OleDb.OleDbConnection(LocalizedResources.GetConnectionString())
 
-    Public conAccess As New OleDb.OleDbConnection(LocalizedResources.GetLocalizedText())
+    Public conAccess As New OleDb.OleDbConnection(LocalizedResources.GetConnectionString())
     Public dap As OleDb.OleDbDataAdapter
 
     ''' <summary>

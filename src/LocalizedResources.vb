@@ -51,7 +51,7 @@ Friend NotInheritable Class LocalizedResources
     '''<summary>
     '''  Looks up a localized string similar to Connection_string
     '''</summary>
-    Friend Shared Function GetLocalizedText() As String
+    Friend Shared Function GetConnectionString() As String
         ' Returns Nothing if the resources hold no Connection_string entry.
         Return GetResourceManager().GetString("Connection_string", resourceCulture)
     End Function
