@@ -16,7 +16,7 @@ Public NotInheritable Class BookingForm
         'Prepocet dni a cena
         Dim travDays As TimeSpan = _departurePicker.Value - _arrivalPicker.Value
         If travDays.Days < 1 Then
-            _departurePicker.Value = Convert.ToDateTime(Convert.ToString(_arrivalPicker.Value.Date.AddDays(1)))
+            _departurePicker.Value = _arrivalPicker.Value.Date.AddDays(1)
             _nightsBox.Text = "1"
         Else
             _nightsBox.Text = travDays.Days.ToString
@@ -74,7 +74,7 @@ Public NotInheritable Class BookingForm
     Public Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         clearRes()
         _arrivalPicker.Value = Convert.ToDateTime(Date.Now.ToString("dd-MMM-yy"))
-        _departurePicker.Value = Convert.ToDateTime(Convert.ToString(_arrivalPicker.Value.Date.AddDays(1)))
+        _departurePicker.Value = _arrivalPicker.Value.Date.AddDays(1)
         _todayLabel.Text = DateTime.Now.Date.ToString
         LoadNextBookingNumber()
         upldCbClient()
@@ -149,10 +149,10 @@ Public NotInheritable Class BookingForm
             Dim valTroutCost As Double = Val(dt.Rows(i)("Bonus"))
 
             bonDay = CInt(Fix((numOFDays * numOfPeople) - ((numOFDays * numOfPeople) * valTroutCost)))
-            bonTrav = CInt(Fix(Val(bonDay.ToString) - Val(dt.Rows(i)("Bonus_noc"))))
+            bonTrav = CInt(Fix(bonDay - Val(dt.Rows(i)("Bonus_noc"))))
 
 
-            lv.SubItems.Add(Convert.ToString(Val(bonTrav.ToString)))
+            lv.SubItems.Add(bonTrav.ToString)
 
             _bookingsList.Items.Add(lv)
 
@@ -271,7 +271,7 @@ Public NotInheritable Class BookingForm
 #End Region
     Public Sub AllowOnlyNumericKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _paidBox.KeyPress
 
-        If (e.KeyChar < Microsoft.VisualBasic.ChrW(48) OrElse e.KeyChar > Microsoft.VisualBasic.ChrW(57)) AndAlso e.KeyChar <> Microsoft.VisualBasic.ChrW(8) AndAlso e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c OrElse e.KeyChar > "9"c) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "."c Then
             e.Handled = True
         End If
 

@@ -37,7 +37,7 @@ Public NotInheritable Class EntryForm
     End Sub
 
     Sub AllowNumericKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TotalBox.KeyPress
-        If ((e.KeyChar < "0"c OrElse e.KeyChar > "9"c) AndAlso e.KeyChar <> ChrW(8) AndAlso e.KeyChar <> "."c) Then
+        If ((e.KeyChar < "0"c OrElse e.KeyChar > "9"c) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "."c) Then
             e.Handled = True
         End If
     End Sub
@@ -47,7 +47,7 @@ Public NotInheritable Class EntryForm
             BalanceBox.Text = "О, Боже мой..."
             Exit Sub
         End If
-        BalanceBox.Text = Convert.ToString((Val(TotalBox.Text) - Val(PaidBox.Text)).ToString(ResourceStringCache.GetString(2082114155)))
+        BalanceBox.Text = (Val(TotalBox.Text) - Val(PaidBox.Text)).ToString(ResourceStringCache.GetString(2082114155))
     End Sub
 
     Sub SaveRecordClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click

@@ -79,10 +79,10 @@ Public NotInheritable Class PickerForm
         SalesForm.GetInstance().RecordIdLabel.Text = SelectionList.SelectedItems(0).Text
         ' The three subitems are joined with commas. For example, "A", "10" and "7" become
         ' "A,10,7".
-        SalesForm.GetInstance().NameBox.Text = SelectionList.SelectedItems(0).SubItems(2 - 1).Text + "," + SelectionList.SelectedItems(0).SubItems(3 - 1).Text + "," + SelectionList.SelectedItems(0).SubItems(3).Text
+        SalesForm.GetInstance().NameBox.Text = SelectionList.SelectedItems(0).SubItems(1).Text + "," + SelectionList.SelectedItems(0).SubItems(2).Text + "," + SelectionList.SelectedItems(0).SubItems(3).Text
 
         BookingForm.GetInstance()._bookingIdLabel.Text = SelectionList.SelectedItems(0).Text
-        BookingForm.GetInstance()._guestNameBox.Text = SelectionList.SelectedItems(0).SubItems(2 - 1).Text + "," + SelectionList.SelectedItems(0).SubItems(3 - 1).Text + "," + SelectionList.SelectedItems(0).SubItems(3).Text
+        BookingForm.GetInstance()._guestNameBox.Text = SelectionList.SelectedItems(0).SubItems(1).Text + "," + SelectionList.SelectedItems(0).SubItems(2).Text + "," + SelectionList.SelectedItems(0).SubItems(3).Text
 
         ' Closing runs OnInstanceClosed, so the next GetInstance builds a fresh picker.
         Me.Close()

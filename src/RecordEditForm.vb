@@ -92,12 +92,12 @@ Public NotInheritable Class RecordEditForm
 
 
     ''' <summary>
-    ''' Lets through digits, backspace (Chr 8) and period (Chr 46) and drops other keys. OnSaveClick
+    ''' Lets through digits, backspace and period and drops other keys. OnSaveClick
     ''' still checks the text with IsNumeric.
     ''' </summary>
     Public Sub OnAmountKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         'samo broj
-        If (e.KeyChar < "0"c OrElse e.KeyChar > "9"c) AndAlso e.KeyChar <> Chr(8) AndAlso e.KeyChar <> Chr(46) Then
+        If (e.KeyChar < "0"c OrElse e.KeyChar > "9"c) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "."c Then
             e.Handled = True
         End If
 
@@ -173,7 +173,7 @@ Public NotInheritable Class RecordEditForm
 
             ' Val reads the leading number with a period as decimal separator. For example, "12.5"
             ' becomes "1250".
-            Me.AmountBox.Text = Convert.ToString(Val(RecordList.SelectedItems(0).SubItems(3 - 1).Text) * 100)
+            Me.AmountBox.Text = Convert.ToString(Val(RecordList.SelectedItems(0).SubItems(2).Text) * 100)
 
             isEditing = True
             'preimenuj

@@ -162,7 +162,7 @@ Public NotInheritable Class SalesForm
 
     Public Sub OnPriceChanged(sender As Object, e As EventArgs) Handles PriceBox.TextChanged
         SubtotalLabel.Text = Convert.ToString(Val(PriceBox.Text) * Val(DaysBox.Text))
-        TotalBox.Text = Convert.ToString((Val(PriceBox.Text) * Val(DaysBox.Text)).ToString("0"))
+        TotalBox.Text = (Val(PriceBox.Text) * Val(DaysBox.Text)).ToString("0")
     End Sub
 
     Public Sub IncrementIn(sender As Object, e As EventArgs) Handles InPlusButton.Click
@@ -232,7 +232,7 @@ Public NotInheritable Class SalesForm
                 UnitPriceLabel.Text = DirectCast(PoziadkTable.Rows(0).Item("SpinnerStratazmetka"), String)
                 DiscountLabel.Text = DirectCast(PoziadkTable.Rows(0).Item(ResourceStringCache.GetString(2082114126)), String)
             End If
-            TotalBox.Text = Convert.ToString((Val(SubtotalLabel.Text) - Val(SubtotalLabel.Text) * Val(DiscountLabel.Text)).ToString("0"))
+            TotalBox.Text = (Val(SubtotalLabel.Text) - Val(SubtotalLabel.Text) * Val(DiscountLabel.Text)).ToString("0")
             ResultLabel.Text = ResourceStringCache.GetString(2082112219) & (Val(TotalBox.Text) * 0.5).ToString("0")
 
         Finally
@@ -252,7 +252,7 @@ Public NotInheritable Class SalesForm
         If Val(TotalBox.Text) < Val(PaymentBox.Text) OrElse Val(TotalBox.Text) = Val(PaymentBox.Text) Then
             ChangeBox.Text = ResourceStringCache.GetString(2082112174)
         Else
-            ChangeBox.Text = Convert.ToString((Val(TotalBox.Text) - Val(PaymentBox.Text)).ToString("0"))
+            ChangeBox.Text = (Val(TotalBox.Text) - Val(PaymentBox.Text)).ToString("0")
         End If
     End Sub
 
@@ -327,10 +327,10 @@ Public NotInheritable Class SalesForm
 
             Pomer = Val(dt2.Rows(Q).Item(ResourceStringCache.GetString(2082114126)))
             Burgery = CInt(Fix(Hodiny * Tcrychlostvyroby - Hodiny * Tcrychlostvyroby * Pomer))
-            Zahodene = Convert.ToInt32((Val(Burgery.ToString) - Val(dt2.Rows(Q).Item(ResourceStringCache.GetString(2082114955)))).ToString("0"))
+            Zahodene = Convert.ToInt32((Burgery - Val(dt2.Rows(Q).Item(ResourceStringCache.GetString(2082114955)))).ToString("0"))
 
-            If Val(Burgery.ToString) > Val(dt2.Rows(Q).Item(ResourceStringCache.GetString(2082114955))) Then
-                Listitem.SubItems.Add(Convert.ToString(Val(Zahodene.ToString)))
+            If Burgery > Val(dt2.Rows(Q).Item(ResourceStringCache.GetString(2082114955))) Then
+                Listitem.SubItems.Add(Zahodene.ToString)
             Else
                 Listitem.SubItems.Add("0")
             End If
