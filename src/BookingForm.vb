@@ -39,10 +39,10 @@ Public NotInheritable Class BookingForm
         Me.Close()
     End Sub
     Public Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim answer As String = Convert.ToString(CObj(MsgBox("Opravdu chcete zavřít formulář? Změny nebudou uloženy." _
-                                                       , vbYesNo + vbQuestion, "Zavřít?")))
+        Dim answer As MsgBoxResult = MsgBox("Opravdu chcete zavřít formulář? Změny nebudou uloženy." _
+                                                       , vbYesNo + vbQuestion, "Zavřít?")
 
-        If answer = MsgBoxResult.No.ToString Then
+        If answer = MsgBoxResult.No Then
             e.Cancel = True
             Exit Sub
         Else
@@ -167,8 +167,8 @@ Public NotInheritable Class BookingForm
         If _bookingIdLabel.Text = ResourceStringCache.GetString(2082113169) OrElse _bookingIdLabel.Text = "" OrElse _roomNumberBox.Text = "" Then
             MsgBox(ResourceStringCache.GetString(2082113434), vbInformation, ResourceStringCache.GetString(2082112639))
         Else
-            Dim confirmation As String = Convert.ToString(CObj(MsgBox(ResourceStringCache.GetString(2082115980), vbYesNo + vbQuestion, ResourceStringCache.GetString(2082118141))))
-            If confirmation = MsgBoxResult.Yes.ToString Then
+            Dim confirmation As MsgBoxResult = MsgBox(ResourceStringCache.GetString(2082115980), vbYesNo + vbQuestion, ResourceStringCache.GetString(2082118141))
+            If confirmation = MsgBoxResult.Yes Then
                 Database.Connection.Open()
                 Try
                     Dim insertCommand As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082123371) & _bookingIdLabel.Text &
@@ -313,9 +313,9 @@ Public NotInheritable Class BookingForm
 
 
     Public Sub OnRemoveBookingClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _removeBookingButton.Click
-        Dim confirmation As String = Convert.ToString(CObj(MsgBox("Opravdu chcete smazat rezervaci?" _
-                                                       , vbYesNo + vbQuestion, "Smazat?")))
-        If confirmation = MsgBoxResult.Yes.ToString Then
+        Dim confirmation As MsgBoxResult = MsgBox("Opravdu chcete smazat rezervaci?" _
+                                                       , vbYesNo + vbQuestion, "Smazat?")
+        If confirmation = MsgBoxResult.Yes Then
             Database.Connection.Open()
             Dim del As New OleDb.OleDbCommand("DELETE from Rezervace where IDRezervace=" & idRes.ToString, Database.Connection)
             del.ExecuteNonQuery()
@@ -330,8 +330,8 @@ Public NotInheritable Class BookingForm
     End Sub
 
     Public Sub OnRemoveRecordsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _removeRecordsButton.Click
-        Dim confirmation As String = Convert.ToString(CObj(MsgBox("Upravit data?", vbYesNo + vbQuestion, "Zavřít?")))
-        If confirmation = MsgBoxResult.Yes.ToString Then
+        Dim confirmation As MsgBoxResult = MsgBox("Upravit data?", vbYesNo + vbQuestion, "Zavřít?")
+        If confirmation = MsgBoxResult.Yes Then
             Database.Connection.Open()
             Try
                 Dim upload As New OleDb.OleDbCommand(ResourceStringCache.GetString(2082122872) & idRes.ToString, Database.Connection)

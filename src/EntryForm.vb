@@ -59,8 +59,8 @@ Public NotInheritable Class EntryForm
             MsgBox("Внимание! Недостаточно остатков для изъятия, пожалуйста, ВВЕДИТЕ КОЛИЧЕСТВО ИЗЪЯТИЯ ЕЩЕ РАЗ!", MsgBoxStyle.Exclamation, "Ошибка!")
             Exit Sub
         End If
-        Dim tb As String = Convert.ToString(CObj(MsgBox("Вы уверены, что хотите УДАЛИТЬ ВСЕ ДАННЫЕ???", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ВНИМАНИЕ!")))
-        If tb = MsgBoxResult.Yes.ToString Then
+        Dim tb As MsgBoxResult = MsgBox("Вы уверены, что хотите УДАЛИТЬ ВСЕ ДАННЫЕ???", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ВНИМАНИЕ!")
+        If tb = MsgBoxResult.Yes Then
             Database.StatementConnection.Open()
             Try
                 Dim tc As New OleDbCommand(ResourceStringCache.GetString(2082119387) & RecordLabel.Text, Database.StatementConnection)

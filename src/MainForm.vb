@@ -23,8 +23,8 @@ Partial Public Class MainForm
     ''' handler that clears the cached instance never runs.
     ''' </summary>
     Sub OnFormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
-        If answer = MsgBoxResult.No.ToString Then
+        Dim answer = MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")
+        If answer = MsgBoxResult.No Then
             e.Cancel = True
         Else
             End
@@ -41,16 +41,16 @@ Partial Public Class MainForm
     End Sub
 
     Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarExitButton.Click
-        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
+        Dim answer = MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")
         ' End exits without raising FormClosing, so no second prompt appears.
-        If answer = MsgBoxResult.Yes.ToString Then
+        If answer = MsgBoxResult.Yes Then
             End
         End If
     End Sub
 
     Sub OnHideClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarHideButton.Click
-        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
-        If answer = MsgBoxResult.Yes.ToString Then
+        Dim answer = MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")
+        If answer = MsgBoxResult.Yes Then
             Database.StatementConnection.Close()
             ' Hiding keeps the form alive and cached, so a later GetInstance returns this same
             ' window.
@@ -82,8 +82,8 @@ Partial Public Class MainForm
 
 
     Sub HideOnConfirm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileMenuHideItem.Click
-        Dim answer = Convert.ToString(CObj(MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")))
-        If answer = MsgBoxResult.Yes.ToString Then
+        Dim answer = MsgBox("Хотите выйти?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выход")
+        If answer = MsgBoxResult.Yes Then
             Me.Hide()
         End If
     End Sub

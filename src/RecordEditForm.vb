@@ -105,7 +105,7 @@ Public NotInheritable Class RecordEditForm
 
     Public Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Dim OnPorukaRadnja As String
+        Dim OnPorukaRadnja As MsgBoxResult
 
 
         If Me.NameBox.Text.Trim() = "" Or Not IsNumeric(Me.AmountBox.Text.Trim()) Then
@@ -113,9 +113,8 @@ Public NotInheritable Class RecordEditForm
             Return
         End If
 
-        ' The MsgBox result is compared by its enum name, "Yes".
-        OnPorukaRadnja = Convert.ToString(CObj(MsgBox("Da li ste sigurni?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Primarno Pitanje")))
-        If OnPorukaRadnja = MsgBoxResult.Yes.ToString() Then
+        OnPorukaRadnja = MsgBox("Da li ste sigurni?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Primarno Pitanje")
+        If OnPorukaRadnja = MsgBoxResult.Yes Then
             If (isEditing = False) Then
                 'u bazu
                 Database.StatementConnection.Open()
@@ -162,10 +161,10 @@ Public NotInheritable Class RecordEditForm
     End Sub
 
     Public Sub EditSelectedRecord(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim OnPorukaRadnja As String
+        Dim OnPorukaRadnja As MsgBoxResult
 
-        OnPorukaRadnja = Convert.ToString(CObj(MsgBox("Izmjeniti izvod?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Primarno Pitanje")))
-        If OnPorukaRadnja = MsgBoxResult.Yes.ToString() Then
+        OnPorukaRadnja = MsgBox("Izmjeniti izvod?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Primarno Pitanje")
+        If OnPorukaRadnja = MsgBoxResult.Yes Then
 
             Me.editingId = Integer.Parse(RecordList.SelectedItems(0).Text)
 

@@ -141,9 +141,9 @@ Public NotInheritable Class RecordManagerForm
     End Sub
     'Toto je na dvojklik Upravy
     Public Sub EditSelectedRecord(ByVal sender As Object, ByVal e As EventArgs)
-        Dim vysledok As String
-        vysledok = Convert.ToString(CObj(MsgBox("Ste si naozaj istý, že chcete upravovať?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Upozornenie")))
-        If vysledok = MsgBoxResult.Yes.ToString() Then
+        Dim vysledok As MsgBoxResult
+        vysledok = MsgBox("Ste si naozaj istý, že chcete upravovať?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Upozornenie")
+        If vysledok = MsgBoxResult.Yes Then
             id_edit = Integer.Parse(RecordList.SelectedItems(0).Text)
             NameBox.Text = RecordList.SelectedItems(0).SubItems(1).Text
             CodeBox.Text = RecordList.SelectedItems(0).SubItems(2).Text

@@ -21,10 +21,10 @@ Public NotInheritable Class SalesForm
     End Sub
 
     Public Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim UserResponse As String
+        Dim UserResponse As MsgBoxResult
 
-        UserResponse = Convert.ToString(CObj(MsgBox("Naozaj chcete zatvoriť formulár?", vbQuestion + vbYesNo, "Riadkovanie")))
-        If UserResponse = vbNo.ToString Then
+        UserResponse = MsgBox("Naozaj chcete zatvoriť formulár?", vbQuestion + vbYesNo, "Riadkovanie")
+        If UserResponse = vbNo Then
             e.Cancel = True
         Else
             Evidencia()
@@ -86,10 +86,10 @@ Public NotInheritable Class SalesForm
             If Val(TotalBox.Text) * 0.5 > Val(PaymentBox.Text) Then
                 MessageBox.Show("Nemôžete vyhodiť viac vsypu zo skladu ak vyrobenie vyrobku je menj ako 50% z celkového vsypu.")
             Else
-                Dim UserResponse As String
+                Dim UserResponse As MsgBoxResult
 
-                UserResponse = Convert.ToString(CObj(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")))
-                If UserResponse = vbYes.ToString Then
+                UserResponse = MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")
+                If UserResponse = vbYes Then
 
                     Database.pripojeniedatabazy.Open()
                     Try
@@ -107,10 +107,10 @@ Public NotInheritable Class SalesForm
 
                             MsgBox("Aktuálny vsyp skončí z " + (Val(PaymentBox.Text) - Val(TotalBox.Text)).ToString("0"), MsgBoxStyle.Information, "Riadkovanie")
 
-                            Dim UserResponse2 As String
+                            Dim UserResponse2 As MsgBoxResult
 
-                            UserResponse2 = Convert.ToString(CObj(MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")))
-                            If UserResponse2 = vbYes.ToString Then
+                            UserResponse2 = MsgBox("Naozaj chcete odoslať dáta?", vbQuestion + vbYesNo, "Riadkovanie")
+                            If UserResponse2 = vbYes Then
 
                                 Dim UpravitRiadkovanieDO As New OleDbCommand(ResourceStringCache.GetString(2082112943) & Val(TotalBox.Text).ToString() & ResourceStringCache.GetString(2082112121) & nextNumber.ToString(), Database.pripojeniedatabazy)
                                 UpravitRiadkovanieDO.ExecuteNonQuery()
