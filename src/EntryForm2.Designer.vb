@@ -27,20 +27,20 @@ Partial Class EntryForm2
         Me.ClearButton = New System.Windows.Forms.Button()
         Me.SaveButton = New System.Windows.Forms.Button()
         Me.TitleLabel = New System.Windows.Forms.Label()
-        Me.Row6Box = New System.Windows.Forms.TextBox()
-        Me.Row6Label = New System.Windows.Forms.Label()
+        Me.SubjectBox = New System.Windows.Forms.TextBox()
+        Me.SubjectLabel = New System.Windows.Forms.Label()
         Me.ChoiceCombo = New System.Windows.Forms.ComboBox()
         Me.ChoiceLabel = New System.Windows.Forms.Label()
-        Me.Row5Box = New System.Windows.Forms.TextBox()
-        Me.Row5Label = New System.Windows.Forms.Label()
-        Me.Row4Box = New System.Windows.Forms.TextBox()
-        Me.Row4Label = New System.Windows.Forms.Label()
-        Me.Row3Box = New System.Windows.Forms.TextBox()
-        Me.Row3Label = New System.Windows.Forms.Label()
-        Me.Row2Box = New System.Windows.Forms.TextBox()
-        Me.Row2Label = New System.Windows.Forms.Label()
-        Me.Row1Box = New System.Windows.Forms.TextBox()
-        Me.Row1Label = New System.Windows.Forms.Label()
+        Me.ReceiverBox = New System.Windows.Forms.TextBox()
+        Me.ReceiverLabel = New System.Windows.Forms.Label()
+        Me.InspectorBox = New System.Windows.Forms.TextBox()
+        Me.InspectorLabel = New System.Windows.Forms.Label()
+        Me.InspectedIdBox = New System.Windows.Forms.TextBox()
+        Me.InspectedIdLabel = New System.Windows.Forms.Label()
+        Me.EducationBox = New System.Windows.Forms.TextBox()
+        Me.EducationLabel = New System.Windows.Forms.Label()
+        Me.InspectedBox = New System.Windows.Forms.TextBox()
+        Me.InspectedLabel = New System.Windows.Forms.Label()
         Me.ListTab = New System.Windows.Forms.TabPage()
         Me.RecordsView = New System.Windows.Forms.ListView()
         Me.ListTitleLabel = New System.Windows.Forms.Label()
@@ -71,20 +71,20 @@ Partial Class EntryForm2
         Me.EntryTab.Controls.Add(Me.ClearButton)
         Me.EntryTab.Controls.Add(Me.SaveButton)
         Me.EntryTab.Controls.Add(Me.TitleLabel)
-        Me.EntryTab.Controls.Add(Me.Row6Box)
-        Me.EntryTab.Controls.Add(Me.Row6Label)
+        Me.EntryTab.Controls.Add(Me.SubjectBox)
+        Me.EntryTab.Controls.Add(Me.SubjectLabel)
         Me.EntryTab.Controls.Add(Me.ChoiceCombo)
         Me.EntryTab.Controls.Add(Me.ChoiceLabel)
-        Me.EntryTab.Controls.Add(Me.Row5Box)
-        Me.EntryTab.Controls.Add(Me.Row5Label)
-        Me.EntryTab.Controls.Add(Me.Row4Box)
-        Me.EntryTab.Controls.Add(Me.Row4Label)
-        Me.EntryTab.Controls.Add(Me.Row3Box)
-        Me.EntryTab.Controls.Add(Me.Row3Label)
-        Me.EntryTab.Controls.Add(Me.Row2Box)
-        Me.EntryTab.Controls.Add(Me.Row2Label)
-        Me.EntryTab.Controls.Add(Me.Row1Box)
-        Me.EntryTab.Controls.Add(Me.Row1Label)
+        Me.EntryTab.Controls.Add(Me.ReceiverBox)
+        Me.EntryTab.Controls.Add(Me.ReceiverLabel)
+        Me.EntryTab.Controls.Add(Me.InspectorBox)
+        Me.EntryTab.Controls.Add(Me.InspectorLabel)
+        Me.EntryTab.Controls.Add(Me.InspectedIdBox)
+        Me.EntryTab.Controls.Add(Me.InspectedIdLabel)
+        Me.EntryTab.Controls.Add(Me.EducationBox)
+        Me.EntryTab.Controls.Add(Me.EducationLabel)
+        Me.EntryTab.Controls.Add(Me.InspectedBox)
+        Me.EntryTab.Controls.Add(Me.InspectedLabel)
         Me.EntryTab.Location = New System.Drawing.Point(4, 22)
         Me.EntryTab.Name = "EntryTab"
         Me.EntryTab.Padding = New System.Windows.Forms.Padding(3)
@@ -121,24 +121,24 @@ Partial Class EntryForm2
         Me.TitleLabel.TabIndex = 57
         Me.TitleLabel.Text = "Zápis kontroly"
         '
-        'Row6Box
+        'SubjectBox
         '
-        Me.Row6Box.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row6Box.Location = New System.Drawing.Point(157, 250)
-        Me.Row6Box.Multiline = True
-        Me.Row6Box.Name = "Row6Box"
-        Me.Row6Box.Size = New System.Drawing.Size(210, 25)
-        Me.Row6Box.TabIndex = 55
+        Me.SubjectBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SubjectBox.Location = New System.Drawing.Point(157, 250)
+        Me.SubjectBox.Multiline = True
+        Me.SubjectBox.Name = "SubjectBox"
+        Me.SubjectBox.Size = New System.Drawing.Size(210, 25)
+        Me.SubjectBox.TabIndex = 55
         '
-        'Row6Label
+        'SubjectLabel
         '
-        Me.Row6Label.AutoSize = True
-        Me.Row6Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row6Label.Location = New System.Drawing.Point(40, 256)
-        Me.Row6Label.Name = "Row6Label"
-        Me.Row6Label.Size = New System.Drawing.Size(96, 16)
-        Me.Row6Label.TabIndex = 56
-        Me.Row6Label.Text = "Předmět kontroly"
+        Me.SubjectLabel.AutoSize = True
+        Me.SubjectLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SubjectLabel.Location = New System.Drawing.Point(40, 256)
+        Me.SubjectLabel.Name = "SubjectLabel"
+        Me.SubjectLabel.Size = New System.Drawing.Size(96, 16)
+        Me.SubjectLabel.TabIndex = 56
+        Me.SubjectLabel.Text = "Předmět kontroly"
         '
         'ChoiceCombo
         '
@@ -160,100 +160,100 @@ Partial Class EntryForm2
         Me.ChoiceLabel.TabIndex = 53
         Me.ChoiceLabel.Text = "Oddělení"
         '
-        'Row5Box
+        'ReceiverBox
         '
-        Me.Row5Box.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row5Box.Location = New System.Drawing.Point(157, 190)
-        Me.Row5Box.Multiline = True
-        Me.Row5Box.Name = "Row5Box"
-        Me.Row5Box.Size = New System.Drawing.Size(210, 25)
-        Me.Row5Box.TabIndex = 50
+        Me.ReceiverBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ReceiverBox.Location = New System.Drawing.Point(157, 190)
+        Me.ReceiverBox.Multiline = True
+        Me.ReceiverBox.Name = "ReceiverBox"
+        Me.ReceiverBox.Size = New System.Drawing.Size(210, 25)
+        Me.ReceiverBox.TabIndex = 50
         '
-        'Row5Label
+        'ReceiverLabel
         '
-        Me.Row5Label.AutoSize = True
-        Me.Row5Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row5Label.Location = New System.Drawing.Point(40, 196)
-        Me.Row5Label.Name = "Row5Label"
-        Me.Row5Label.Size = New System.Drawing.Size(104, 16)
-        Me.Row5Label.TabIndex = 51
-        Me.Row5Label.Text = "Přebírající předání"
+        Me.ReceiverLabel.AutoSize = True
+        Me.ReceiverLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ReceiverLabel.Location = New System.Drawing.Point(40, 196)
+        Me.ReceiverLabel.Name = "ReceiverLabel"
+        Me.ReceiverLabel.Size = New System.Drawing.Size(104, 16)
+        Me.ReceiverLabel.TabIndex = 51
+        Me.ReceiverLabel.Text = "Přebírající předání"
         '
-        'Row4Box
+        'InspectorBox
         '
-        Me.Row4Box.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row4Box.Location = New System.Drawing.Point(157, 159)
-        Me.Row4Box.Multiline = True
-        Me.Row4Box.Name = "Row4Box"
-        Me.Row4Box.Size = New System.Drawing.Size(210, 25)
-        Me.Row4Box.TabIndex = 48
+        Me.InspectorBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InspectorBox.Location = New System.Drawing.Point(157, 159)
+        Me.InspectorBox.Multiline = True
+        Me.InspectorBox.Name = "InspectorBox"
+        Me.InspectorBox.Size = New System.Drawing.Size(210, 25)
+        Me.InspectorBox.TabIndex = 48
         '
-        'Row4Label
+        'InspectorLabel
         '
-        Me.Row4Label.AutoSize = True
-        Me.Row4Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row4Label.Location = New System.Drawing.Point(40, 165)
-        Me.Row4Label.Name = "Row4Label"
-        Me.Row4Label.Size = New System.Drawing.Size(59, 16)
-        Me.Row4Label.TabIndex = 49
-        Me.Row4Label.Text = "Kontrolor"
+        Me.InspectorLabel.AutoSize = True
+        Me.InspectorLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InspectorLabel.Location = New System.Drawing.Point(40, 165)
+        Me.InspectorLabel.Name = "InspectorLabel"
+        Me.InspectorLabel.Size = New System.Drawing.Size(59, 16)
+        Me.InspectorLabel.TabIndex = 49
+        Me.InspectorLabel.Text = "Kontrolor"
         '
-        'Row3Box
+        'InspectedIdBox
         '
-        Me.Row3Box.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row3Box.Location = New System.Drawing.Point(157, 128)
-        Me.Row3Box.Multiline = True
-        Me.Row3Box.Name = "Row3Box"
-        Me.Row3Box.Size = New System.Drawing.Size(210, 25)
-        Me.Row3Box.TabIndex = 46
+        Me.InspectedIdBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InspectedIdBox.Location = New System.Drawing.Point(157, 128)
+        Me.InspectedIdBox.Multiline = True
+        Me.InspectedIdBox.Name = "InspectedIdBox"
+        Me.InspectedIdBox.Size = New System.Drawing.Size(210, 25)
+        Me.InspectedIdBox.TabIndex = 46
         '
-        'Row3Label
+        'InspectedIdLabel
         '
-        Me.Row3Label.AutoSize = True
-        Me.Row3Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row3Label.Location = New System.Drawing.Point(40, 134)
-        Me.Row3Label.Name = "Row3Label"
-        Me.Row3Label.Size = New System.Drawing.Size(89, 16)
-        Me.Row3Label.TabIndex = 47
-        Me.Row3Label.Text = "ID kontrolovaného"
+        Me.InspectedIdLabel.AutoSize = True
+        Me.InspectedIdLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InspectedIdLabel.Location = New System.Drawing.Point(40, 134)
+        Me.InspectedIdLabel.Name = "InspectedIdLabel"
+        Me.InspectedIdLabel.Size = New System.Drawing.Size(89, 16)
+        Me.InspectedIdLabel.TabIndex = 47
+        Me.InspectedIdLabel.Text = "ID kontrolovaného"
         '
-        'Row2Box
+        'EducationBox
         '
-        Me.Row2Box.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row2Box.Location = New System.Drawing.Point(157, 97)
-        Me.Row2Box.Multiline = True
-        Me.Row2Box.Name = "Row2Box"
-        Me.Row2Box.Size = New System.Drawing.Size(210, 25)
-        Me.Row2Box.TabIndex = 44
+        Me.EducationBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EducationBox.Location = New System.Drawing.Point(157, 97)
+        Me.EducationBox.Multiline = True
+        Me.EducationBox.Name = "EducationBox"
+        Me.EducationBox.Size = New System.Drawing.Size(210, 25)
+        Me.EducationBox.TabIndex = 44
         '
-        'Row2Label
+        'EducationLabel
         '
-        Me.Row2Label.AutoSize = True
-        Me.Row2Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row2Label.Location = New System.Drawing.Point(40, 103)
-        Me.Row2Label.Name = "Row2Label"
-        Me.Row2Label.Size = New System.Drawing.Size(73, 16)
-        Me.Row2Label.TabIndex = 45
-        Me.Row2Label.Text = "Vzdělání"
+        Me.EducationLabel.AutoSize = True
+        Me.EducationLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EducationLabel.Location = New System.Drawing.Point(40, 103)
+        Me.EducationLabel.Name = "EducationLabel"
+        Me.EducationLabel.Size = New System.Drawing.Size(73, 16)
+        Me.EducationLabel.TabIndex = 45
+        Me.EducationLabel.Text = "Vzdělání"
         '
-        'Row1Box
+        'InspectedBox
         '
-        Me.Row1Box.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row1Box.Location = New System.Drawing.Point(157, 66)
-        Me.Row1Box.Multiline = True
-        Me.Row1Box.Name = "Row1Box"
-        Me.Row1Box.Size = New System.Drawing.Size(210, 25)
-        Me.Row1Box.TabIndex = 42
+        Me.InspectedBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InspectedBox.Location = New System.Drawing.Point(157, 66)
+        Me.InspectedBox.Multiline = True
+        Me.InspectedBox.Name = "InspectedBox"
+        Me.InspectedBox.Size = New System.Drawing.Size(210, 25)
+        Me.InspectedBox.TabIndex = 42
         '
-        'Row1Label
+        'InspectedLabel
         '
-        Me.Row1Label.AutoSize = True
-        Me.Row1Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Row1Label.Location = New System.Drawing.Point(40, 72)
-        Me.Row1Label.Name = "Row1Label"
-        Me.Row1Label.Size = New System.Drawing.Size(73, 16)
-        Me.Row1Label.TabIndex = 43
-        Me.Row1Label.Text = "Kontrolovaný"
+        Me.InspectedLabel.AutoSize = True
+        Me.InspectedLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InspectedLabel.Location = New System.Drawing.Point(40, 72)
+        Me.InspectedLabel.Name = "InspectedLabel"
+        Me.InspectedLabel.Size = New System.Drawing.Size(73, 16)
+        Me.InspectedLabel.TabIndex = 43
+        Me.InspectedLabel.Text = "Kontrolovaný"
         '
         'ListTab
         '
@@ -349,20 +349,20 @@ Partial Class EntryForm2
     Friend WithEvents MainTabs As System.Windows.Forms.TabControl
     Friend WithEvents EntryTab As System.Windows.Forms.TabPage
     Friend WithEvents ListTab As System.Windows.Forms.TabPage
-    Friend WithEvents Row2Box As System.Windows.Forms.TextBox
-    Friend WithEvents Row2Label As System.Windows.Forms.Label
-    Friend WithEvents Row1Box As System.Windows.Forms.TextBox
-    Friend WithEvents Row1Label As System.Windows.Forms.Label
-    Friend WithEvents Row3Box As System.Windows.Forms.TextBox
-    Friend WithEvents Row3Label As System.Windows.Forms.Label
-    Friend WithEvents Row6Box As System.Windows.Forms.TextBox
-    Friend WithEvents Row6Label As System.Windows.Forms.Label
+    Friend WithEvents EducationBox As System.Windows.Forms.TextBox
+    Friend WithEvents EducationLabel As System.Windows.Forms.Label
+    Friend WithEvents InspectedBox As System.Windows.Forms.TextBox
+    Friend WithEvents InspectedLabel As System.Windows.Forms.Label
+    Friend WithEvents InspectedIdBox As System.Windows.Forms.TextBox
+    Friend WithEvents InspectedIdLabel As System.Windows.Forms.Label
+    Friend WithEvents SubjectBox As System.Windows.Forms.TextBox
+    Friend WithEvents SubjectLabel As System.Windows.Forms.Label
     Friend WithEvents ChoiceCombo As System.Windows.Forms.ComboBox
     Friend WithEvents ChoiceLabel As System.Windows.Forms.Label
-    Friend WithEvents Row5Box As System.Windows.Forms.TextBox
-    Friend WithEvents Row5Label As System.Windows.Forms.Label
-    Friend WithEvents Row4Box As System.Windows.Forms.TextBox
-    Friend WithEvents Row4Label As System.Windows.Forms.Label
+    Friend WithEvents ReceiverBox As System.Windows.Forms.TextBox
+    Friend WithEvents ReceiverLabel As System.Windows.Forms.Label
+    Friend WithEvents InspectorBox As System.Windows.Forms.TextBox
+    Friend WithEvents InspectorLabel As System.Windows.Forms.Label
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents ListTitleLabel As System.Windows.Forms.Label
     Friend WithEvents RecordsView As System.Windows.Forms.ListView

@@ -24,18 +24,18 @@ Public NotInheritable Class EntryForm2
         Try
 
             ' zápis kontroly pro pracovníka
-            Dim str_kontrol_jmeno As String = Row1Box.Text.Trim               '' textové pole pro zápis do databáze
-            Dim str_kontrol_pr_id As String = Row3Box.Text.Trim
-            Dim str_kontrol_vzdelani As String = Row2Box.Text.Trim
-            Dim str_kontrol_kontrolor As String = Row4Box.Text.Trim
-            Dim str_kontrol_predadr As String = Row5Box.Text.Trim
-            Dim str_kontrol_poznkont As String = Row6Box.Text.Trim
+            Dim str_kontrol_jmeno As String = InspectedBox.Text.Trim               '' textové pole pro zápis do databáze
+            Dim str_kontrol_pr_id As String = InspectedIdBox.Text.Trim
+            Dim str_kontrol_vzdelani As String = EducationBox.Text.Trim
+            Dim str_kontrol_kontrolor As String = InspectorBox.Text.Trim
+            Dim str_kontrol_predadr As String = ReceiverBox.Text.Trim
+            Dim str_kontrol_poznkont As String = SubjectBox.Text.Trim
             ' Fixed values written to ID_kont_pr and stav for every entry made here.
             Dim da_kont_jmeno As String = "---"
             Dim da_kont_vym As String = "moje"
 
             ' In VB a String equals Nothing when it is "", so a blank or spaces-only field fails here.
-            ' Row6Box and ChoiceCombo are not required.
+            ' SubjectBox and ChoiceCombo are not required.
             If str_kontrol_jmeno = Nothing OrElse str_kontrol_pr_id = Nothing OrElse str_kontrol_vzdelani = Nothing OrElse str_kontrol_kontrolor = Nothing OrElse str_kontrol_predadr = Nothing Then
 
                 MsgBox("Pro uložení kontroly je třeba vyplnit všechny údaje.", MsgBoxStyle.Information, "Chybný záznam")
@@ -59,12 +59,12 @@ Public NotInheritable Class EntryForm2
                 MsgBox("Záznam proběhl v pořádku.", MsgBoxStyle.Information, "Záznam uložen.")
 
                 ' vyčištění vstupních polí
-                Row1Box.Clear()
-                Row3Box.Clear()
-                Row2Box.Clear()
-                Row4Box.Clear()
-                Row5Box.Clear()
-                Row6Box.Clear()
+                InspectedBox.Clear()
+                InspectedIdBox.Clear()
+                EducationBox.Clear()
+                InspectorBox.Clear()
+                ReceiverBox.Clear()
+                SubjectBox.Clear()
 
             End If
 
@@ -127,12 +127,12 @@ Public NotInheritable Class EntryForm2
     Public Sub ClearFields(sender As System.Object, e As System.EventArgs) Handles ClearButton.Click
 
         ' Vyčištění jednotlivých polí
-        Row1Box.Clear()
-        Row3Box.Clear()
-        Row2Box.Clear()
-        Row4Box.Clear()
-        Row5Box.Clear()
-        Row6Box.Clear()
+        InspectedBox.Clear()
+        InspectedIdBox.Clear()
+        EducationBox.Clear()
+        InspectorBox.Clear()
+        ReceiverBox.Clear()
+        SubjectBox.Clear()
 
     End Sub
 

@@ -1,11 +1,11 @@
 Public NotInheritable Class EntryForm2Tests
     Private Shared Sub Fill(ByVal form As EntryForm2, ByVal name As String)
-        form.Row1Box.Text = name
-        form.Row2Box.Text = "VŠ"
-        form.Row3Box.Text = "K-" & name
-        form.Row4Box.Text = "zdravý"
-        form.Row5Box.Text = "15.12.2026"
-        form.Row6Box.Text = "bez závad"
+        form.InspectedBox.Text = name
+        form.EducationBox.Text = "VŠ"
+        form.InspectedIdBox.Text = "K-" & name
+        form.InspectorBox.Text = "zdravý"
+        form.ReceiverBox.Text = "15.12.2026"
+        form.SubjectBox.Text = "bez závad"
         form.ChoiceCombo.SelectedIndex = 1
     End Sub
 
@@ -21,7 +21,7 @@ Public NotInheritable Class EntryForm2Tests
                     form.SaveButton.PerformClick()
                 Next
                 Ui.Check("Záznam uložen.: Záznam proběhl v pořádku.", Ui.Messages.Distinct().Single(), "saved")
-                Ui.Check("||||||DEP", String.Join("|", form.Row1Box.Text, form.Row2Box.Text, form.Row3Box.Text, form.Row4Box.Text, form.Row5Box.Text, form.Row6Box.Text, form.ChoiceCombo.Text), "boxes cleared")
+                Ui.Check("||||||DEP", String.Join("|", form.InspectedBox.Text, form.EducationBox.Text, form.InspectedIdBox.Text, form.InspectorBox.Text, form.ReceiverBox.Text, form.SubjectBox.Text, form.ChoiceCombo.Text), "boxes cleared")
                 Ui.Check((before + 2).ToString() & "|Berta|K-Berta|VŠ|zdravý|15.12.2026|moje", form.RecordsView.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text).Aggregate(Function(a, b) a & "|" & b), "newest first")
                 Ui.Check(CInt(before + 2), form.RecordsView.Items.Count, "inspections")
             End Sub)
@@ -36,14 +36,14 @@ Public NotInheritable Class EntryForm2Tests
         Ui.InDialog(Of EntryForm2)(AddressOf Ui.Main.ToolbarEntry2Button.PerformClick,
             Sub(form)
                 Fill(form, "Cyril")
-                form.Row5Box.Text = "  "
+                form.ReceiverBox.Text = "  "
                 Ui.Messages.Clear()
                 Ui.Answer(DialogResult.OK)
                 form.SaveButton.PerformClick()
                 Ui.Check("Chybný záznam: Pro uložení kontroly je třeba vyplnit všechny údaje.", Ui.Messages.Single(), "missing field")
                 Ui.Check(before, Ui.Query("SELECT count(*) FROM kontroly_guide").Rows(0)(0), "nothing saved")
                 form.ClearButton.PerformClick()
-                Ui.Check("||||||DEP", String.Join("|", form.Row1Box.Text, form.Row2Box.Text, form.Row3Box.Text, form.Row4Box.Text, form.Row5Box.Text, form.Row6Box.Text, form.ChoiceCombo.Text), "Hotovo clears")
+                Ui.Check("||||||DEP", String.Join("|", form.InspectedBox.Text, form.EducationBox.Text, form.InspectedIdBox.Text, form.InspectorBox.Text, form.ReceiverBox.Text, form.SubjectBox.Text, form.ChoiceCombo.Text), "Hotovo clears")
             End Sub)
     End Sub
 End Class
