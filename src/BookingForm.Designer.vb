@@ -40,8 +40,8 @@ Partial Class BookingForm
         Me._balanceLabel = New System.Windows.Forms.Label()
         Me._paidBox = New System.Windows.Forms.TextBox()
         Me._paidLabel = New System.Windows.Forms.Label()
-        Me._roomTypeCombo = New System.Windows.Forms.ComboBox()
-        Me._roomTypeLabel = New System.Windows.Forms.Label()
+        Me._clientCombo = New System.Windows.Forms.ComboBox()
+        Me._clientLabel = New System.Windows.Forms.Label()
         Me._childrenLabel = New System.Windows.Forms.Label()
         Me._totalBox = New System.Windows.Forms.TextBox()
         Me._totalLabel = New System.Windows.Forms.Label()
@@ -66,7 +66,7 @@ Partial Class BookingForm
         Me.LineShape1 = New Microsoft.VisualBasic.PowerPacks.LineShape()
         Me._bookingsTab = New System.Windows.Forms.TabPage()
         Me._removeBookingButton = New System.Windows.Forms.Button()
-        Me._removeRecordsButton = New System.Windows.Forms.Button()
+        Me._editRecordButton = New System.Windows.Forms.Button()
         Me._checkOutPicker = New System.Windows.Forms.DateTimePicker()
         Me._checkInPicker = New System.Windows.Forms.DateTimePicker()
         Me._bookingsTitleLabel = New System.Windows.Forms.Label()
@@ -123,8 +123,8 @@ Partial Class BookingForm
         Me._roomsTab.Controls.Add(Me._balanceLabel)
         Me._roomsTab.Controls.Add(Me._paidBox)
         Me._roomsTab.Controls.Add(Me._paidLabel)
-        Me._roomsTab.Controls.Add(Me._roomTypeCombo)
-        Me._roomsTab.Controls.Add(Me._roomTypeLabel)
+        Me._roomsTab.Controls.Add(Me._clientCombo)
+        Me._roomsTab.Controls.Add(Me._clientLabel)
         Me._roomsTab.Controls.Add(Me._childrenLabel)
         Me._roomsTab.Controls.Add(Me._totalBox)
         Me._roomsTab.Controls.Add(Me._totalLabel)
@@ -334,26 +334,26 @@ Partial Class BookingForm
         Me._paidLabel.TabIndex = 62
         Me._paidLabel.Text = "Dodatečná rezervace"
         '
-        '_roomTypeCombo
+        '_clientCombo
         '
-        Me._roomTypeCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me._roomTypeCombo.FormattingEnabled = True
-        Me._roomTypeCombo.Location = New System.Drawing.Point(1552, 367)
-        Me._roomTypeCombo.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
-        Me._roomTypeCombo.Name = "cbClient"
-        Me._roomTypeCombo.Size = New System.Drawing.Size(311, 39)
-        Me._roomTypeCombo.TabIndex = 51
+        Me._clientCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me._clientCombo.FormattingEnabled = True
+        Me._clientCombo.Location = New System.Drawing.Point(1552, 367)
+        Me._clientCombo.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
+        Me._clientCombo.Name = "cbClient"
+        Me._clientCombo.Size = New System.Drawing.Size(311, 39)
+        Me._clientCombo.TabIndex = 51
         '
-        '_roomTypeLabel
+        '_clientLabel
         '
-        Me._roomTypeLabel.AutoSize = True
-        Me._roomTypeLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._roomTypeLabel.Location = New System.Drawing.Point(1197, 370)
-        Me._roomTypeLabel.Margin = New System.Windows.Forms.Padding(8, 0, 8, 0)
-        Me._roomTypeLabel.Name = "lblSelClient"
-        Me._roomTypeLabel.Size = New System.Drawing.Size(227, 38)
-        Me._roomTypeLabel.TabIndex = 61
-        Me._roomTypeLabel.Text = "Vyberte klienta"
+        Me._clientLabel.AutoSize = True
+        Me._clientLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._clientLabel.Location = New System.Drawing.Point(1197, 370)
+        Me._clientLabel.Margin = New System.Windows.Forms.Padding(8, 0, 8, 0)
+        Me._clientLabel.Name = "lblSelClient"
+        Me._clientLabel.Size = New System.Drawing.Size(227, 38)
+        Me._clientLabel.TabIndex = 61
+        Me._clientLabel.Text = "Vyberte klienta"
         '
         '_childrenLabel
         '
@@ -612,7 +612,7 @@ Partial Class BookingForm
         '_bookingsTab
         '
         Me._bookingsTab.Controls.Add(Me._removeBookingButton)
-        Me._bookingsTab.Controls.Add(Me._removeRecordsButton)
+        Me._bookingsTab.Controls.Add(Me._editRecordButton)
         Me._bookingsTab.Controls.Add(Me._checkOutPicker)
         Me._bookingsTab.Controls.Add(Me._checkInPicker)
         Me._bookingsTab.Controls.Add(Me._bookingsTitleLabel)
@@ -636,15 +636,15 @@ Partial Class BookingForm
         Me._removeBookingButton.Text = "Smazat příjem"
         Me._removeBookingButton.UseVisualStyleBackColor = True
         '
-        '_removeRecordsButton
+        '_editRecordButton
         '
-        Me._removeRecordsButton.Location = New System.Drawing.Point(1581, 787)
-        Me._removeRecordsButton.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
-        Me._removeRecordsButton.Name = "btnUpload"
-        Me._removeRecordsButton.Size = New System.Drawing.Size(347, 72)
-        Me._removeRecordsButton.TabIndex = 40
-        Me._removeRecordsButton.Text = "Úprava záznamu"
-        Me._removeRecordsButton.UseVisualStyleBackColor = True
+        Me._editRecordButton.Location = New System.Drawing.Point(1581, 787)
+        Me._editRecordButton.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
+        Me._editRecordButton.Name = "btnUpload"
+        Me._editRecordButton.Size = New System.Drawing.Size(347, 72)
+        Me._editRecordButton.TabIndex = 40
+        Me._editRecordButton.Text = "Úprava záznamu"
+        Me._editRecordButton.UseVisualStyleBackColor = True
         '
         '_checkOutPicker
         '
@@ -878,8 +878,8 @@ Partial Class BookingForm
     Friend WithEvents _balanceLabel As System.Windows.Forms.Label
     Friend WithEvents _paidBox As System.Windows.Forms.TextBox
     Friend WithEvents _paidLabel As System.Windows.Forms.Label
-    Friend WithEvents _roomTypeCombo As System.Windows.Forms.ComboBox
-    Friend WithEvents _roomTypeLabel As System.Windows.Forms.Label
+    Friend WithEvents _clientCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents _clientLabel As System.Windows.Forms.Label
     Friend WithEvents _childrenLabel As System.Windows.Forms.Label
     Friend WithEvents _totalBox As System.Windows.Forms.TextBox
     Friend WithEvents _totalLabel As System.Windows.Forms.Label
@@ -924,7 +924,7 @@ Partial Class BookingForm
     Friend WithEvents _bookingIdLabel As System.Windows.Forms.Label
     Friend WithEvents _capacityLabel As System.Windows.Forms.Label
     Friend WithEvents _removeBookingButton As System.Windows.Forms.Button
-    Friend WithEvents _removeRecordsButton As System.Windows.Forms.Button
+    Friend WithEvents _editRecordButton As System.Windows.Forms.Button
     Friend WithEvents _todayLabel As System.Windows.Forms.Label
     Private WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
     Private WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape

@@ -58,7 +58,7 @@ Public NotInheritable Class BookingForm
         _roomRateBox.Clear()
         _childCountBox.Text = "0"
         _adultCountBox.Text = "0"
-        _roomTypeCombo.Refresh()
+        _clientCombo.Refresh()
         _paidBox.Clear()
         _totalBox.Clear()
         _balanceBox.Clear()
@@ -102,10 +102,10 @@ Public NotInheritable Class BookingForm
         Database.Adapter = New OleDb.OleDbDataAdapter("select * from tblClient", Database.Connection)
 
         Database.Adapter.Fill(dt)
-        _roomTypeCombo.Items.Clear()
+        _clientCombo.Items.Clear()
 
         For i As Integer = 0 To dt.Rows.Count - 1 Step 1
-            _roomTypeCombo.Items.Add(dt.Rows(i)("Firma"))
+            _clientCombo.Items.Add(dt.Rows(i)("Firma"))
         Next
 
         Database.Adapter.Dispose()
@@ -146,9 +146,9 @@ Public NotInheritable Class BookingForm
             lv.SubItems.Add(dt.Rows(i)("Bonus_noc").ToString)
             lv.SubItems.Add(dt.Rows(i)("Firma").ToString)
 
-            Dim valTroutCost As Double = Val(dt.Rows(i)("Bonus"))
+            Dim bonusRate As Double = Val(dt.Rows(i)("Bonus"))
 
-            bonDay = CInt(Fix((numOFDays * numOfPeople) - ((numOFDays * numOfPeople) * valTroutCost)))
+            bonDay = CInt(Fix((numOFDays * numOfPeople) - ((numOFDays * numOfPeople) * bonusRate)))
             bonTrav = CInt(Fix(bonDay - Val(dt.Rows(i)("Bonus_noc"))))
 
 
@@ -248,11 +248,11 @@ Public NotInheritable Class BookingForm
         End If
     End Sub
 
-    Public Sub OnRoomTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _roomTypeCombo.SelectedIndexChanged
+    Public Sub OnClientChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _clientCombo.SelectedIndexChanged
         Database.Connection.Open()
         Dim Dt As New DataTable
         Database.Adapter = New OleDb.OleDbDataAdapter("Select * from viewAddRes where ID=? order by IDRezervace DESC", Database.Connection)
-        Database.Adapter.SelectCommand.Parameters.AddWithValue("@ID", _roomTypeCombo.Text)
+        Database.Adapter.SelectCommand.Parameters.AddWithValue("@ID", _clientCombo.Text)
         Try
             Database.Adapter.Fill(Dt)
             If Dt.Rows.Count > 0 Then
@@ -329,7 +329,7 @@ Public NotInheritable Class BookingForm
         End If
     End Sub
 
-    Public Sub OnRemoveRecordsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _removeRecordsButton.Click
+    Public Sub OnEditRecordClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _editRecordButton.Click
         Dim confirmation As MsgBoxResult = MsgBox("Upravit data?", vbYesNo + vbQuestion, "Zavřít?")
         If confirmation = MsgBoxResult.Yes Then
             Database.Connection.Open()

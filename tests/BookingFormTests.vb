@@ -6,7 +6,7 @@ Public NotInheritable Class BookingFormTests
     Public Shared Sub OpensWithNextNumberAndCompanies()
         InBookingForm(Sub(form)
                           Ui.Check("RES-0", form._bookingNumberBox.Text, "next number")
-                          Ui.Check("Agro Trade|Bystrica Metal", String.Join("|", form._roomTypeCombo.Items.Cast(Of Object)), "companies")
+                          Ui.Check("Agro Trade|Bystrica Metal", String.Join("|", form._clientCombo.Items.Cast(Of Object)), "companies")
                           Ui.Check(0, form._bookingsList.Items.Count, "reservations")
                           Ui.Query("INSERT INTO Rezervace (IDRezervace) VALUES (3), (1)")
                           form.LoadNextBookingNumber()
@@ -30,7 +30,7 @@ Public NotInheritable Class BookingFormTests
                           Ui.Check("1|Izvod 1,10,7", form._bookingIdLabel.Text & "|" & form._guestNameBox.Text, "picked statement")
                           Ui.Pick(form._pickRoomButton, 1)
                           form._departurePicker.Value = form._arrivalPicker.Value.AddDays(3)
-                          form._roomTypeCombo.SelectedIndex = 1
+                          form._clientCombo.SelectedIndex = 1
                           Ui.Check("B2|0.25|270|Počet událostí 135", String.Join("|", form._roomCodeLabel.Text, form._discountRateLabel.Text, form._totalBox.Text, form._alertLabel.Text), "company terms")
                           form._paidBox.Text = "100"
                           Ui.Check("170", form._balanceBox.Text, "balance of the discounted total")
@@ -84,7 +84,7 @@ Public NotInheritable Class BookingFormTests
                           form._removeBookingButton.PerformClick()
                           Ui.Check("Smazat?: Opravdu chcete smazat rezervaci?|Smazat?: Rezervace smazána", String.Join("|", Ui.Messages), "delete asks and confirms")
                           Ui.Check(0L, Ui.Query("SELECT (SELECT count(*) FROM Rezervace) + (SELECT count(*) FROM VBPostelem) + (SELECT count(*) FROM Pocet_osob)").Rows(0)(0), "rows left")
-                          Ui.ClickHiddenTwice(form._removeRecordsButton) ' "Úprava záznamu": a failed update leaves the connection free
+                          Ui.ClickHiddenTwice(form._editRecordButton) ' "Úprava záznamu": a failed update leaves the connection free
 
                           Ui.Answer(DialogResult.No)
                           form.Close()
