@@ -31,8 +31,8 @@ Partial Class SalesForm
         Me.InMinusButton = New System.Windows.Forms.Button()
         Me.InBox = New System.Windows.Forms.TextBox()
         Me.OutBox = New System.Windows.Forms.TextBox()
-        Me.SettingsButton = New System.Windows.Forms.Button()
-        Me.ItemsButton = New System.Windows.Forms.Button()
+        Me.SelectionButton = New System.Windows.Forms.Button()
+        Me.PickerButton = New System.Windows.Forms.Button()
         Me.ClearButton = New System.Windows.Forms.Button()
         Me.SaveButton = New System.Windows.Forms.Button()
         Me.ChangeBox = New System.Windows.Forms.TextBox()
@@ -111,8 +111,8 @@ Partial Class SalesForm
         Me.EntryTab.Controls.Add(Me.InMinusButton)
         Me.EntryTab.Controls.Add(Me.InBox)
         Me.EntryTab.Controls.Add(Me.OutBox)
-        Me.EntryTab.Controls.Add(Me.SettingsButton)
-        Me.EntryTab.Controls.Add(Me.ItemsButton)
+        Me.EntryTab.Controls.Add(Me.SelectionButton)
+        Me.EntryTab.Controls.Add(Me.PickerButton)
         Me.EntryTab.Controls.Add(Me.ClearButton)
         Me.EntryTab.Controls.Add(Me.SaveButton)
         Me.EntryTab.Controls.Add(Me.ChangeBox)
@@ -234,25 +234,25 @@ Partial Class SalesForm
         Me.OutBox.Text = "0"
         Me.OutBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'SettingsButton
+        'SelectionButton
         '
-        Me.SettingsButton.Location = New System.Drawing.Point(747, 293)
-        Me.SettingsButton.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
-        Me.SettingsButton.Name = "SettingsButton"
-        Me.SettingsButton.Size = New System.Drawing.Size(80, 62)
-        Me.SettingsButton.TabIndex = 67
-        Me.SettingsButton.Text = "..."
-        Me.SettingsButton.UseVisualStyleBackColor = True
+        Me.SelectionButton.Location = New System.Drawing.Point(747, 293)
+        Me.SelectionButton.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
+        Me.SelectionButton.Name = "SelectionButton"
+        Me.SelectionButton.Size = New System.Drawing.Size(80, 62)
+        Me.SelectionButton.TabIndex = 67
+        Me.SelectionButton.Text = "..."
+        Me.SelectionButton.UseVisualStyleBackColor = True
         '
-        'ItemsButton
+        'PickerButton
         '
-        Me.ItemsButton.Location = New System.Drawing.Point(1000, 217)
-        Me.ItemsButton.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
-        Me.ItemsButton.Name = "ItemsButton"
-        Me.ItemsButton.Size = New System.Drawing.Size(80, 62)
-        Me.ItemsButton.TabIndex = 66
-        Me.ItemsButton.Text = "..."
-        Me.ItemsButton.UseVisualStyleBackColor = True
+        Me.PickerButton.Location = New System.Drawing.Point(1000, 217)
+        Me.PickerButton.Margin = New System.Windows.Forms.Padding(8, 7, 8, 7)
+        Me.PickerButton.Name = "PickerButton"
+        Me.PickerButton.Size = New System.Drawing.Size(80, 62)
+        Me.PickerButton.TabIndex = 66
+        Me.PickerButton.Text = "..."
+        Me.PickerButton.UseVisualStyleBackColor = True
         '
         'ClearButton
         '
@@ -814,8 +814,8 @@ Partial Class SalesForm
     End Sub
     Friend WithEvents MainTabs As TabControl
     Friend WithEvents EntryTab As TabPage
-    Friend WithEvents SettingsButton As Button
-    Friend WithEvents ItemsButton As Button
+    Friend WithEvents SelectionButton As Button
+    Friend WithEvents PickerButton As Button
     Friend WithEvents ClearButton As Button
     Friend WithEvents SaveButton As Button
     Friend WithEvents ChangeBox As TextBox

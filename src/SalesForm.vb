@@ -152,11 +152,11 @@ Public NotInheritable Class SalesForm
         TotalBox.Text = Convert.ToString(Val(PriceBox.Text) * Val(DaysBox.Text))
     End Sub
 
-    Public Sub OpenItemsDialog(sender As Object, e As EventArgs) Handles ItemsButton.Click
+    Public Sub OpenPickerDialog(sender As Object, e As EventArgs) Handles PickerButton.Click
         PickerForm.GetInstance().ShowDialog()
     End Sub
 
-    Public Sub OpenSettingsDialog(sender As Object, e As EventArgs) Handles SettingsButton.Click
+    Public Sub OpenSelectionDialog(sender As Object, e As EventArgs) Handles SelectionButton.Click
         SelectionForm.GetInstance().ShowDialog()
     End Sub
 

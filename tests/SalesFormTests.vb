@@ -15,7 +15,7 @@ Public NotInheritable Class SalesFormTests
 
     Public Shared Sub PickerListsStatementsAndFillsTheForm()
         InSalesForm(Sub(form)
-                        Dim shown As String() = Ui.Pick(form.ItemsButton, 1)
+                        Dim shown As String() = Ui.Pick(form.PickerButton, 1)
                         Ui.Check("1|Izvod 1|10|7 2|Izvod 2|15|9", String.Join(" ", shown), "statements")
                         Ui.Check("2", form.RecordIdLabel.Text, "picked id")
                         Ui.Check("Izvod 2,15,9", form.NameBox.Text, "picked statement")
@@ -25,7 +25,7 @@ Public NotInheritable Class SalesFormTests
 
     Public Shared Sub CountersDaysAndPayment()
         InSalesForm(Sub(form)
-                        Ui.Pick(form.SettingsButton, 1)
+                        Ui.Pick(form.SelectionButton, 1)
                         Ui.Check("Petr|Novák|120|3", String.Join("|", form.CodeBox.Text, form.DescriptionBox.Text, form.PriceBox.Text, form.MaxCountLabel.Text), "picked inspector")
                         For i = 1 To 3
                             form.InPlusButton.PerformClick()
@@ -53,8 +53,8 @@ Public NotInheritable Class SalesFormTests
                         form.SaveButton.PerformClick()
                         Ui.Check(": ", Ui.Messages.Single(), "nothing picked: the code's message (hidden)")
 
-                        Ui.Pick(form.ItemsButton, 0)
-                        Ui.Pick(form.SettingsButton, 1)
+                        Ui.Pick(form.PickerButton, 0)
+                        Ui.Pick(form.SelectionButton, 1)
                         form.DueDatePicker.Value = form.DueDatePicker.Value.AddDays(2)
                         form.PaymentBox.Text = "179"
                         Ui.Answer(DialogResult.OK)
@@ -68,7 +68,7 @@ Public NotInheritable Class SalesFormTests
 
     Public Shared Sub ClearEmptiesTheFormAndClosingAsks()
         InSalesForm(Sub(form)
-                        Ui.Pick(form.SettingsButton, 0)
+                        Ui.Pick(form.SelectionButton, 0)
                         form.InPlusButton.PerformClick()
                         form.ClearButton.PerformClick()
                         Ui.Check("||0|0", String.Join("|", form.CodeBox.Text, form.PriceBox.Text, form.InBox.Text, form.MaxCountLabel.Text), "cleared")
