@@ -67,13 +67,13 @@ Public NotInheritable Class BookingForm
         _bookingIdLabel.Text = String.Empty
         _alertLabel.Text = String.Empty
         _capacityLabel.Text = "0"
-        _arrivalPicker.Value = Convert.ToDateTime(Date.Now.ToString("dd-MMM-yy"))
+        _arrivalPicker.Value = Date.Now.Date
         _departurePicker.Value = Convert.ToDateTime(Convert.ToString(Date.Now.AddDays(1)))
     End Sub
 
     Public Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         clearRes()
-        _arrivalPicker.Value = Convert.ToDateTime(Date.Now.ToString("dd-MMM-yy"))
+        _arrivalPicker.Value = Date.Now.Date
         _departurePicker.Value = _arrivalPicker.Value.Date.AddDays(1)
         _todayLabel.Text = DateTime.Now.Date.ToString
         LoadNextBookingNumber()

@@ -115,7 +115,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Sub OpenRecordManagerDialogFromMenu(ByVal sender As System.Object, ByVal args As System.EventArgs) Handles ViewMenuRecordManagerItem.Click
+    Sub OpenRecordManagerDialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewMenuRecordManagerItem.Click
         RecordManagerForm.GetInstance().ShowDialog()
 
     End Sub
@@ -134,8 +134,9 @@ Partial Public Class MainForm
     End Sub
     Sub OpenRecordManagerDialogOnList(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuRecordManagerItem.Click
         ' Its Load selects the entry tab, so the list tab is chosen once the window shows.
-        AddHandler RecordManagerForm.GetInstance().Shown, Sub() RecordManagerForm.GetInstance().MainTabs.SelectedTab = RecordManagerForm.GetInstance().ListTab
-        RecordManagerForm.GetInstance().ShowDialog()
+        Dim form As RecordManagerForm = RecordManagerForm.GetInstance()
+        AddHandler form.Shown, Sub() form.MainTabs.SelectedTab = form.ListTab
+        form.ShowDialog()
     End Sub
     Sub OpenEntry2DialogFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuEntry2Item.Click
         EntryForm2.GetInstance().ShowDialog()

@@ -42,8 +42,8 @@ Public NotInheritable Class RecordEditForm
     End Sub
 
     ''' <summary>
-    ''' Uses the shared connection Database.StatementConnection and closes it at the end, because Open on an already
-    ''' open OleDbConnection throws.
+    ''' Uses the shared connection Database.StatementConnection and closes it at the end, because
+    ''' Open on an already open OleDbConnection throws.
     ''' </summary>
     Private Sub LoadRecords()
         '*******************************************
